@@ -1,0 +1,72 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+
+    'The program's settings (app.config): the database connection, which all of the program's
+    'connections (store, principal and master) share.
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("localhost")>
+        Public ReadOnly Property DbHost() As String
+            Get
+                Return CType(Me("DbHost"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("renberel")>
+        Public ReadOnly Property DbName() As String
+            Get
+                Return CType(Me("DbName"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("renberel")>
+        Public ReadOnly Property DbUser() As String
+            Get
+                Return CType(Me("DbUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("renberel")>
+        Public ReadOnly Property DbPassword() As String
+            Get
+                Return CType(Me("DbPassword"), String)
+            End Get
+        End Property
+
+        'The store this installation runs in.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")>
+        Public ReadOnly Property Loja() As Short
+            Get
+                Return CType(Me("Loja"), Short)
+            End Get
+        End Property
+
+        'On-line connection to the stores (off here: include, alter and delete stay available).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property ConexaoOnLine() As Boolean
+            Get
+                Return CType(Me("ConexaoOnLine"), Boolean)
+            End Get
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.RenbeRel.My.MySettings
+            Get
+                Return Global.RenbeRel.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,0 +1,24 @@
+' The program's main window: the MDI parent whose menu opens each screen of the program.
+Public Class csPrincipal
+    Inherits Form
+
+    Friend WithEvents mnuPrincipal As MenuStrip
+    Friend WithEvents mnuOutrasOpcoes As ToolStripMenuItem
+
+    Public Sub New()
+        Me.Text = "RenbeRel"
+        Me.IsMdiContainer = True
+        Me.Size = New Size(1024, 768)
+        Me.WindowState = FormWindowState.Maximized
+        mnuPrincipal = New MenuStrip()
+        mnuOutrasOpcoes = New ToolStripMenuItem("Outras opções")
+        mnuPrincipal.Items.Add(mnuOutrasOpcoes)
+        Me.MainMenuStrip = mnuPrincipal
+        Me.Controls.Add(mnuPrincipal)
+        csMainControls.mxMdiParent = Me
+    End Sub
+
+    Private Sub mnuOutrasOpcoes_Click(sender As Object, e As EventArgs) Handles mnuOutrasOpcoes.Click
+        AbreForm(New csMenuAlfredOut())
+    End Sub
+End Class

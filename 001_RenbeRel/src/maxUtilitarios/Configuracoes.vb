@@ -1,0 +1,12 @@
+' The program's configuration values.
+Namespace Global.maxUtilitarios.Componentes.Configuracoes
+
+    Public Class maxSTD
+        ' On-line connection to the stores: include, alter and delete are off on record screens while it is on.
+        Public Shared ReadOnly Property CNX_ONLINE As Boolean
+            Get
+                Return Global.RenbeRel.My.MySettings.Default.ConexaoOnLine
+            End Get
+        End Property
+    End Class
+End Namespace
