@@ -18,6 +18,16 @@ Public Class csPrincipal
         csMainControls.mxMdiParent = Me
     End Sub
 
+    ' An option of one of the menus, created with its menu where it is the first.
+    Private Sub AddOpcao(cMenu As String, cOpcao As String, oAbre As Action)
+        Dim oMenu = mnuPrincipal.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = cMenu)
+        If oMenu Is Nothing Then
+            oMenu = New ToolStripMenuItem(cMenu)
+            mnuPrincipal.Items.Add(oMenu)
+        End If
+        oMenu.DropDownItems.Add(cOpcao, Nothing, Sub() oAbre())
+    End Sub
+
     Private Sub mnuOutrasOpcoes_Click(sender As Object, e As EventArgs) Handles mnuOutrasOpcoes.Click
         AbreForm(New csMenuAlfredOut())
     End Sub

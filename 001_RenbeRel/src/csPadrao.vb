@@ -1,0 +1,198 @@
+Imports maxLib
+Imports maxUtilitarios.Componentes.BancoDados
+Imports maxUtilitarios.Componentes.maxInput
+Imports maxUtilitarios.Extensoes
+
+' The standard record screen: a browse grid filled from the screen's SQL with its IncCampoGrid columns, and a data
+' page where the ed* controls (edFIELDALIAS for column CFIFIELDALIAS) edit the current row for Incluir, Alterar,
+' Consultar and Excluir. Confirmar runs the consist delegate, then the save delegate, then returns to the grid.
+Public Class csPadrao
+
+    ' What the screen shows and reads.
+    Public Class FormVars
+        Public cCaption As String = ""
+        Public cSQL As String = ""
+        Public cOrder As String = ""
+        Public cModulo As String = ""
+        Public dsPrincipal As New DataSet
+        Public lExcluirCancela As Boolean
+    End Class
+
+    Public Event mxFormDefinicoes(sender As Object, e As EventArgs)
+    Public Event mxInicializarVariaveis(sender As Object, e As EventArgs)
+
+    Public oFormVars As New FormVars
+    Public nEvent As maxKeys.dbEvent = maxKeys.dbEvent.Nenhum
+    Public mxConn As maxConexao
+    ' The record being edited: one row with the table's columns.
+    Public tbEdit As DataTable
+    Public mxExecuteConsiste As maxOperacao.delExecuteOperacao
+    Public mxExecuteGravacao As maxOperacao.delExecuteOperacao
+    Public mxFocoInclusao As String
+    Public mxFocoAlteracao As String
+    Public mxFocoConclusao As String
+    Public Property mxCadastros As Boolean
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected ReadOnly Property dtPrincipal As DataTable
+        Get
+            Return If(oFormVars.dsPrincipal.Tables.Count > 0, oFormVars.dsPrincipal.Tables(0), Nothing)
+        End Get
+    End Property
+
+    Private Sub csPadrao_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If csMainFuncoes.isDesignMode(DesignMode) Then Return
+        mxConn = New maxConexao()
+        RaiseEvent mxFormDefinicoes(Me, EventArgs.Empty)
+        Text = oFormVars.cCaption
+        PanelEx5.Text = oFormVars.cCaption
+        ExpandablePanel2.TitleText = oFormVars.cCaption
+        CarregaGrid()
+        MostraGrid()
+    End Sub
+
+    Private Sub csPadrao_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        mxConn?.Dispose()
+    End Sub
+
+    ' The grid's columns: field, title, widths and alignment of each.
+    Public Sub IncCampoGrid(aCampos As csMainControls.sParamCampo())
+        For Each oCampo In aCampos
+            Dim oCol As New DataGridViewTextBoxColumn With {.Name = oCampo.mxCampo, .DataPropertyName = oCampo.mxCampo, .HeaderText = oCampo.mxTitulo,
+                                                            .Visible = oCampo.mxVisible <> False}
+            If oCampo.mxWidth > 0 Then oCol.Width = oCampo.mxWidth
+            If oCampo.mxMinimumWidth > 0 Then oCol.MinimumWidth = oCampo.mxMinimumWidth
+            If oCampo.mxSizeMode <> DataGridViewAutoSizeColumnMode.NotSet Then oCol.AutoSizeMode = oCampo.mxSizeMode
+            If oCampo.mxAlinhamento <> DataGridViewContentAlignment.NotSet Then oCol.DefaultCellStyle.Alignment = oCampo.mxAlinhamento
+            If Not String.IsNullOrEmpty(oCampo.mxMascara) Then oCol.DefaultCellStyle.Format = oCampo.mxMascara
+            grPrincipal.Columns.Add(oCol)
+        Next
+    End Sub
+
+    ' An option of the screen: enabled and visible as given.
+    Public Sub AddKeyModulo(oBotao As Control, lHabilitado As Boolean, lVisivel As Boolean, lParam3 As Boolean, lParam4 As Boolean, lParam5 As Boolean)
+        oBotao.Enabled = lHabilitado
+        oBotao.Visible = lVisivel
+    End Sub
+
+    ' Confirmar runs the standard confirmation.
+    Public Sub DefConfirmaClick()
+        AddHandler btConfirmar.Click, AddressOf ConfirmaPadrao
+    End Sub
+
+    Public Sub CarregaGrid()
+        Dim dt As DataTable = If(dtPrincipal, New DataTable(maxConexao.mxTabela(oFormVars.cModulo)))
+        mxConn.ExecuteSQL(oFormVars.cSQL & If(String.IsNullOrEmpty(oFormVars.cOrder), "", " ORDER BY " & oFormVars.cOrder), dt)
+        If dtPrincipal Is Nothing Then oFormVars.dsPrincipal.Tables.Add(dt)
+        grPrincipal.DataSource = dt
+    End Sub
+
+    Public Function FieldValueGrid(cCampo As String, Optional nLinha As Integer = -1) As Object
+        Dim oRow As DataGridViewRow = If(nLinha < 0, grPrincipal.CurrentRow, grPrincipal.Rows(nLinha))
+        If oRow Is Nothing Then Return Nothing
+        Return CType(oRow.DataBoundItem, DataRowView).Row(cCampo)
+    End Function
+
+    Public Function FieldValueTbEdit(cCampo As String) As Object
+        Return tbEdit.Rows(0)(cCampo)
+    End Function
+
+    Protected Overridable Sub btIncluir_Click(sender As Object, e As EventArgs) Handles btIncluir.Click
+        tbEdit = dtPrincipal.Clone()
+        maxNet.dbDefaultValues(tbEdit)
+        tbEdit.Rows.Add(tbEdit.NewRow())
+        AbreRegistro(maxKeys.dbEvent.Incluir)
+    End Sub
+
+    Protected Overridable Sub btAlterar_Click(sender As Object, e As EventArgs) Handles btAlterar.Click
+        If LeRegistro() Then AbreRegistro(maxKeys.dbEvent.Alterar)
+    End Sub
+
+    Protected Overridable Sub btConsultar_Click(sender As Object, e As EventArgs) Handles btConsultar.Click
+        If LeRegistro() Then AbreRegistro(maxKeys.dbEvent.Consultar)
+    End Sub
+
+    Protected Overridable Sub btExcluir_Click(sender As Object, e As EventArgs) Handles btExcluir.Click
+        If LeRegistro() Then AbreRegistro(maxKeys.dbEvent.Excluir)
+    End Sub
+
+    Protected Overridable Sub btCancelar_Click(sender As Object, e As EventArgs) Handles btCancelar.Click
+        MostraGrid()
+    End Sub
+
+    ' Reads the grid's current record again from its table.
+    Private Function LeRegistro() As Boolean
+        If grPrincipal.CurrentRow Is Nothing Then Return False
+        tbEdit = dtPrincipal.Clone()
+        mxConn.ExecuteSQL($"SELECT * FROM {maxConexao.mxTabela(oFormVars.cModulo)} WHERE SR_RECNO = @p0", tbEdit, {FieldValueGrid("SR_RECNO")})
+        Return tbEdit.Rows.Count > 0
+    End Function
+
+    ' The screen's ed* controls, each with the column it edits.
+    Protected Function CamposEdicao() As List(Of KeyValuePair(Of String, Control))
+        Dim aCampos As New List(Of KeyValuePair(Of String, Control))
+        Dim aPendentes As New Stack(Of Control)({Me})
+        While aPendentes.Count > 0
+            For Each oCtl As Control In aPendentes.Pop().Controls
+                If oCtl.Name.StartsWith("ed") AndAlso oCtl.GetType.Name.StartsWith("mxEdit") AndAlso tbEdit.Columns.Contains("CFI" & oCtl.Name.Substring(2)) Then
+                    aCampos.Add(New KeyValuePair(Of String, Control)("CFI" & oCtl.Name.Substring(2).ToUpper, oCtl))
+                Else
+                    aPendentes.Push(oCtl)
+                End If
+            Next
+        End While
+        Return aCampos
+    End Function
+
+    Private Sub AbreRegistro(eEvent As maxKeys.dbEvent)
+        nEvent = eEvent
+        For Each oCampo In CamposEdicao()
+            Dim oEdit As Object = oCampo.Value
+            oEdit.mxValue = If(IsDBNull(tbEdit.Rows(0)(oCampo.Key)), Nothing, tbEdit.Rows(0)(oCampo.Key))
+            oEdit.mxReadOnly = nEvent = maxKeys.dbEvent.Consultar OrElse nEvent = maxKeys.dbEvent.Excluir
+        Next
+        RaiseEvent mxInicializarVariaveis(Me, EventArgs.Empty)
+        btConfirmar.Visible = nEvent <> maxKeys.dbEvent.Consultar
+        btConfirmar.Text = If(nEvent = maxKeys.dbEvent.Excluir, "Excluir", "Confirmar")
+        TabControl1.SelectedTab = TabItem2
+        Dim cFoco As String = If(nEvent = maxKeys.dbEvent.Incluir, mxFocoInclusao, mxFocoAlteracao)
+        Dim aFoco = If(String.IsNullOrEmpty(cFoco), Nothing, Controls.Find(cFoco, True))
+        If aFoco?.Length > 0 Then aFoco(0).Select()
+    End Sub
+
+    Protected Sub MostraGrid()
+        nEvent = maxKeys.dbEvent.Nenhum
+        TabControl1.SelectedTab = TabItem1
+        grPrincipal.Focus()
+    End Sub
+
+    ' The operation of the record on the data page, with its required fields.
+    Protected Function CriaOperacao() As maxOperacao
+        Dim oOperacao As New maxOperacao With {.mxModulo = oFormVars.cModulo, .mxAlias = oFormVars.cModulo, .mxEvent = nEvent, .mxConexao = mxConn, .mxDadosUpd = tbEdit}
+        For Each oCampo In CamposEdicao()
+            Dim oEdit As Object = oCampo.Value
+            If nEvent <> maxKeys.dbEvent.Excluir Then tbEdit.Rows(0)(oCampo.Key) = If(oEdit.mxValue, DBNull.Value)
+            If oEdit.mxCampoObrigatorio Then
+                Dim aRotulo = Controls.Find("lb" & oCampo.Value.Name.Substring(2), True)
+                oOperacao.mxObrigatorios.Add(New KeyValuePair(Of String, String)(oCampo.Key, If(aRotulo.Length > 0, aRotulo(0).Text, oCampo.Key)))
+            End If
+        Next
+        Return oOperacao
+    End Function
+
+    Private Sub ConfirmaPadrao(sender As Object, e As EventArgs)
+        If nEvent = maxKeys.dbEvent.Excluir AndAlso Not csMainFuncoesDlg.ConfMsg("Confirma a exclusão do registro?") Then Return
+        Dim oOperacao = CriaOperacao()
+        Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(oOperacao))
+        If oRet.mxValido AndAlso mxExecuteGravacao IsNot Nothing Then oRet = mxExecuteGravacao(oOperacao)
+        If Not oRet.mxValido Then
+            csMainFuncoesDlg.MsgDlg(oRet.mxMensagem)
+            Return
+        End If
+        CarregaGrid()
+        MostraGrid()
+    End Sub
+End Class
