@@ -1,0 +1,201 @@
+' Numeric box: accepts only numbers, keeps mxCasasDecimais decimals and the mxMaxValue limit, mxValue is a Decimal; and its display settings (symbol).
+Imports System.ComponentModel
+Imports System.Globalization
+
+Public Class mxEditNumericBox2
+    Inherits mxEditBase
+
+    ' The typing box; its parent is the numeric box (callers pass it as sender).
+    Public ReadOnly Property NumericUpDown1 As New TextBox With {.TextAlign = HorizontalAlignment.Right}
+    Private ReadOnly lbSimbolo As New Label With {.AutoSize = True, .Dock = DockStyle.Right, .TextAlign = ContentAlignment.MiddleLeft, .Visible = False}
+    Private _valor As Decimal, _dec As Integer = 2, _max As Double, _sep As Boolean = True, _exib As mxEditNumericBox_Exibicao
+    Public Property mxAceitaNegativo As Boolean
+    Public Property mxBorderStyle As DevComponents.DotNetBar.eStyleBorderType
+
+    Public Sub New()
+        SetEdit(NumericUpDown1)
+        Controls.Add(lbSimbolo)
+        AddHandler NumericUpDown1.KeyPress, AddressOf Tecla
+        AddHandler NumericUpDown1.Enter, Sub()
+                                             NumericUpDown1.Text = If(_valor = 0, "", _valor.ToString("F" & _dec))
+                                             NumericUpDown1.SelectAll()
+                                         End Sub
+        Formata()
+    End Sub
+
+    Private Sub Tecla(sender As Object, e As KeyPressEventArgs)
+        Dim c = e.KeyChar, sepDec = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        If Char.IsControl(c) OrElse Char.IsDigit(c) Then Return
+        e.Handled = True
+        If (c = "-"c AndAlso mxAceitaNegativo AndAlso Not NumericUpDown1.Text.Contains("-")) Then e.Handled = False
+        If (c = "."c OrElse c = ","c) AndAlso _dec > 0 AndAlso Not NumericUpDown1.Text.Contains(sepDec) Then NumericUpDown1.SelectedText = sepDec
+    End Sub
+
+    Public Overrides Property mxValue As Object
+        Get
+            Return _valor
+        End Get
+        Set(value As Object)
+            _valor = Ajusta(Numero(value)) : Formata() : Notifica()
+        End Set
+    End Property
+
+    Public Overrides Property mxText As String
+        Get
+            Return NumericUpDown1.Text
+        End Get
+        Set(value As String)
+            mxValue = value
+        End Set
+    End Property
+
+    Public Property mxCasasDecimais As Integer
+        Get
+            Return _dec
+        End Get
+        Set(value As Integer)
+            _dec = Math.Max(0, Math.Min(value, 10)) : mxValue = _valor
+        End Set
+    End Property
+
+    ' The largest value accepted (0: no limit); a larger one is brought down to it.
+    Public Property mxMaxValue As Double
+        Get
+            Return _max
+        End Get
+        Set(value As Double)
+            _max = value : mxValue = _valor
+        End Set
+    End Property
+
+    Public Property mxShowSeparador As Boolean
+        Get
+            Return _sep
+        End Get
+        Set(value As Boolean)
+            _sep = value : Formata()
+        End Set
+    End Property
+
+    Public Property mxExibicao As mxEditNumericBox_Exibicao
+        Get
+            Return _exib
+        End Get
+        Set(value As mxEditNumericBox_Exibicao)
+            If _exib IsNot Nothing Then RemoveHandler _exib.Alterado, AddressOf Exibe
+            _exib = value
+            If _exib IsNot Nothing Then AddHandler _exib.Alterado, AddressOf Exibe
+            Exibe()
+        End Set
+    End Property
+
+    ' Fixes the width (the designers give a maximum size).
+    Public Sub FixedWidth(nLargura As Integer)
+        MaximumSize = New Size(nLargura, MaximumSize.Height)
+        MinimumSize = New Size(nLargura, MinimumSize.Height)
+        Width = nLargura
+    End Sub
+
+    Private Sub Exibe()
+        If _exib Is Nothing Then lbSimbolo.Visible = False : Return
+        lbSimbolo.Text = If(_exib.mxTipo = mxEditNumericBox_Exibicao.eTipo.Percentual, "%", _exib.mxSimbolo)
+        lbSimbolo.Visible = Not String.IsNullOrEmpty(lbSimbolo.Text)
+        lbSimbolo.Dock = If(_exib.mxAlinhamento = mxEditNumericBox_Exibicao.eAlinha.Inicio, DockStyle.Left, DockStyle.Right)
+        If _exib.mxFonteTexto IsNot Nothing Then lbSimbolo.Font = _exib.mxFonteTexto
+        NumericUpDown1.TextAlign = {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}(CInt(_exib.mxAlinhamentoTexto))
+    End Sub
+
+    Private Shared Function Numero(v As Object) As Decimal
+        If v Is Nothing OrElse IsDBNull(v) Then Return 0
+        If TypeOf v Is String Then
+            Dim n As Decimal
+            Dim s = CStr(v).Replace(CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "").Replace("%", "").Trim
+            Return If(Decimal.TryParse(s, NumberStyles.Number, CultureInfo.CurrentCulture, n), n, 0D)
+        End If
+        Try
+            Return Convert.ToDecimal(v)
+        Catch
+            Return 0
+        End Try
+    End Function
+
+    Private Function Ajusta(n As Decimal) As Decimal
+        If Not mxAceitaNegativo AndAlso n < 0 Then n = 0
+        If _max > 0 AndAlso Math.Abs(n) > CDec(_max) Then n = Math.Sign(n) * CDec(_max)
+        Return Math.Round(n, _dec, MidpointRounding.AwayFromZero)
+    End Function
+
+    Protected Overrides Sub Formata()
+        NumericUpDown1.Text = _valor.ToString(If(_sep, "N", "F") & _dec)
+    End Sub
+
+    Protected Overrides Sub Confirma()
+        Dim n = Ajusta(Numero(NumericUpDown1.Text))
+        If n <> _valor Then _valor = n
+        Formata()
+    End Sub
+End Class
+
+' How a numeric box shows its value: a symbol ("%" for Percentual, mxSimbolo for Personalizado) at its start or end.
+<TypeConverter(GetType(ExpandableObjectConverter))>
+Public Class mxEditNumericBox_Exibicao
+
+    Public Enum eAlinha
+        Inicio
+        Fim
+    End Enum
+
+    Public Enum eTipo
+        Normal
+        Percentual
+        Personalizado
+    End Enum
+
+    Public Event Alterado()
+    Private _al As eAlinha = eAlinha.Fim, _alT As StringAlignment = StringAlignment.Far, _fonte As Font, _simb As String = "", _tipo As eTipo
+
+    Public Property mxAlinhamento As eAlinha
+        Get
+            Return _al
+        End Get
+        Set(value As eAlinha)
+            _al = value : RaiseEvent Alterado()
+        End Set
+    End Property
+
+    Public Property mxAlinhamentoTexto As StringAlignment
+        Get
+            Return _alT
+        End Get
+        Set(value As StringAlignment)
+            _alT = value : RaiseEvent Alterado()
+        End Set
+    End Property
+
+    Public Property mxFonteTexto As Font
+        Get
+            Return _fonte
+        End Get
+        Set(value As Font)
+            _fonte = value : RaiseEvent Alterado()
+        End Set
+    End Property
+
+    Public Property mxSimbolo As String
+        Get
+            Return _simb
+        End Get
+        Set(value As String)
+            _simb = If(value, "") : RaiseEvent Alterado()
+        End Set
+    End Property
+
+    Public Property mxTipo As eTipo
+        Get
+            Return _tipo
+        End Get
+        Set(value As eTipo)
+            _tipo = value : RaiseEvent Alterado()
+        End Set
+    End Property
+End Class
