@@ -91,6 +91,7 @@ Partial Class csPadrao
         Me.csPadraoNavigationPane1.Controls.Add(Me.NavigationPanePanel1)
         Me.csPadraoNavigationPane1.Dock = System.Windows.Forms.DockStyle.Left
         Me.csPadraoNavigationPane1.Name = "csPadraoNavigationPane1"
+        Me.csPadraoNavigationPane1.MinimumSize = New System.Drawing.Size(110, 0)
         Me.csPadraoNavigationPane1.Width = 150
         Me.csPadraoNavigationPane1.TitlePanel.Text = " OPÇÕES"
         Me.NavigationPanePanel1.Controls.Add(Me.btMapa)
@@ -130,6 +131,7 @@ Partial Class csPadrao
         Me.csPadraoPainelGrid.Name = "csPadraoPainelGrid"
         Me.PanelEx5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelEx5.Height = 28
+        Me.PanelEx5.Visible = False
         Me.PanelEx5.Name = "PanelEx5"
         Me.grPrincipal.AllowUserToAddRows = False
         Me.grPrincipal.AllowUserToDeleteRows = False

@@ -48,7 +48,6 @@ Public Class csPadrao
         mxConn = New maxConexao()
         RaiseEvent mxFormDefinicoes(Me, EventArgs.Empty)
         Text = oFormVars.cCaption
-        PanelEx5.Text = oFormVars.cCaption
         ExpandablePanel2.TitleText = oFormVars.cCaption
         CarregaGrid()
         MostraGrid()
@@ -62,7 +61,7 @@ Public Class csPadrao
     Public Sub IncCampoGrid(aCampos As csMainControls.sParamCampo())
         For Each oCampo In aCampos
             Dim oCol As New DataGridViewTextBoxColumn With {.Name = oCampo.mxCampo, .DataPropertyName = oCampo.mxCampo, .HeaderText = oCampo.mxTitulo,
-                                                            .Visible = oCampo.mxVisible <> False}
+                                                            .Visible = oCampo.mxVisible.GetValueOrDefault(True)}
             If oCampo.mxWidth > 0 Then oCol.Width = oCampo.mxWidth
             If oCampo.mxMinimumWidth > 0 Then oCol.MinimumWidth = oCampo.mxMinimumWidth
             If oCampo.mxSizeMode <> DataGridViewAutoSizeColumnMode.NotSet Then oCol.AutoSizeMode = oCampo.mxSizeMode
