@@ -30,7 +30,7 @@ Partial Public Class csComAnalisarSugestoesGiro
             Return Configuracoes.maxSTD.CNX_MASTER AndAlso {
                 maxEnum.GetEnumDescription(TipoSugestao.EstoqueRede),
                 maxEnum.GetEnumDescription(TipoSugestao.ReposicaoRede)
-                       }.Contains(get_FieldValueTbEdit("CFIMODSGC")) AndAlso get_FieldValueTbEdit("CFIEEDSGC") = "S"
+                       }.Contains(FieldValueTbEdit("CFIMODSGC")) AndAlso FieldValueTbEdit("CFIEEDSGC") = "S"
         End Get
     End Property
 
@@ -110,8 +110,8 @@ Partial Public Class csComAnalisarSugestoesGiro
         RemoveHandler liItens.mxGrid.CellFormatting, AddressOf liItens_CellFormatting
         RemoveHandler liItens.mxGrid.SelectionChanged, AddressOf liItens_SelectionChanged
 
-        Dim lEstoqueMinimo As Boolean = get_FieldValueTbEdit("CFIMODSGC") = maxEnum.GetEnumDescription(TipoSugestao.EstoqueMinimo)
-        Dim cModoSugestao As String = get_FieldValueTbEdit("CFIMODSGC")
+        Dim lEstoqueMinimo As Boolean = FieldValueTbEdit("CFIMODSGC") = maxEnum.GetEnumDescription(TipoSugestao.EstoqueMinimo)
+        Dim cModoSugestao As String = FieldValueTbEdit("CFIMODSGC")
         ' Any mode other than the two network modes is shown as "ESTOQUE MÍNIMO".
         Dim cTipoSugestao As String = If(cModoSugestao = maxEnum.GetEnumDescription(TipoSugestao.EstoqueRede),
                                          "GIRO DE VENDAS",
@@ -124,11 +124,11 @@ Partial Public Class csComAnalisarSugestoesGiro
         pnAlteraFor.Visible = nEvent = maxKeys.dbEvent.Incluir
         setAGrupamento(False, True)
 
-        isgLoadItens()
+        MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI)
         esgLoadItens()
 
         setReadOnly({edLOJTRF, edREPTRF, edLISTRF, edOB1TRF, edOB2TRF, edOB3TRF}.AsEnumerable, nEvent <> maxKeys.dbEvent.Alterar)
-        pnDATSGC.Text = get_FieldValueTbEdit("CFIDATSGC")
+        pnDATSGC.Text = FieldValueTbEdit("CFIDATSGC")
 
         pnTipoSugestao.Style.ForeColor.Color = If(cModoSugestao = maxEnum.GetEnumDescription(TipoSugestao.EstoqueRede),
                                                mxDefColors.Color_Green_Panel,
@@ -145,8 +145,8 @@ Partial Public Class csComAnalisarSugestoesGiro
 
             ' On a master connection the unit comes from the suggestion record. Otherwise it comes
             ' from the configured local unit.
-            edNLJTRF.mxValue = If(Configuracoes.maxSTD.CNX_MASTER, get_FieldValueTbEdit("CFINLJSGC"), Configuracoes.maxCFG.CFINLJCTR)
-            edOB2TRF.mxText = $"SUGESTAO DE COMPRAS {get_FieldValueTbEdit("CFICODSGC")}"
+            edNLJTRF.mxValue = If(Configuracoes.maxSTD.CNX_MASTER, FieldValueTbEdit("CFINLJSGC"), Configuracoes.maxCFG.CFINLJCTR)
+            edOB2TRF.mxText = $"SUGESTAO DE COMPRAS {FieldValueTbEdit("CFICODSGC")}"
 
             edOB3TRF.mxText = cModoSugestao
 
@@ -182,7 +182,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         AddHandler liItens.mxGrid.CellFormatting, AddressOf liItens_CellFormatting
         AddHandler liItens.mxGrid.SelectionChanged, AddressOf liItens_SelectionChanged
 
-        CarregaEstoqueRede()
+        grESG.mxDados = CarregaESG(liItens.mxGrid.mxCurrentDataRow?.Item("CFIPROISG"))
 
         lbPedidosCompra.BackColor = grESG.itensPnTitle.Style.BackColor1.Color
         If Configuracoes.maxSTD.CNX_MASTER Then
@@ -216,19 +216,19 @@ Partial Public Class csComAnalisarSugestoesGiro
     End Sub
 
     Public Function SGC_DrawGrid(sender As Object, e As DataGridViewCellFormattingEventArgs) As csMainControls.sRowCellFormating
-        Return csComAnalisarSugestoes.sgcDrawGrid(grPrincipal, e.RowIndex, e.ColumnIndex)
+        Return sgcDrawGrid(grPrincipal, e.RowIndex, e.ColumnIndex)
     End Function
 
     Private Sub liItens_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
         Select Case liItens.mxGrid.Columns(e.ColumnIndex).Name.ToUpper
             Case "CFICOMISG"
-                If get_FieldValueTbEdit("CFIACOSGC") = "N" Then
+                If FieldValueTbEdit("CFIACOSGC") = "N" Then
                     e.Value = 0
                 End If
             Case "CFIESTISG"
                 ' Only the displayed value is zeroed. The cell keeps the negative stock for
                 ' calculations.
-                If liItens.mxGrid.Rows(e.RowIndex).Cells("CFIESTISG").Value < 0 AndAlso get_FieldValueTbEdit("CFICZNSGC") = "S" Then
+                If liItens.mxGrid.Rows(e.RowIndex).Cells("CFIESTISG").Value < 0 AndAlso FieldValueTbEdit("CFICZNSGC") = "S" Then
                     e.Value = 0
                 End If
         End Select
@@ -253,14 +253,14 @@ Partial Public Class csComAnalisarSugestoesGiro
     Private Sub liItens_SelectionChanged(sender As Object, e As EventArgs)
         ' Totals are recomputed only for the network view currently shown.
         TotalizaRede(tlpTotais1.Visible)
-        CarregaEstoqueRede()
+        grESG.mxDados = CarregaESG(liItens.mxGrid.mxCurrentDataRow?.Item("CFIPROISG"))
     End Sub
 
     Private Sub liItens_RowsRemoved(sender As Object, e As DataRowChangeEventArgs)
 
         If e.Row Is Nothing Then Exit Sub
 
-        Dim cProdutos As String = get_FieldValueTbEdit("CFIPRSSGC")
+        Dim cProdutos As String = FieldValueTbEdit("CFIPRSSGC")
         Dim cProdutoExcluido As String = CStr(e.Row("CFIPROISG"))
 
         ' Both separator forms are stripped, with and without the "+", so the removed product
@@ -407,7 +407,7 @@ Partial Public Class csComAnalisarSugestoesGiro
             ' higher option opens the same form as "scGIR".
             Select Case nOpcao
                 Case 0
-                    Dim oSugestoes As New csComSugestoes(nOpcao)
+                    Dim oSugestoes As Form = Activator.CreateInstance(Type.GetType("RenbeRel.csComSugestoes", True), nOpcao) ' csComSugestoes comes into the build with the minimum-stock suggestion
                     oSugestoes.Name = "scEST"
                     oForm = oSugestoes
                     AbreForm(oForm, "COM", 9, Nothing, csMainFuncoes.TipoControleVideo.tcvLockWindow, maxKeys.dbEvent.nothing, Nothing, Nothing, Nothing, True, False, True, Nothing, Nothing)
@@ -426,7 +426,7 @@ Partial Public Class csComAnalisarSugestoesGiro
     End Sub
 
     Private Sub btProcessar_Click(sender As Object, e As EventArgs)
-        mxExecButton(sender, Sub() Processa(), Not GridRowNothing(True), False)
+        mxExecButton(sender, Sub() ConfirmaProcessamento(sender, e), Not GridRowNothing(True), False)
     End Sub
 
     Private Sub btExcel_Click(sender As Object, e As EventArgs)

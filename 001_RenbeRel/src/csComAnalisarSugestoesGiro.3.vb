@@ -16,12 +16,12 @@ Partial Public Class csComAnalisarSugestoesGiro
 #Region "Produtos Grid"
 
     Private Sub btIncluirItem_Click(sender As Object, e As EventArgs)
-        maxFuncoes.mxExecButton(sender, AddressOf dbj, nEvent = maxKeys.dbEvent.dbINSERT, False)
+        maxFuncoes.mxExecButton(sender, AddressOf ProcessaSugestoes, nEvent = maxKeys.dbEvent.dbINSERT, False)
     End Sub
 
     Private Sub btParametriza_Click(sender As Object, e As EventArgs)
         maxFuncoes.mxExecButton(sender, Sub()
-                                            Dim csParametrizaSugestao As New csComAlteraSugestao(tbEdit.Rows(0))
+                                            Dim csParametrizaSugestao As Object = Activator.CreateInstance(Type.GetType("RenbeRel.csComAnalisarSugestoesAlteraParametros", True), tbEdit.Rows(0)) ' on mxFrmDlg, into the build with the editing of a suggestion
                                             ' Outside insert mode the dialog is read-only and
                                             ' cannot confirm, so only insert mode reprocesses.
                                             If nEvent <> maxKeys.dbEvent.dbINSERT Then
@@ -181,7 +181,7 @@ Partial Public Class csComAnalisarSugestoesGiro
     End Sub
 
     Private Sub btImp_Click(sender As Object, e As EventArgs)
-        maxFuncoes.mxExecButton(sender, AddressOf dbp, Not GridRowNothing(True), False)
+        maxFuncoes.mxExecButton(sender, AddressOf ImprimeSugestao, Not GridRowNothing(True), False)
     End Sub
 #End Region
 
@@ -341,8 +341,8 @@ Partial Public Class csComAnalisarSugestoesGiro
                 ' Stock and replenishment are summed over every store row of the product. For
                 ' example, stock 5 and 3 against replenishment 10 gives 8 - 10 = -2, so each row
                 ' of that product gets the error image.
-                Dim nEstoqueRede As Decimal = CDec(CDec(dtCompute(MXISGCFI, "SUM", "CFIESTISG", $"CFIPROISG='{xPROISG.Item("CFIPROISG")}'").GetNoEmpty(0)))
-                Dim nReposicoRede As Decimal = CDec(CDec(dtCompute(MXISGCFI, "SUM", "CFINCOISG", $"CFIPROISG='{xPROISG.Item("CFIPROISG")}'").GetNoEmpty(0)))
+                Dim nEstoqueRede As Decimal = CDec(GetNoEmpty(dtCompute(MXISGCFI, "SUM", "CFIESTISG", $"CFIPROISG='{xPROISG.Item("CFIPROISG")}'"), 0))
+                Dim nReposicoRede As Decimal = CDec(GetNoEmpty(dtCompute(MXISGCFI, "SUM", "CFINCOISG", $"CFIPROISG='{xPROISG.Item("CFIPROISG")}'"), 0))
                 For Each xRowMXISG As DataRow In MXISGCFI.AsEnumerable _
                                                           .Where(Function(ISG) ISG.Field(Of String)("CFIPROISG") = xPROISG.Item("CFIPROISG")) _
                                                           .Select(Function(ISG) ISG)

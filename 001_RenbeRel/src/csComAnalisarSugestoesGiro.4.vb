@@ -87,7 +87,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                         .mxFiltroLista = String.Format("CFICODFOR IN (SELECT CFICFOIFO FROM MXIFOCFI WHERE CFICPRIFO = '{0}')", Convert.ToString(liItens.mxGrid.Item("CFIPROISG", nlLINISG).Value).Replace("'", "''"))
                     End If
 
-                    .ChangeMapaToCustom(Resources.cs_im_Incluir16, Sub() CriaEdt())
+                    .ChangeMapaToCustom(My.Resources.cs_im_Incluir16, Sub() ProcessaFornecedor())
                 End With
 
                 Using frmInput As New mxInputBox(Me,
@@ -483,7 +483,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         ' The first three letters give the column and the last three give the type. For example,
         ' "FANFOR" reads the FAN column of the FOR row with that code.
         CAMPO_KEY = maxStr.Subs(cCampo, 1, 3)
-        CODCAD = Right(cCampo, 3)
+        CODCAD = Strings.Right(cCampo, 3)
 
         Return CType(Me.dtCad.dtGetField(CAMPO_KEY, New Object() {"TIP", "COD"}, New Object() {CODCAD, nCodigo}), String)
 

@@ -28,6 +28,11 @@ Partial Public Class csComAnalisarSugestoesGiro
 #Region "Componentes"
 
     Private ReadOnly Property mxCompra As maxLib.maxComercial.maxPedidosCompras
+        Get
+            If _oCom Is Nothing Then _oCom = New maxLib.maxComercial.maxPedidosCompras With {.mxConexao = mxConn}
+            Return _oCom
+        End Get
+    End Property
     Private WithEvents edLOJTRF As mxEditCodigo
     Private WithEvents edNLJTRF As mxEditCodigo
 #End Region

@@ -202,7 +202,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
         ' Invoke moves the grid refresh onto the UI thread, because this method runs on the worker
         ' thread.
-        MyBase.Invoke(Sub() FiltrarGrid())
+        MyBase.Invoke(Sub() FiltraRede(True))
 
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
                 maxNet.dbDefaultValues(cSugestaoCompras.TempISG)
 
-                Concluir(cSugestaoCompras.TempISG, True)
+                Concluir(cSugestaoCompras.TempISG, True, False)
 
                 FiltraRede(True)
 

@@ -27,7 +27,7 @@ Imports DevComponents.DotNetBar.SuperGrid
 Partial Public Class csComSugestoesReposicaoGiro
     Inherits csPadraoBasico
 
-    Private WithEvents liDefLojas, liItensSugestao As mxListaItens
+    Private WithEvents liDefLojas As mxListaItens
 
     Private Property mxConn As maxConexao
 
@@ -75,17 +75,17 @@ Partial Public Class csComSugestoesReposicaoGiro
                        New sParamCampo With {.mxCampo = "CFIPCTISG", .mxTitulo = "Pacote fechado", .mxWidth = 55, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N0"},
                        New sParamCampo With {.mxCampo = "CFICLGISG", .mxTitulo = "Classif;ABC", .mxWidth = 55, .mxAlinhamento = DataGridViewContentAlignment.MiddleCenter},
                        New sParamCampo With {.mxCampo = "CFILOJISG", .mxTitulo = "Unidade negócios", .mxWidth = 60, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxVisible = maxSTD.CNX_MASTER},
-                       New sParamCampo With {.mxCampo = "CFIMINISG", .mxTitulo = "Estoque mínimo", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Red_Fundo_Grid,
+                       New sParamCampo With {.mxCampo = "CFIMINISG", .mxTitulo = "Estoque mínimo", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Red_Fundo_Grid,
                        .mxVisible = oTipoSugestao = TipoSugestao.Reposicao},
                        New sParamCampo With {.mxCampo = "CFIDVEISG", .mxTitulo = "Dias vendas", .mxWidth = 50, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N0"},
-                       New sParamCampo With {.mxCampo = "CFIQTVISG", .mxTitulo = "Quantidade vendida", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Blue_Fundo_Grid},
-                       New sParamCampo With {.mxCampo = "CFIMVDISG", .mxTitulo = "Média vendas", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Blue_Fundo_Grid},
+                       New sParamCampo With {.mxCampo = "CFIQTVISG", .mxTitulo = "Quantidade vendida", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Blue_Fundo_Grid},
+                       New sParamCampo With {.mxCampo = "CFIMVDISG", .mxTitulo = "Média vendas", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Blue_Fundo_Grid},
                        New sParamCampo With {.mxCampo = "CFIQTRISG", .mxTitulo = "Dias repos.", .mxWidth = 50, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight},
                        New sParamCampo With {.mxCampo = "CFIMGSISG", .mxTitulo = "%Mrg segur.", .mxWidth = 50, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight},
-                       New sParamCampo With {.mxCampo = "CFINCOISG", .mxTitulo = "Necessidade reposição", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Yellow_Fundo_Grid},
+                       New sParamCampo With {.mxCampo = "CFINCOISG", .mxTitulo = "Necessidade reposição", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Yellow_Fundo_Grid},
                        New sParamCampo With {.mxCampo = "CFICOMISG", .mxTitulo = "Compras pendentes", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3"},
-                       New sParamCampo With {.mxCampo = "CFIESTISG", .mxTitulo = "Estoque momento", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Red_Fundo_Grid},
-                       New sParamCampo With {.mxCampo = "CFIQTDISG", .mxTitulo = "Quantidade sugerida", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = maxDefColors.Color_Yellow_Fundo_Grid},
+                       New sParamCampo With {.mxCampo = "CFIESTISG", .mxTitulo = "Estoque momento", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Red_Fundo_Grid},
+                       New sParamCampo With {.mxCampo = "CFIQTDISG", .mxTitulo = "Quantidade sugerida", .mxWidth = 80, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = "N3", .mxBackColorCell = mxDefColors.Color_Yellow_Fundo_Grid},
                        New sParamCampo With {.mxCampo = "CFIPCUISG", .mxTitulo = "Preço de compra", .mxWidth = 110, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = maxSTD.MASK_PCU},
                          New sParamCampo With {.mxCampo = "CFIPRCISG", .mxTitulo = "Preço médio de venda", .mxWidth = 110, .mxAlinhamento = DataGridViewContentAlignment.MiddleRight, .mxMascara = maxSTD.MASK_PRC}
                       }
@@ -187,7 +187,7 @@ Partial Public Class csComSugestoesReposicaoGiro
 
         ' This closes without asking when cancel was pressed or there is nothing to save. Nothing
         ' is checked before ARQUIV is read, so a missing suggestion never gets dereferenced.
-        If sender.Name = btCancelar.Name OrElse (
+        If sender.Name = pnEtapas.mxBtCancelar.Name OrElse (
            pnSugestaoParametros.oSugestao Is Nothing OrElse
            Not ContemDados(pnSugestaoParametros.oSugestao.ARQUIV)
            ) Then Me.Close() : Exit Sub

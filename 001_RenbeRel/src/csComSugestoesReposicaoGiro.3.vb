@@ -98,7 +98,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                 ' CFINPRLIS and any other value takes CFIPCULIS. A product not found in MXLISCFI
                 ' keeps its saved cost.
                 If Not Empty(cTPCSGC) Then   ' Validar Caso para no giro não utiliza tabela, fica sempre produto novo da sugestão
-                    If AchaPro(oDS.MXLISCFI, Row("CFIPROISG")) Then
+                    If oProduto.AchaPro(Row("CFIPROISG")) Then
                         NewRow("CFIPCUITC") = oDS.MXLISCFI.mxFieldValue(If(cTPCSGC = "1", "CFINPRLIS", "CFIPCULIS"))
                     End If
                 End If

@@ -64,7 +64,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                     ' With CONCOM, i only moves forward inside the summing loop. sugMenor must
                     ' therefore return True at least once for each product group, and return False
                     ' before i reaches ARQUIV.Rows.Count.
-                    Dim mySum As Func(Of Boolean) = AddressOf sugMenor
+                    Dim mySum As Func(Of Integer, String, Boolean) = AddressOf sugMenor
 
                     ' In consolidated mode, one header is written only for Params.LOJCOM, with the
                     ' store name in upper case. Otherwise headers are written in ascending
@@ -201,7 +201,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                                 nCMvd = .oDS.MXLISCFI.mxFieldValue(If(Params.TPCSGC = "1", "CFINPRLIS", "CFIPCULIS"))
                                 nQtdITC = 0
 
-                                While mySum.Invoke()
+                                While mySum.Invoke(i, cProdutoCFI)
 
                                     nQtdITC += ARQUIV.Rows(i)("CFIQTDITC")
                                     nEstoqueItc += ARQUIV.Rows(i)("CFIESTITC")

@@ -21,7 +21,7 @@ Partial Public Class csComSugestoesReposicaoGiro
         ''' The fields are Shared, so their values are common to every instance and persist between
         ''' runs until reassigned.
         ''' </summary>
-        Private Structure Params
+        Friend Structure Params
             Public Shared PROINI As String
             Public Shared PROFIM As String
             Public Shared PROSEL As New List(Of Object)
@@ -326,7 +326,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                 ' A non-empty selection list takes precedence over the range limits.
                 Return aValSel.IndexOf(uVal) >= 0
             End If
-            Return mxValid.mxIntervalo(uVal, uValIni, uValFim, False)
+            Return maxValid.mxIntervalo(uVal, uValIni, uValFim, False)
         End Function
 
         Private Function lojaIsSelect(aSelect As List(Of Object), nLoja As Int16) As Boolean

@@ -17,6 +17,15 @@ Public Module csMainFuncoes
                         Optional lMaximizar As Boolean = True, Optional lDialog As Boolean = False, Optional lFocar As Boolean = True,
                         Optional oParam5 As Object = Nothing, Optional oParam6 As Object = Nothing)
         If csMainControls.mxMdiParent IsNot Nothing AndAlso csMainControls.mxMdiParent.IsMdiContainer Then oForm.MdiParent = csMainControls.mxMdiParent
+        ' tcvLockWindow: the screen that opens the form waits, locked, until it closes, and then shows its data again.
+        Dim oChamador As Form = If(eControle = TipoControleVideo.tcvLockWindow, csMainControls.mxMdiParent?.ActiveMdiChild, Nothing)
+        If oChamador IsNot Nothing AndAlso oChamador IsNot oForm Then
+            oChamador.Enabled = False
+            AddHandler oForm.FormClosed, Sub()
+                                             oChamador.Enabled = True
+                                             TryCast(oChamador, csPadrao)?.CarregaGrid()
+                                         End Sub
+        End If
         If lMaximizar Then oForm.WindowState = FormWindowState.Maximized
         oForm.Show()
         If lFocar Then oForm.Activate()

@@ -32,6 +32,14 @@ Public Class csPadrao
     Public mxFocoAlteracao As String
     Public mxFocoConclusao As String
     Public Property mxCadastros As Boolean
+    ' The colours a row of the grid takes, given by the screen.
+    Public Property mxFormatRowGrid As csMainControls.FormatRowGrid
+    ' Run once the data page of a record is shown.
+    Public Property mxSetFocusAfterDisplayed As Action(Of maxKeys.dbEvent)
+    ' The data page's title: mxTituloTextoOpcional followed by the record's field mxTituloCampoOpcional.
+    Public Property mxTituloCampoOpcional As String
+    Public Property mxTituloTextoOpcional As String
+    Private _oOperacao As maxOperacao
 
     Public Sub New()
         InitializeComponent()
@@ -99,6 +107,35 @@ Public Class csPadrao
         Return tbEdit.Rows(0)(cCampo)
     End Function
 
+    ' Writes a field of the record, and of its field on the data page.
+    Public Sub csPadraoGravaCampo(cCampo As String, oValor As Object)
+        tbEdit.Rows(0)(cCampo) = If(oValor, DBNull.Value)
+        Dim oEdit As Object = CamposEdicao().FirstOrDefault(Function(c) c.Key = cCampo.ToUpper).Value
+        If oEdit IsNot Nothing Then oEdit.mxValue = oValor
+    End Sub
+
+    ' Whether the grid has no current record (saying so where lMensagem).
+    Public Function GridRowNothing(lMensagem As Boolean) As Boolean
+        If grPrincipal.CurrentRow IsNot Nothing Then Return False
+        If lMensagem Then csMainFuncoesDlg.MsgDlg("Nenhum registro selecionado.")
+        Return True
+    End Function
+
+    ' A table of the screen's data (oFormVars.dsPrincipal), replacing the one of that name.
+    Public Sub AddTableDS(cNome As String, dt As DataTable)
+        If oFormVars.dsPrincipal.Tables.Contains(cNome) Then oFormVars.dsPrincipal.Tables.Remove(cNome)
+        If dt.DataSet IsNot Nothing Then dt = dt.Copy()
+        dt.TableName = cNome
+        oFormVars.dsPrincipal.Tables.Add(dt)
+    End Sub
+
+    Private Sub grPrincipal_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles grPrincipal.CellFormatting
+        If mxFormatRowGrid Is Nothing OrElse e.RowIndex < 0 Then Return
+        Dim oFormato = mxFormatRowGrid(sender, e)
+        If Not oFormato.mxBackColor.IsEmpty Then e.CellStyle.BackColor = oFormato.mxBackColor
+        If Not oFormato.mxForeColor.IsEmpty Then e.CellStyle.ForeColor = oFormato.mxForeColor
+    End Sub
+
     Protected Overridable Sub btIncluir_Click(sender As Object, e As EventArgs) Handles btIncluir.Click
         tbEdit = dtPrincipal.Clone()
         maxNet.dbDefaultValues(tbEdit)
@@ -146,20 +183,30 @@ Public Class csPadrao
         Return aCampos
     End Function
 
-    Private Sub AbreRegistro(eEvent As maxKeys.dbEvent)
+    Private Sub AbreRegistro(eEvent As maxKeys.dbEvent, Optional lMostra As Boolean = True)
         nEvent = eEvent
+        _oOperacao = Nothing
         For Each oCampo In CamposEdicao()
             Dim oEdit As Object = oCampo.Value
             oEdit.mxValue = If(IsDBNull(tbEdit.Rows(0)(oCampo.Key)), Nothing, tbEdit.Rows(0)(oCampo.Key))
             oEdit.mxReadOnly = nEvent = maxKeys.dbEvent.Consultar OrElse nEvent = maxKeys.dbEvent.Excluir
         Next
         RaiseEvent mxInicializarVariaveis(Me, EventArgs.Empty)
+        If Not lMostra Then Return
+        ExpandablePanel2.TitleText = If(String.IsNullOrEmpty(mxTituloCampoOpcional), oFormVars.cCaption, mxTituloTextoOpcional & FieldValueTbEdit(mxTituloCampoOpcional))
         btConfirmar.Visible = nEvent <> maxKeys.dbEvent.Consultar
         btConfirmar.Text = If(nEvent = maxKeys.dbEvent.Excluir, "Excluir", "Confirmar")
         TabControl1.SelectedTab = TabItem2
         Dim cFoco As String = If(nEvent = maxKeys.dbEvent.Incluir, mxFocoInclusao, mxFocoAlteracao)
         Dim aFoco = If(String.IsNullOrEmpty(cFoco), Nothing, Controls.Find(cFoco, True))
         If aFoco?.Length > 0 Then aFoco(0).Select()
+        mxSetFocusAfterDisplayed?.Invoke(nEvent)
+    End Sub
+
+    ' Reads the grid's current record for the operation eEvent; its data page is shown where lMostra.
+    Protected Sub SeleOpc(eEvent As maxKeys.dbEvent, lMostra As Boolean, Optional cParam3 As String = "", Optional eParam4 As maxKeys.dbEvent = maxKeys.dbEvent.Nenhum,
+                          Optional nParam5 As Integer = 0, Optional lParam6 As Boolean = False)
+        If LeRegistro() Then AbreRegistro(eEvent, lMostra)
     End Sub
 
     Protected Sub MostraGrid()
@@ -168,9 +215,21 @@ Public Class csPadrao
         grPrincipal.Focus()
     End Sub
 
-    ' The operation of the record on the data page, with its required fields.
-    Protected Function CriaOperacao() As maxOperacao
-        Dim oOperacao As New maxOperacao With {.mxModulo = oFormVars.cModulo, .mxAlias = oFormVars.cModulo, .mxEvent = nEvent, .mxConexao = mxConn, .mxDadosUpd = tbEdit}
+    ' The operation of the record on the data page (kept until another record is opened).
+    Public ReadOnly Property mxOperacao As maxOperacao
+        Get
+            If _oOperacao Is Nothing Then _oOperacao = CriaOperacao()
+            Return _oOperacao
+        End Get
+    End Property
+
+    ' The operation of the record on the data page, with its required fields (oOperacao brought up to date where given).
+    Protected Function CriaOperacao(Optional oOperacao As maxOperacao = Nothing) As maxOperacao
+        oOperacao = If(oOperacao, New maxOperacao With {.mxEvent = nEvent})
+        With oOperacao
+            .mxModulo = oFormVars.cModulo : .mxAlias = oFormVars.cModulo : .mxConexao = mxConn : .mxDadosUpd = tbEdit : .mxDataSet = oFormVars.dsPrincipal
+            .mxObrigatorios.Clear()
+        End With
         For Each oCampo In CamposEdicao()
             Dim oEdit As Object = oCampo.Value
             If nEvent <> maxKeys.dbEvent.Excluir Then tbEdit.Rows(0)(oCampo.Key) = If(oEdit.mxValue, DBNull.Value)
@@ -184,7 +243,34 @@ Public Class csPadrao
 
     Private Sub ConfirmaPadrao(sender As Object, e As EventArgs)
         If nEvent = maxKeys.dbEvent.Excluir AndAlso Not csMainFuncoesDlg.ConfMsg("Confirma a exclusão do registro?") Then Return
-        Dim oOperacao = CriaOperacao()
+        Confirma(CriaOperacao())
+    End Sub
+
+    ' Whether the record's required fields are filled (the first missing one is told).
+    Protected Function ConsisteForm(sender As Object, e As EventArgs) As Boolean
+        If Not CriaOperacao(mxOperacao).CampoObrigatorio(Nothing) Then Return True
+        csMainFuncoesDlg.MsgDlg(mxOperacao.mxRetorno.mxMensagem)
+        Return False
+    End Function
+
+    ' Writes the record for the operation eEvent (through mxOperacao): consist, then save, then back to the grid.
+    Protected Sub GravacaoDados(eEvent As maxKeys.dbEvent)
+        nEvent = eEvent
+        mxOperacao.mxEvent = eEvent
+        Confirma(CriaOperacao(mxOperacao))
+    End Sub
+
+    ' Whether the record nRecno passes the screen's consist for the operation eEvent (else its message is told).
+    Protected Function ExecuteConsiste(nRecno As Long, eEvent As maxKeys.dbEvent) As Boolean
+        tbEdit = dtPrincipal.Clone()
+        If Not mxConn.ExecuteSQL($"SELECT * FROM {maxConexao.mxTabela(oFormVars.cModulo)} WHERE SR_RECNO = @p0", tbEdit, {nRecno}) Then Return False
+        Dim oOperacao As New maxOperacao With {.mxEvent = eEvent}
+        Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(CriaOperacao(oOperacao)))
+        If Not oRet.mxValido Then csMainFuncoesDlg.MsgDlg(oRet.mxMensagem)
+        Return oRet.mxValido
+    End Function
+
+    Private Sub Confirma(oOperacao As maxOperacao)
         Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(oOperacao))
         If oRet.mxValido AndAlso mxExecuteGravacao IsNot Nothing Then oRet = mxExecuteGravacao(oOperacao)
         If Not oRet.mxValido Then

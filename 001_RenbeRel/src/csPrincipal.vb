@@ -14,6 +14,7 @@ Public Class csPrincipal
         mnuOutrasOpcoes = New ToolStripMenuItem("Outras opções")
         mnuPrincipal.Items.Add(mnuOutrasOpcoes)
         AddOpcao("Financeiro", "Relaciona agrupamento de extrato", Sub() AbreForm(New csFinRelacionaAgrupamentoExtrato()))
+        AddOpcao("Compras", "Sugestões de compras", Sub() AbreForm(New csComAnalisarSugestoesGiro()))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me

@@ -59,6 +59,59 @@ Namespace My
                 Return CType(Me("ConexaoOnLine"), Boolean)
             End Get
         End Property
+        'Head-office (master) installation: it reaches every store (network stock, store choice, transfers).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property ConexaoMaster() As Boolean
+            Get
+                Return CType(Me("ConexaoMaster"), Boolean)
+            End Get
+        End Property
+
+        'Several stocks per store (the stock code of a suggestion can be chosen).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property MultiplosEstoques() As Boolean
+            Get
+                Return CType(Me("MultiplosEstoques"), Boolean)
+            End Get
+        End Property
+
+        'Purchases in use: pending purchase orders are deducted from suggestions (with IgnoraCompras "N").
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")>
+        Public ReadOnly Property UsaCompra() As Boolean
+            Get
+                Return CType(Me("UsaCompra"), Boolean)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("N")>
+        Public ReadOnly Property IgnoraCompras() As String
+            Get
+                Return CType(Me("IgnoraCompras"), String)
+            End Get
+        End Property
+
+        'Price table of transfers and the decimals of their prices.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")>
+        Public ReadOnly Property TabelaTransferencia() As String
+            Get
+                Return CType(Me("TabelaTransferencia"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("2")>
+        Public ReadOnly Property DecimaisPreco() As Short
+            Get
+                Return CType(Me("DecimaisPreco"), Short)
+            End Get
+        End Property
+
+        'Archive ("arquivo morto") database: records can be consulted only.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property ArquivoMorto() As Boolean
+            Get
+                Return CType(Me("ArquivoMorto"), Boolean)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

@@ -15,6 +15,8 @@ Namespace Global.maxLib
         Public Property mxConexao As maxConexao
         ' The record being written: one row with the table's columns.
         Public Property mxDadosUpd As DataTable
+        ' The screen's other tables (items and the like), by table name.
+        Public Property mxDataSet As DataSet
         Public Property mxRetorno As New Retorno With {.mxValido = True}
         ' The required fields of the screen, each with the title its message names.
         Public Property mxObrigatorios As New List(Of KeyValuePair(Of String, String))
@@ -28,6 +30,31 @@ Namespace Global.maxLib
         Public Function mxFieldUpd(cCampo As String) As Object
             Return mxDadosUpd.Rows(0)(cCampo)
         End Function
+
+        Public Function mxFieldValue(cCampo As String) As Object
+            Return mxFieldUpd(cCampo)
+        End Function
+
+        Public ReadOnly Property mxRecnoUpd As Long
+            Get
+                Return CLng(maxConv.GetNoEmpty(mxFieldUpd("SR_RECNO"), 0))
+            End Get
+        End Property
+
+        ' The record (the table of the operation's alias) or another table of the screen; Nothing where there is none.
+        Public Function mxTableUpd(cTabela As String) As DataTable
+            If maxConexao.mxTabela(cTabela) = maxConexao.mxTabela(mxAlias) Then Return mxDadosUpd
+            Return If(mxDataSet IsNot Nothing AndAlso mxDataSet.Tables.Contains(maxConexao.mxTabela(cTabela)), mxDataSet.Tables(maxConexao.mxTabela(cTabela)), Nothing)
+        End Function
+
+        Public Function ExisteTabela(cTabela As String) As Boolean
+            Return mxTableUpd(cTabela) IsNot Nothing
+        End Function
+
+        ' Keeps the record as written (dtDados) as the operation's record, where it was written.
+        Public Sub RetValido(dtDados As DataTable)
+            If mxRetorno.mxValido AndAlso dtDados?.Rows.Count > 0 Then mxDadosUpd = dtDados
+        End Sub
 
         ' Whether one of the operations ("+" include, "*" alter, "-" delete) is barred by the store's on-line connection; the message says so.
         Public Function OperacaoLojaOnLine(cOperacoes As String) As Boolean

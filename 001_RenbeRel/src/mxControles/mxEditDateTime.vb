@@ -9,6 +9,8 @@ Public Class mxEditDateTime
     Public Property mxMinDate As Date = New Date(1753, 1, 1)
     Public Property mxMaxDate As Date = New Date(9998, 12, 31)
     Public Property mxCustomFormat As String = ""
+    ' The days the date may fall on (Uteis: Monday to Friday).
+    Public Property mxValidaDiaUtil As maxUtilitarios.Extensoes.maxData.eTipoDia
 
     Public Sub New()
         Controls.Add(bt)
@@ -78,6 +80,8 @@ Public Class mxEditDateTime
             SetErro("Data inválida.")
         ElseIf v IsNot Nothing AndAlso (CDate(v) < mxMinDate OrElse CDate(v) > mxMaxDate) Then
             SetErro($"Data fora do período de {mxMinDate:dd/MM/yyyy} a {mxMaxDate:dd/MM/yyyy}.")
+        ElseIf v IsNot Nothing AndAlso mxValidaDiaUtil = maxUtilitarios.Extensoes.maxData.eTipoDia.Uteis AndAlso {DayOfWeek.Saturday, DayOfWeek.Sunday}.Contains(CDate(v).DayOfWeek) Then
+            SetErro("Data deve ser um dia útil.")
         ElseIf mxError AndAlso mxMsgError.StartsWith("Data ") Then
             SetErro("")
         End If
