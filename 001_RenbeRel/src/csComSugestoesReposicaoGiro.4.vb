@@ -37,7 +37,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                     oDS.MXSGCCFI.mxReplace("CFISTASGC", "Digit")
                     oDS.MXSGCCFI.mxReplace("CFIDATSGC", Params.DATPRC)
                     oDS.MXSGCCFI.mxReplace("CFITESSGC", Params.ESTCOD)
-                    oDS.MXSGCCFI.mxReplace("CFISLJSGC", String.Join(",", aDefLojas.AsEnumerable))
+                    oDS.MXSGCCFI.mxReplace("CFISLJSGC", String.Join(",", aDefLojas.Select(Function(a) a(0))))
                     oDS.MXSGCCFI.mxReplace("CFIPRISGC", Params.PROINI)
                     oDS.MXSGCCFI.mxReplace("CFIPRFSGC", Params.PROFIM)
                     ' The flag is true only when the selection list has entries.

@@ -177,12 +177,13 @@ Partial Class csPadrao
         Me.TabControlPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControlPanel2.Name = "TabControlPanel2"
         Me.TabControlPanel2.TabItem = Me.TabItem2
+        Me.PanelEx8.Controls.Add(Me.pnlDados1)
         Me.PanelEx8.Controls.Add(Me.ExpandablePanel2)
         Me.PanelEx8.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PanelEx8.Name = "PanelEx8"
-        Me.ExpandablePanel2.Controls.Add(Me.pnlDados1)
-        Me.ExpandablePanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ExpandablePanel2.Dock = System.Windows.Forms.DockStyle.Top
         Me.ExpandablePanel2.ExpandButtonVisible = False
+        Me.ExpandablePanel2.Height = 26
         Me.ExpandablePanel2.Name = "ExpandablePanel2"
         Me.pnlDados1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlDados1.Name = "pnlDados1"

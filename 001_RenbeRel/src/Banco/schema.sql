@@ -18,6 +18,9 @@ CREATE TABLE IF NOT EXISTS MXRABCFI (
 -- Purchase suggestions (SGC) with their items (ISG) and purchase/transfer split (ESG), and what they are computed
 -- from: products (LIS) with their groups (GRP), manufacturers (FAB), packagings (EMB), stock per store (EST) and
 -- suppliers (FOR, links IFO); stores (LOJ); sales (PED with items ITE); purchase orders (COM with items ITC).
+-- MXDIV(a, b): a / b, 0 where b is 0.
+CREATE OR REPLACE FUNCTION MXDIV(a NUMERIC, b NUMERIC) RETURNS NUMERIC AS $$ SELECT CASE WHEN b = 0 THEN 0 ELSE a / b END $$ LANGUAGE SQL IMMUTABLE;
+
 CREATE TABLE IF NOT EXISTS MXSGCCFI (
     SR_RECNO SERIAL PRIMARY KEY,
     CFICODSGC INTEGER NOT NULL DEFAULT 0,

@@ -1,0 +1,89 @@
+Imports RenbeRel
+
+' Purchase suggestions (csComAnalisarSugestoesGiro), from Compras > "Sugestões de compras", and the replenishment and
+' turnover wizard (csComSugestoesReposicaoGiro) its Incluir opens.
+Public Class SugestoesComprasTests
+
+    Private Sub Dados()
+        Sql("DELETE FROM MXSGCCFI; DELETE FROM MXISGCFI; DELETE FROM MXESGCFI")
+        Sql("INSERT INTO MXSGCCFI (CFICODSGC, CFINLJSGC, CFIDATSGC, CFISTASGC, CFIMODSGC, CFITPCSGC) VALUES (8, 1, '2024-05-02', 'Digit', 'G', '1'), (7, 1, '2024-05-01', 'Digit', 'R', '1')")
+        Sql("INSERT INTO MXISGCFI (CFISGCISG, CFINLJISG, CFILOJISG, CFIPROISG, CFIDESISG, CFIQTDISG, CFIPCUISG) VALUES (7, 1, 1, 'P1', 'ARROZ', 10, 2.5), (7, 1, 1, 'P2', 'FEIJAO', 4, 5), (8, 1, 1, 'P3', 'SAL', 1, 1)")
+    End Sub
+
+    <Fact>
+    Public Sub ListaPorCodigoEConsultaMostraItens()
+        Dados()
+        Using oMain As New csPrincipal()
+            Dim oTela = AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras")
+            Assert.Equal({7, 8}, oTela.grPrincipal.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("CFICODSGC").Value)).ToArray())
+            oTela.btConsultar.PerformClick()
+            Dim liItens As mxListaItens = Controle(oTela, "liItens")
+            Assert.Equal({"P1", "P2"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CFIPROISG"))).ToArray())
+            Assert.Equal(25D, CDec(liItens.mxDados.Rows(0)("CFITPCISG")))
+        End Using
+    End Sub
+
+    ' Two stores, three products sold in the last days (P1 in whole packages of 12, P2 with a pending purchase of 8,
+    ' P4 well stocked), a cancelled sale and another store's sale.
+    Private Sub DadosVendas()
+        Sql("DELETE FROM MXSGCCFI; DELETE FROM MXISGCFI; DELETE FROM MXESGCFI; DELETE FROM MXLOJCFI; DELETE FROM MXFORCFI; DELETE FROM MXIFOCFI; DELETE FROM MXLISCFI; " &
+            "DELETE FROM MXESTCFI; DELETE FROM MXPEDCFI; DELETE FROM MXITECFI; DELETE FROM MXCOMCFI; DELETE FROM MXITCCFI")
+        Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFINOMLOJ, CFIFANLOJ, CFIONLLOJ) VALUES (1, 'LOJA UM', 'UM', 'S'), (2, 'LOJA DOIS', 'DOIS', 'S')")
+        Sql("INSERT INTO MXFORCFI (CFICODFOR, CFINOMFOR, CFIFANFOR) VALUES (50, 'FORNECEDOR A LTDA', 'FORN A')")
+        Sql("INSERT INTO MXIFOCFI (CFICPRIFO, CFICFOIFO) VALUES ('P2', 50)")
+        Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIDESLIS, CFIEMBLIS, CFIFORLIS, CFIPCTLIS, CFINPRLIS, CFIPCULIS) VALUES " &
+            "('P1', 'ARROZ', 'UN', 50, 12, 2.5, 2), ('P2', 'FEIJAO', 'UN', 0, 0, 6, 5), ('P4', 'SAL', 'UN', 0, 0, 1, 1)")
+        Sql("INSERT INTO MXESTCFI (CFIPROEST, CFINLJEST, CFIESTEST, CFIMINEST) VALUES ('P1', 1, 10, 5), ('P4', 1, 1000, 0), ('P1', 2, 0, 0)")
+        Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIDTEPED, CFISTAPED) VALUES (100, 1, CURRENT_DATE - 3, 'Venda'), (101, 1, CURRENT_DATE - 2, 'Cance'), (102, 2, CURRENT_DATE - 3, 'Venda')")
+        Sql("INSERT INTO MXITECFI (CFIPEDITE, CFINLJITE, CFIPROITE, CFIQTDITE, CFIPRCITE) VALUES " &
+            "(100, 1, 'P1', 30, 4), (100, 1, 'P2', 20, 6), (100, 1, 'P4', 5, 1), (101, 1, 'P1', 100, 4), (102, 2, 'P1', 50, 4)")
+        Sql("INSERT INTO MXCOMCFI (CFICODCOM, CFINLJCOM, CFISTACOM) VALUES (900, 1, 'Digit')")
+        Sql("INSERT INTO MXITCCFI (CFIPEDITC, CFINLJITC, CFIPROITC, CFIQTDITC) VALUES (900, 1, 'P2', 8)")
+    End Sub
+
+    ' Incluir on the list, answering the kind of suggestion, gives the wizard it opens.
+    Private Function AbreAssistente(oMain As csPrincipal, oTela As csComAnalisarSugestoesGiro, nOpcao As Integer) As csComSugestoesReposicaoGiro
+        AddHandler oTela.mxDlgTIP.Shown, Sub()
+                                             oTela.mxDlgTIP.mxOpcao = nOpcao
+                                             oTela.mxDlgTIP.btConfirmar.PerformClick()
+                                         End Sub
+        oTela.btIncluir.PerformClick()
+        Return oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro).Single()
+    End Function
+
+    <Fact>
+    Public Sub ReposicaoConfereParametrosCalculaEGrava()
+        DadosVendas()
+        Using oMain As New csPrincipal()
+            Dim aMensagens = Mensagens(True)
+            Dim oTela = AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras")
+            Dim oAssistente = AbreAssistente(oMain, oTela, 1)
+            Assert.Equal("scREP", oAssistente.Name)
+            With oAssistente.pnSugestaoParametros
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.Equal(1, oAssistente.pnEtapas.mxEtapa)
+                Assert.Equal("Campo obrigatório.", .edDIAPRE.mxMsgError)
+                .edDIAPRE.mxValue = 10 : .edDIAENT.mxValue = 5 : .edMGSSGC.mxValue = 10
+            End With
+            oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+            Assert.Equal(3, oAssistente.pnEtapas.mxEtapa)
+            Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
+            Dim aItens = liItens.mxDados.Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("CFIPROISG")))
+            Assert.Equal({"P1", "P2"}, aItens.Keys.ToArray())
+            With aItens("P1")
+                Assert.Equal({30D, 3D, 49.5D, 10D, 48D, 50D}, {"CFIQTVISG", "CFIMVDISG", "CFINCOISG", "CFIESTISG", "CFIQTDISG", "CFIFORISG"}.Select(Function(c) CDec(.Item(c))).ToArray())
+                Assert.Equal("FORN A", .Item("CFIFFOISG"))
+            End With
+            Assert.Equal({8D, 25D, 50D}, {"CFICOMISG", "CFIQTDISG", "CFIFORISG"}.Select(Function(c) CDec(aItens("P2")(c))).ToArray())
+
+            CType(Controle(oAssistente.pnEtapas, "btAuxiliar"), Button).PerformClick()
+            Dim dtSGC = Sql("SELECT * FROM MXSGCCFI")
+            Assert.Equal(1, dtSGC.Rows.Count)
+            Assert.Equal({"R", "Digit", "1"}, {"CFIMODSGC", "CFISTASGC", "CFISLJSGC"}.Select(Function(c) CStr(dtSGC.Rows(0)(c)).Trim).ToArray())
+            Assert.Equal("P1=48 P2=25", String.Join(" ", Sql("SELECT CFIPROISG, CFIQTDISG FROM MXISGCFI WHERE CFISGCISG = @p0 ORDER BY 1", dtSGC.Rows(0)("CFICODSGC")).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}={CDec(r(1)):0}")))
+            Assert.Equal(2, Sql("SELECT * FROM MXESGCFI WHERE CFITIPESG = 'C' AND CFICFOESG = 50").Rows.Count)
+            Assert.Empty(oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro))
+            Assert.Equal(dtSGC.Rows(0)("CFICODSGC"), oTela.grPrincipal.Rows(0).Cells("CFICODSGC").Value)
+        End Using
+    End Sub
+End Class
