@@ -20,7 +20,6 @@ Public Class mxEditBase
     Public Shared ReadOnly CorObrigatorio As Color = Color.FromArgb(230, 145, 20), CorErro As Color = Color.FromArgb(186, 20, 25)
     Protected Edit As Control
     Private _ro, _obr As Boolean, _msg As String = "", _erro As ErrorProvider, _inicio, _ultimo As Object, _marca As Label
-    Private _back As Color = SystemColors.Window, _fore As Color = SystemColors.WindowText, _borda As Color = Color.Empty
     Public Property mxDicionario As DataSet
     <Browsable(False)> Public Property mxValorAnterior As Object
 
@@ -74,32 +73,10 @@ Public Class mxEditBase
         End Set
     End Property
 
-    Public Property mxBackColor As Color
-        Get
-            Return _back
-        End Get
-        Set(value As Color)
-            _back = value : Aplica()
-        End Set
-    End Property
-
-    Public Property mxForeColor As Color
-        Get
-            Return _fore
-        End Get
-        Set(value As Color)
-            _fore = value : Aplica()
-        End Set
-    End Property
-
-    Public Property mxBorderColor As Color
-        Get
-            Return _borda
-        End Get
-        Set(value As Color)
-            _borda = value : Invalidate()
-        End Set
-    End Property
+    ' Look: applied when the control is created, on mxFormataCampo and on a change of mxReadOnly.
+    Public Property mxBackColor As Color = SystemColors.Window
+    Public Property mxForeColor As Color = SystemColors.WindowText
+    Public Property mxBorderColor As Color = Color.Empty
 
     ' The error shown on the control ("" clears it); the callers' checks use it, mxError tells whether one is shown.
     Public Sub SetErro(Optional cMensagem As String = "") Implements ImxEdit.SetErro
@@ -133,8 +110,8 @@ Public Class mxEditBase
         If Edit Is Nothing OrElse Edit Is Me Then Invalidate() : Return
         Dim tb = TryCast(Edit, TextBoxBase)
         If tb IsNot Nothing Then tb.ReadOnly = _ro Else Edit.Enabled = Not _ro
-        Edit.BackColor = If(_ro, SystemColors.Control, Opaca(_back, SystemColors.Window))
-        Edit.ForeColor = Opaca(_fore, SystemColors.WindowText)
+        Edit.BackColor = If(_ro, SystemColors.Control, Opaca(mxBackColor, SystemColors.Window))
+        Edit.ForeColor = Opaca(mxForeColor, SystemColors.WindowText)
         Invalidate()
     End Sub
 
@@ -172,6 +149,11 @@ Public Class mxEditBase
         _inicio = v
         AoValidar()
         RaiseEvent mxValidate(Me, EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        Aplica()
     End Sub
 
     Protected Overrides Sub OnEnter(e As EventArgs)
@@ -214,7 +196,7 @@ Public Class mxEditBase
 
     ' The watermark: a grey label inside the edit box, shown while it is empty and unfocused.
     Protected Sub Marca(Optional cTexto As String = Nothing)
-        If cTexto IsNot Nothing Then
+        If cTexto IsNot Nothing AndAlso (_marca IsNot Nothing OrElse cTexto <> "") Then
             If _marca Is Nothing Then
                 _marca = New Label With {.AutoSize = True, .ForeColor = Color.Gray, .BackColor = Color.Transparent, .Location = New Point(1, 1), .Cursor = Cursors.IBeam}
                 AddHandler _marca.Click, Sub() Edit.Focus()
@@ -231,7 +213,7 @@ Public Class mxEditBase
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
-        Dim c = If(_msg <> "", CorErro, If(_obr, CorObrigatorio, _borda))
+        Dim c = If(_msg <> "", CorErro, If(_obr, CorObrigatorio, mxBorderColor))
         If c.IsEmpty OrElse c.A = 0 Then Return
         Using p As New Pen(c)
             e.Graphics.DrawRectangle(p, 0, 0, Width - 1, Height - 1)

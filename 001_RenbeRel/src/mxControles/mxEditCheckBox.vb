@@ -11,8 +11,12 @@ Public Class mxEditCheckBox
     End Class
 
     Private ReadOnly pn As New FlowLayoutPanel With {.WrapContents = False, .FlowDirection = FlowDirection.TopDown, .BackColor = Color.Transparent}
-    Private _itens As mxCheckBoxItem() = {}, _estilo As DevComponents.DotNetBar.eCheckBoxStyle, _reduzido As Boolean
+    Private _itens As mxCheckBoxItem() = {}
     Public Property mxLines As String()
+    Public Property mxCheckBoxStyle As DevComponents.DotNetBar.eCheckBoxStyle
+    Public Property mxLayout As DevComponents.DotNetBar.eOrientation = DevComponents.DotNetBar.eOrientation.Vertical
+    ' Smaller font for the items.
+    Public Property mxTamanhoReduzido As Boolean
 
     Public Sub New()
         SetEdit(pn)
@@ -27,41 +31,13 @@ Public Class mxEditCheckBox
         End Set
     End Property
 
-    Public Property mxCheckBoxStyle As DevComponents.DotNetBar.eCheckBoxStyle
-        Get
-            Return _estilo
-        End Get
-        Set(value As DevComponents.DotNetBar.eCheckBoxStyle)
-            _estilo = value : Monta()
-        End Set
-    End Property
-
-    Public Property mxLayout As DevComponents.DotNetBar.eOrientation
-        Get
-            Return If(pn.FlowDirection = FlowDirection.TopDown, DevComponents.DotNetBar.eOrientation.Vertical, DevComponents.DotNetBar.eOrientation.Horizontal)
-        End Get
-        Set(value As DevComponents.DotNetBar.eOrientation)
-            pn.FlowDirection = If(value = DevComponents.DotNetBar.eOrientation.Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
-        End Set
-    End Property
-
     ' Smaller font for the items.
-    Public Property mxTamanhoReduzido As Boolean
-        Get
-            Return _reduzido
-        End Get
-        Set(value As Boolean)
-            _reduzido = value : Monta()
-        End Set
-    End Property
-
     Private Sub Monta()
         pn.Controls.Clear()
         For Each it In _itens
             Dim item = it
-            Dim c As ButtonBase = If(_estilo = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton, CType(New RadioButton With {.Checked = it.Marcado}, ButtonBase), New CheckBox With {.Checked = it.Marcado})
+            Dim c As ButtonBase = If(mxCheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton, CType(New RadioButton With {.Checked = it.Marcado}, ButtonBase), New CheckBox With {.Checked = it.Marcado})
             c.Text = it.Descricao : c.Enabled = it.Ativo : c.AutoSize = True
-            If _reduzido Then c.Font = New Font(Font.FontFamily, Font.Size - 1.5F)
             Dim h As EventHandler = Sub(s, e)
                                         item.Marcado = CBool(CType(s, Object).Checked)
                                         Notifica()
@@ -87,19 +63,20 @@ Public Class mxEditCheckBox
 
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        pn.Enabled = True
-        pn.BackColor = Color.Transparent
+        pn.Enabled = True : pn.BackColor = Color.Transparent
+        pn.FlowDirection = If(mxLayout = DevComponents.DotNetBar.eOrientation.Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
         For Each c As Control In pn.Controls
             CType(c, Object).AutoCheck = Not mxReadOnly
+            c.Font = If(mxTamanhoReduzido, New Font(Font.FontFamily, Font.Size - 1.5F), Font)
         Next
     End Sub
 End Class
 
-' On/off switch (click or Space): the coloured On/Off side with its text and the switch; mxValue is ValueTrue when on, else "N" (False when ValueTrue is not text).
+' On/off switch (a push-button check box showing OnText/OffText in their colours); mxValue is ValueTrue when on, else "N" (False when ValueTrue is not text).
 Public Class mxEditSwitchButton
     Inherits mxEditBase
 
-    Private _on As Boolean
+    Private ReadOnly ck As New CheckBox With {.Appearance = Appearance.Button, .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleCenter}
     Public ReadOnly Property BackgroundStyle As New DevComponents.DotNetBar.ElementStyle
     Public Property BorderColor As Color = Color.LightGray
     Public Property OffBackColor As Color = Color.DarkRed
@@ -114,25 +91,28 @@ Public Class mxEditSwitchButton
     Public Property ValueTrue As Object = "S"
 
     Public Sub New()
-        SetStyle(ControlStyles.Selectable Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
-        SetEdit(Me, False)
+        SetEdit(ck)
+        AddHandler ck.CheckedChanged, Sub()
+                                          Aplica() : Notifica()
+                                          If ck.Focused Then ConfirmaUsuario()
+                                      End Sub
     End Sub
 
     Public Property Value As Boolean
         Get
-            Return _on
+            Return ck.Checked
         End Get
         Set(value As Boolean)
-            _on = value : Invalidate() : Notifica()
+            ck.Checked = value
         End Set
     End Property
 
     Public Overrides Property mxValue As Object
         Get
-            Return If(_on, ValueTrue, If(TypeOf ValueTrue Is String, CObj("N"), False))
+            Return If(ck.Checked, ValueTrue, If(TypeOf ValueTrue Is String, CObj("N"), False))
         End Get
         Set(value As Object)
-            Me.Value = (TypeOf value Is Boolean AndAlso CBool(value)) OrElse (Texto(value).Trim <> "" AndAlso Texto(value).Trim = Texto(ValueTrue).Trim)
+            ck.Checked = (TypeOf value Is Boolean AndAlso CBool(value)) OrElse (Texto(value).Trim <> "" AndAlso Texto(value).Trim = Texto(ValueTrue).Trim)
         End Set
     End Property
 
@@ -145,45 +125,12 @@ Public Class mxEditSwitchButton
         End Set
     End Property
 
-    Private Sub Alterna()
-        If mxReadOnly Then Return
-        Focus()
-        Value = Not _on
-        ConfirmaUsuario()
-    End Sub
-
-    Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-        MyBase.OnMouseClick(e)
-        If e.Button = MouseButtons.Left Then Alterna()
-    End Sub
-
-    Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-        MyBase.OnKeyDown(e)
-        If e.KeyCode = Keys.Space Then Alterna()
-    End Sub
-
-    Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        Dim r = New Rectangle(Padding.Left, Padding.Top, Width - Padding.Horizontal - 1, Height - Padding.Vertical - 1)
-        If r.Width < 4 OrElse r.Height < 4 Then Return
-        Dim g = e.Graphics, w = Math.Max(10, r.Width * 2 \ 5)
-        Dim lado = If(_on, New Rectangle(r.X, r.Y, r.Width - w, r.Height), New Rectangle(r.X + w, r.Y, r.Width - w, r.Height))
-        Dim chave = If(_on, New Rectangle(r.Right - w, r.Y, w, r.Height), New Rectangle(r.X, r.Y, w, r.Height))
-        Using b As New SolidBrush(If(mxReadOnly OrElse Not Enabled, SystemColors.ControlDark, If(_on, OnBackColor, OffBackColor))), bs As New SolidBrush(SwitchBackColor),
-              p As New Pen(BorderColor), ps As New Pen(SwitchBorderColor)
-            g.FillRectangle(b, lado)
-            TextRenderer.DrawText(g, If(_on, OnText, OffText), Font, lado, If(_on, OnTextColor, OffTextColor), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-            g.FillRectangle(bs, chave) : g.DrawRectangle(ps, chave)
-            g.DrawRectangle(p, r)
-        End Using
-        If Focused Then ControlPaint.DrawFocusRectangle(g, Rectangle.Inflate(chave, -2, -2))
-        MyBase.OnPaint(e)
-    End Sub
-
-    Protected Overrides Sub OnGotFocus(e As EventArgs)
-        MyBase.OnGotFocus(e) : Invalidate()
-    End Sub
-
-    Protected Overrides Sub OnLostFocus(e As EventArgs)
-        MyBase.OnLostFocus(e) : Invalidate()
+    Protected Overrides Sub Aplica()
+        MyBase.Aplica()
+        ck.Enabled = True : ck.AutoCheck = Not mxReadOnly
+        ck.Text = If(ck.Checked, OnText, OffText)
+        ck.BackColor = If(mxReadOnly, SystemColors.ControlDark, If(ck.Checked, OnBackColor, OffBackColor))
+        ck.ForeColor = If(ck.Checked, OnTextColor, OffTextColor)
+        ck.FlatAppearance.BorderColor = BorderColor
     End Sub
 End Class

@@ -18,7 +18,17 @@ Public Class mxEditCodigo
     Private ReadOnly btLista As New Button With {.Dock = DockStyle.Left, .Width = 22, .Text = "...", .TabStop = False, .FlatStyle = FlatStyle.Flat}
     Private ReadOnly btMapa As New Button With {.Dock = DockStyle.Right, .Width = 22, .TabStop = False, .FlatStyle = FlatStyle.Flat, .Visible = False}
     Private ReadOnly lb As New Label With {.Dock = DockStyle.Fill, .AutoEllipsis = True, .TextAlign = ContentAlignment.MiddleLeft}
-    Private _tipo As editType, _linha As DataRow, _mapa As Action, _showMapa As Boolean
+    Private _linha As DataRow, _mapa As Action
+    Public Property mxEditType As editType
+    Public Property mxLenEdit As Integer = 75
+    Public Property mxShowBotaoLista As Boolean = True
+    Public Property mxShowBotaoMapa As Boolean
+    Public Property mxCharacterCasing As CharacterCasing
+    Public Property mxDescricaoVisible As Boolean = True
+    Public Property mxDescricaoBackColor As Color = Color.Transparent
+    Public Property mxDescricaoForeColor As Color = Color.Empty
+    Public Property mxDescricaoFont As Font
+    Public Property mxDescricaoBorderStyle As DevComponents.DotNetBar.eStyleBorderType
     Public Property mxModuloRelacionado As String = ""
     Public Property mxDescricaoCampo As String = ""
     Public Property mxCampoRetornoLista As String
@@ -37,22 +47,13 @@ Public Class mxEditCodigo
     Public Sub New()
         Controls.Add(lb) : Controls.Add(btMapa) : Controls.Add(btLista)
         SetEdit(ed, False)
-        AddHandler ed.KeyPress, Sub(s, e) e.Handled = _tipo = editType.etNumeric AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar)
+        AddHandler ed.KeyPress, Sub(s, e) e.Handled = mxEditType = editType.etNumeric AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar)
         AddHandler ed.KeyDown, Sub(s, e)
-                                   If e.KeyCode = Keys.F4 AndAlso btLista.Visible Then Lista() Else EnviaTab(e, mxSendTab)
+                                   If e.KeyCode = Keys.F4 AndAlso mxShowBotaoLista Then Lista() Else EnviaTab(e, mxSendTab)
                                End Sub
         AddHandler btLista.Click, Sub() Lista()
         AddHandler btMapa.Click, Sub() _mapa?.Invoke()
     End Sub
-
-    Public Property mxEditType As editType
-        Get
-            Return _tipo
-        End Get
-        Set(value As editType)
-            _tipo = value
-        End Set
-    End Property
 
     Private ReadOnly Property Chave As String
         Get
@@ -64,7 +65,7 @@ Public Class mxEditCodigo
     ' The code: numeric (Decimal, 0 when empty) for etNumeric, else the text (with the mask only when mxIncluiMascara).
     Public Overrides Property mxValue As Object
         Get
-            If _tipo = editType.etNumeric Then
+            If mxEditType = editType.etNumeric Then
                 Dim n As Decimal
                 Return If(Decimal.TryParse(ed.Text.Trim, n), n, 0D)
             End If
@@ -72,7 +73,7 @@ Public Class mxEditCodigo
         End Get
         Set(value As Object)
             Dim s = Texto(value).Trim
-            If _tipo = editType.etNumeric Then
+            If mxEditType = editType.etNumeric Then
                 Dim n As Decimal
                 s = If(Decimal.TryParse(s, n) AndAlso n <> 0, n.ToString("0"), "")
             End If
@@ -115,90 +116,9 @@ Public Class mxEditCodigo
         End Get
     End Property
 
-    Public Property mxLenEdit As Integer
-        Get
-            Return ed.Width
-        End Get
-        Set(value As Integer)
-            ed.Width = Math.Max(20, value)
-        End Set
-    End Property
-
-    Public Property mxShowBotaoLista As Boolean
-        Get
-            Return btLista.Visible
-        End Get
-        Set(value As Boolean)
-            btLista.Visible = value
-        End Set
-    End Property
-
-    Public Property mxShowBotaoMapa As Boolean
-        Get
-            Return _showMapa
-        End Get
-        Set(value As Boolean)
-            _showMapa = value : btMapa.Visible = value AndAlso _mapa IsNot Nothing
-        End Set
-    End Property
-
-    Public Property mxCharacterCasing As CharacterCasing
-        Get
-            Return ed.CharacterCasing
-        End Get
-        Set(value As CharacterCasing)
-            ed.CharacterCasing = value
-        End Set
-    End Property
-
-    Public Property mxDescricaoVisible As Boolean
-        Get
-            Return lb.Visible
-        End Get
-        Set(value As Boolean)
-            lb.Visible = value
-        End Set
-    End Property
-
-    Public Property mxDescricaoBackColor As Color
-        Get
-            Return lb.BackColor
-        End Get
-        Set(value As Color)
-            lb.BackColor = value
-        End Set
-    End Property
-
-    Public Property mxDescricaoForeColor As Color
-        Get
-            Return lb.ForeColor
-        End Get
-        Set(value As Color)
-            lb.ForeColor = value
-        End Set
-    End Property
-
-    Public Property mxDescricaoFont As Font
-        Get
-            Return lb.Font
-        End Get
-        Set(value As Font)
-            lb.Font = value
-        End Set
-    End Property
-
-    Public Property mxDescricaoBorderStyle As DevComponents.DotNetBar.eStyleBorderType
-        Get
-            Return If(lb.BorderStyle = BorderStyle.None, DevComponents.DotNetBar.eStyleBorderType.None, DevComponents.DotNetBar.eStyleBorderType.Solid)
-        End Get
-        Set(value As DevComponents.DotNetBar.eStyleBorderType)
-            lb.BorderStyle = If(value = DevComponents.DotNetBar.eStyleBorderType.None, BorderStyle.None, BorderStyle.FixedSingle)
-        End Set
-    End Property
-
     ' The map button runs oAcao instead of opening the module's screen.
     Public Sub ChangeMapaToCustom(oImagem As Image, oAcao As Action)
-        btMapa.Image = oImagem : _mapa = oAcao : btMapa.Visible = True
+        btMapa.Image = oImagem : _mapa = oAcao : btMapa.Visible = mxShowBotaoMapa
     End Sub
 
     ' Shows cDescricao, or (when empty) looks the code up again, showing "Código não cadastrado." when lValida.
@@ -212,7 +132,13 @@ Public Class mxEditCodigo
 
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        btLista.Enabled = Not mxReadOnly
+        btLista.Enabled = Not mxReadOnly : btLista.Visible = mxShowBotaoLista
+        btMapa.Visible = mxShowBotaoMapa AndAlso _mapa IsNot Nothing
+        ed.Width = Math.Max(20, mxLenEdit) : ed.CharacterCasing = mxCharacterCasing
+        lb.Visible = mxDescricaoVisible : lb.BackColor = mxDescricaoBackColor
+        lb.ForeColor = If(mxDescricaoForeColor.IsEmpty, ForeColor, mxDescricaoForeColor)
+        If mxDescricaoFont IsNot Nothing Then lb.Font = mxDescricaoFont
+        lb.BorderStyle = If(mxDescricaoBorderStyle = DevComponents.DotNetBar.eStyleBorderType.None, BorderStyle.None, BorderStyle.FixedSingle)
     End Sub
 
     Protected Overrides Sub Formata()
@@ -229,7 +155,7 @@ Public Class mxEditCodigo
     End Sub
 
     Private Function Vazio() As Boolean
-        Return If(_tipo = editType.etNumeric, CDec(mxValue) = 0, CStr(mxValue) = "")
+        Return If(mxEditType = editType.etNumeric, CDec(mxValue) = 0, CStr(mxValue) = "")
     End Function
 
     ' Looks the code up (its value as @p0, with mxFiltroLista): shows its description, or clears it; lErro shows "Código não cadastrado.".
@@ -263,7 +189,7 @@ Public Class mxEditCodigo_V2
 
     Private ReadOnly ed As New TextBox With {.ReadOnly = True}
     Private ReadOnly bt As New Button With {.Dock = DockStyle.Right, .Width = 22, .Text = "...", .TabStop = False, .FlatStyle = FlatStyle.Flat}
-    Private _ini As String = "", _fim As String = "", _intervalo, _edita As Boolean, _base, _filtro As String
+    Private _ini As String = "", _fim As String = "", _intervalo As Boolean, _base, _filtro As String
     Public Property mxModulo As String = ""
     Public Property mxCampoRetornoLista As String
     Public Property mxOrderLista As String
@@ -276,6 +202,8 @@ Public Class mxEditCodigo_V2
     Public Property mxVisivelIntervalo As Boolean = True
     Public Property mxVisivelSelecao As Boolean = True
     Public Property mxOwner As Control
+    Public Property mxPermiteEdicao As Boolean
+    Public Property mxTextAlign As HorizontalAlignment
     <Browsable(False)> Public ReadOnly Property mxSelecao As New List(Of Object)
 
     Public Sub New()
@@ -309,24 +237,6 @@ Public Class mxEditCodigo_V2
         End Get
         Set(value As Object)
             mxText = Texto(value)
-        End Set
-    End Property
-
-    Public Property mxPermiteEdicao As Boolean
-        Get
-            Return _edita
-        End Get
-        Set(value As Boolean)
-            _edita = value : Aplica()
-        End Set
-    End Property
-
-    Public Property mxTextAlign As HorizontalAlignment
-        Get
-            Return ed.TextAlign
-        End Get
-        Set(value As HorizontalAlignment)
-            ed.TextAlign = value
         End Set
     End Property
 
@@ -370,7 +280,7 @@ Public Class mxEditCodigo_V2
 
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        ed.ReadOnly = Not _edita OrElse mxReadOnly : bt.Enabled = Not mxReadOnly
+        ed.ReadOnly = Not mxPermiteEdicao OrElse mxReadOnly : bt.Enabled = Not mxReadOnly : ed.TextAlign = mxTextAlign
     End Sub
 
     Protected Overrides Sub Confirma()
@@ -382,38 +292,39 @@ Public Class mxEditCodigo_V2
         Dim lSel = mxVisivelSelecao AndAlso mxEnabledSelecao, lInt = mxVisivelIntervalo
         Using f As New mxPicker(mxModulo, Chave, "", _base, mxOrderLista, lSel OrElse Not lInt)
             f.Marcados.AddRange(mxSelecao)
-            If lInt Then f.Intervalo(_ini, _fim, mxEnabledIntervalo)
+            f.pnIntervalo.Visible = lInt : f.pnIntervalo.Enabled = mxEnabledIntervalo : f.edDe.Text = _ini : f.edAte.Text = _fim
             If f.ShowDialog(If(mxOwner?.FindForm, FindForm)) <> DialogResult.OK Then Return
             mxSelecao.Clear() : mxSelecao.AddRange(f.Marcados)
-            _intervalo = mxSelecao.Count = 0 AndAlso lInt AndAlso (f.De <> "" OrElse f.Ate <> "")
-            _ini = If(_intervalo, f.De, "") : _fim = If(_intervalo, f.Ate, "")
+            _intervalo = mxSelecao.Count = 0 AndAlso lInt AndAlso (f.edDe.Text.Trim <> "" OrElse f.edAte.Text.Trim <> "")
+            _ini = If(_intervalo, f.edDe.Text.Trim, "") : _fim = If(_intervalo, f.edAte.Text.Trim, "")
         End Using
         Mostra() : Notifica() : ConfirmaUsuario()
     End Sub
 End Class
 
-' Picker of a module's codes (code + description), searched in the database; one code, or several marked, and optionally a range.
+' Picker of a module's codes (code + description), searched in the database; one code, or several marked, and optionally a range (edDe, edAte).
 Friend Class mxPicker
     Inherits Form
 
     Private ReadOnly gr As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
     Private ReadOnly edBusca As New TextBox With {.Dock = DockStyle.Top}
-    Private ReadOnly pnIntervalo As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .Visible = False}
-    Private ReadOnly edDe As New TextBox With {.Width = 90}, edAte As New TextBox With {.Width = 90}
-    Private ReadOnly cModulo, cChave, cDescricao, cFiltro, cOrdem As String, lMulti As Boolean
+    Friend ReadOnly pnIntervalo As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .Visible = False}
+    Friend ReadOnly edDe As New TextBox With {.Width = 90}, edAte As New TextBox With {.Width = 90}
+    Private ReadOnly cTabela, cChave, cDescricao, cFiltro, cOrdem As String, lMulti As Boolean
     Public ReadOnly Marcados As New List(Of Object)
     Public Valor As Object
 
     Public Sub New(cMod As String, cCol As String, cDes As String, cFil As String, cOrd As String, lVarios As Boolean)
-        cModulo = cMod : cChave = cCol : cDescricao = cDes : cFiltro = cFil : cOrdem = cOrd : lMulti = lVarios
-        Text = "Selecione - " & maxUtilitarios.Componentes.BancoDados.maxConexao.mxTabela(cMod)
+        cTabela = maxUtilitarios.Componentes.BancoDados.maxConexao.mxTabela(cMod) : cChave = cCol : cFiltro = cFil : cOrdem = cOrd : lMulti = lVarios
+        cDescricao = If(cDes, "")
+        If cDescricao = "" Then cDescricao = "CFIDES" & cMod
+        Text = "Selecione - " & cTabela
         Size = New Size(520, 420) : StartPosition = FormStartPosition.CenterParent : KeyPreview = True : MinimizeBox = False : MaximizeBox = False
         Dim pnBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .AutoSize = True}
         Dim btOk As New Button With {.Text = "OK"}, btCancela As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
         pnBotoes.Controls.AddRange({btCancela, btOk})
-        pnIntervalo.Controls.AddRange({New Label With {.Text = "De", .AutoSize = True, .Padding = New Padding(0, 6, 0, 0)}, edDe,
-                                       New Label With {.Text = "até", .AutoSize = True, .Padding = New Padding(0, 6, 0, 0)}, edAte})
+        pnIntervalo.Controls.AddRange({New Label With {.Text = "De", .AutoSize = True}, edDe, New Label With {.Text = "até", .AutoSize = True}, edAte})
         Controls.AddRange({gr, edBusca, pnIntervalo, pnBotoes})
         CancelButton = btCancela
         AddHandler btOk.Click, Sub() Confirma()
@@ -433,62 +344,38 @@ Friend Class mxPicker
         Carrega()
     End Sub
 
-    Public ReadOnly Property De As String
-        Get
-            Return edDe.Text.Trim
-        End Get
-    End Property
-
-    Public ReadOnly Property Ate As String
-        Get
-            Return edAte.Text.Trim
-        End Get
-    End Property
-
-    Public Sub Intervalo(cIni As String, cFim As String, lAtivo As Boolean)
-        pnIntervalo.Visible = True : pnIntervalo.Enabled = lAtivo : edDe.Text = cIni : edAte.Text = cFim
-    End Sub
-
-    ' Up to 500 records matching the search text in the code or the description.
+    ' Up to 500 records whose text (any column) has the search text; the code and description columns are shown.
     Private Sub Carrega()
-        Dim cBusca = edBusca.Text.Trim, cErro As String = Nothing, cDes = If(cDescricao, "")
-        Dim cTab = maxUtilitarios.Componentes.BancoDados.maxConexao.mxTabela(cModulo)
-        If cDes = "" Then
-            Dim dtCol = Consulta(cErro, $"SELECT * FROM {cTab} LIMIT 0")
-            cDes = Existe(dtCol, "CFIDES" & cModulo, "CFINOM" & cModulo, "CFIFAN" & cModulo)
-        End If
-        Dim cCampos = cChave & If(cDes = "", "", ", " & cDes)
-        Dim cWhere = "TRUE" & E(cFiltro) & If(cBusca = "", "", $" AND (CAST({cChave} AS TEXT) ILIKE @p0{If(cDes = "", "", $" OR CAST({cDes} AS TEXT) ILIKE @p0")})")
-        Dim dt = Consulta(cErro, $"SELECT {cCampos} FROM {cTab} WHERE {cWhere} ORDER BY {If(String.IsNullOrWhiteSpace(cOrdem), cChave, cOrdem)} LIMIT 500",
+        Dim cBusca = edBusca.Text.Trim, cErro As String = Nothing
+        Dim dt = Consulta(cErro, $"SELECT * FROM {cTabela} t WHERE TRUE{E(cFiltro)}{If(cBusca = "", "", " AND CAST(t AS TEXT) ILIKE @p0")} ORDER BY {If(String.IsNullOrWhiteSpace(cOrdem), cChave, cOrdem)} LIMIT 500",
                           If(cBusca = "", New Object() {}, New Object() {"%" & cBusca & "%"}))
-        If dt Is Nothing Then MessageBox.Show(Me, cErro, Text) : Return
-        If lMulti Then
-            dt.Columns.Add("SEL", GetType(Boolean)).SetOrdinal(0)
-            For Each r As DataRow In dt.Rows
-                r("SEL") = Marcados.Any(Function(m) Convert.ToString(m) = Convert.ToString(r(1)))
-            Next
-        End If
+        Dim cCod = Existe(dt, cChave)
+        If cCod = "" Then MessageBox.Show(Me, If(cErro, cChave & "?"), Text) : Return
+        Dim cDes = Existe(dt, cDescricao, "CFINOM" & cTabela.Substring(2, 3), "CFIFAN" & cTabela.Substring(2, 3))
+        dt.Columns.Add("SEL", GetType(Boolean)).SetOrdinal(0)
+        dt.Columns(cCod).SetOrdinal(1)
+        For Each r As DataRow In dt.Rows
+            r("SEL") = Marcados.Any(Function(m) Convert.ToString(m) = Convert.ToString(r(1)))
+        Next
         gr.DataSource = dt
         For Each c As DataGridViewColumn In gr.Columns
-            c.ReadOnly = c.Name <> "SEL"
-            c.HeaderText = If(c.Name = "SEL", "", If(String.Equals(c.Name, cChave, StringComparison.OrdinalIgnoreCase), "Código", "Descrição"))
-            If c.Name = "SEL" Then c.AutoSizeMode = DataGridViewAutoSizeColumnMode.None : c.Width = 30
+            c.ReadOnly = c.Index > 0 : c.Visible = (c.Index = 0 AndAlso lMulti) OrElse c.Index = 1 OrElse c.DataPropertyName = cDes
+            c.HeaderText = {"", "Código", "Descrição"}(Math.Min(c.Index, 2))
         Next
+        gr.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.None : gr.Columns(0).Width = 30
     End Sub
 
     Private Sub Marca(sender As Object, e As DataGridViewCellEventArgs)
-        If e.RowIndex < 0 OrElse gr.Columns(e.ColumnIndex).Name <> "SEL" Then Return
-        Dim r = CType(gr.Rows(e.RowIndex).DataBoundItem, DataRowView).Row, v = r(1)
-        Marcados.RemoveAll(Function(m) Convert.ToString(m) = Convert.ToString(v))
-        If CBool(r("SEL")) Then Marcados.Add(v)
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Return
+        Dim r = CType(gr.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+        Marcados.RemoveAll(Function(m) Convert.ToString(m) = Convert.ToString(r(1)))
+        If CBool(r(0)) Then Marcados.Add(r(1))
     End Sub
 
     Private Sub Confirma()
-        If Not lMulti Then
-            Dim r = TryCast(gr.CurrentRow?.DataBoundItem, DataRowView)
-            If r Is Nothing Then Return
-            Valor = r.Row(0)
-        End If
+        Dim r = TryCast(gr.CurrentRow?.DataBoundItem, DataRowView)
+        If Not lMulti AndAlso r Is Nothing Then Return
+        If Not lMulti Then Valor = r.Row(1)
         DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -15,7 +15,12 @@ Public Class mxEditComboBase
     End Class
 
     Protected ReadOnly cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
-    Private _desab As Color = Color.Empty
+    Public Property mxDropDownStyle As ComboBoxStyle = ComboBoxStyle.DropDownList
+    Public Property mxDropDownWidth As Integer
+    Public Property mxItemHeight As Integer
+    Public Property mxSorted As Boolean
+    Public Property mxMaxLen As Integer
+    Public Property mxDisabledBackColor As Color = Color.Empty
 
     Public Sub New()
         SetEdit(cb)
@@ -43,7 +48,7 @@ Public Class mxEditComboBase
         If cb.DataSource IsNot Nothing Then Return cb.SelectedValue
         Dim it = TryCast(cb.SelectedItem, Item)
         If it IsNot Nothing Then Return it.Valor
-        Return If(cb.DropDownStyle = ComboBoxStyle.DropDownList, "", cb.Text.Trim)
+        Return If(mxDropDownStyle = ComboBoxStyle.DropDownList, "", cb.Text.Trim)
     End Function
 
     ' Selects the item whose value is v (compared as text); an editable combo shows v when none has it.
@@ -59,8 +64,8 @@ Public Class mxEditComboBase
         For i = 0 To cb.Items.Count - 1
             If Texto(TryCast(cb.Items(i), Item)?.Valor).Trim = s Then n = i : Exit For
         Next
-        If n >= 0 OrElse cb.DropDownStyle = ComboBoxStyle.DropDownList OrElse s = "" Then cb.SelectedIndex = n
-        If n < 0 AndAlso cb.DropDownStyle <> ComboBoxStyle.DropDownList Then cb.Text = s
+        If n >= 0 OrElse mxDropDownStyle = ComboBoxStyle.DropDownList OrElse s = "" Then cb.SelectedIndex = n
+        If n < 0 AndAlso mxDropDownStyle <> ComboBoxStyle.DropDownList Then cb.Text = s
         Notifica()
     End Sub
 
@@ -90,63 +95,13 @@ Public Class mxEditComboBase
         End Set
     End Property
 
-    Public Property mxDropDownStyle As ComboBoxStyle
-        Get
-            Return cb.DropDownStyle
-        End Get
-        Set(value As ComboBoxStyle)
-            cb.DropDownStyle = value
-        End Set
-    End Property
-
-    Public Property mxDropDownWidth As Integer
-        Get
-            Return cb.DropDownWidth
-        End Get
-        Set(value As Integer)
-            cb.DropDownWidth = Math.Max(1, value)
-        End Set
-    End Property
-
-    Public Property mxItemHeight As Integer
-        Get
-            Return cb.ItemHeight
-        End Get
-        Set(value As Integer)
-            cb.ItemHeight = Math.Max(1, value)
-        End Set
-    End Property
-
-    Public Property mxSorted As Boolean
-        Get
-            Return cb.Sorted
-        End Get
-        Set(value As Boolean)
-            If cb.DataSource Is Nothing Then cb.Sorted = value
-        End Set
-    End Property
-
-    Public Property mxMaxLen As Integer
-        Get
-            Return cb.MaxLength
-        End Get
-        Set(value As Integer)
-            cb.MaxLength = Math.Max(0, value)
-        End Set
-    End Property
-
-    Public Property mxDisabledBackColor As Color
-        Get
-            Return _desab
-        End Get
-        Set(value As Color)
-            _desab = value : Aplica()
-        End Set
-    End Property
-
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        If mxReadOnly Then cb.BackColor = Opaca(_desab, SystemColors.Control)
+        cb.DropDownStyle = mxDropDownStyle : cb.MaxLength = Math.Max(0, mxMaxLen)
+        If mxDropDownWidth > 0 Then cb.DropDownWidth = mxDropDownWidth
+        If mxItemHeight > 0 Then cb.ItemHeight = mxItemHeight
+        If cb.DataSource Is Nothing Then cb.Sorted = mxSorted
+        If mxReadOnly Then cb.BackColor = Opaca(mxDisabledBackColor, SystemColors.Control)
     End Sub
 End Class
 
@@ -168,9 +123,16 @@ Public Class mxEditComboBox
     Public Property mxLines As String()
     Public Property mxNumeraItens As Boolean
     Public Property mxSendTab As Boolean
+    Public Property mxDroppedDown As Boolean
+    Public Property mxDropDownHeight As Integer = 106
 
     Public Sub New()
         AddHandler cb.KeyDown, Sub(s, e) EnviaTab(e, mxSendTab)
+    End Sub
+
+    Protected Overrides Sub Aplica()
+        MyBase.Aplica()
+        cb.DropDownHeight = Math.Max(1, mxDropDownHeight)
     End Sub
 
     Protected Overrides Sub AoSelecionar()
@@ -197,10 +159,10 @@ Public Class mxEditComboBox
         Next
     End Sub
 
-    ' The items as "value|text" when they differ; set with the same forms mxAddItens takes.
+    ' The items' texts; set with the same forms mxAddItens takes.
     <Browsable(False)> Public Property mxItems As Object()
         Get
-            Return cb.Items.Cast(Of Object).Select(Function(o) CObj(If(TypeOf o Is Item AndAlso Texto(CType(o, Item).Valor) <> o.ToString, Texto(CType(o, Item).Valor) & "|" & o.ToString, cb.GetItemText(o)))).ToArray
+            Return cb.Items.Cast(Of Object).Select(Function(o) CObj(cb.GetItemText(o))).ToArray
         End Get
         Set(value As Object())
             If cb.DataSource IsNot Nothing Then cb.DataSource = Nothing
@@ -262,23 +224,6 @@ Public Class mxEditComboBox
         End Get
     End Property
 
-    Public Property mxDroppedDown As Boolean
-        Get
-            Return cb.IsHandleCreated AndAlso cb.DroppedDown
-        End Get
-        Set(value As Boolean)
-            If cb.IsHandleCreated Then cb.DroppedDown = value
-        End Set
-    End Property
-
-    Public Property mxDropDownHeight As Integer
-        Get
-            Return cb.DropDownHeight
-        End Get
-        Set(value As Integer)
-            cb.DropDownHeight = Math.Max(1, value)
-        End Set
-    End Property
 End Class
 
 ' Sim/Não combo: mxValue/mxText "S" or "N" ("" while none is chosen).
@@ -330,7 +275,7 @@ Public Class mxEditBancos
     Private _lido As Boolean
 
     Public Sub New()
-        mxDropDownStyle = ComboBoxStyle.DropDown
+        mxDropDownStyle = ComboBoxStyle.DropDown : cb.DropDownStyle = ComboBoxStyle.DropDown
         AddHandler cb.DropDown, Sub() Carrega()
         AddHandler cb.KeyPress, Sub(s, e) e.Handled = Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar)
     End Sub

@@ -1,22 +1,16 @@
-' Date boxes: a date typed as dd/mm/yyyy or picked on a calendar (mxEditDateTime, mxValue a Date or Nothing) and a period picked from a list (mxEditDate_V2, "start|end").
+' Date boxes: a date typed as dd/mm/yyyy (mxEditDateTime, mxValue a Date or Nothing) and a period picked from a list (mxEditDate_V2, "start|end").
 Imports System.Globalization
 
 Public Class mxEditDateTime
     Inherits mxEditBase
 
     Private ReadOnly ed As New MaskedTextBox With {.Mask = "00/00/0000", .TextMaskFormat = MaskFormat.ExcludePromptAndLiterals, .HidePromptOnLeave = True}
-    Private ReadOnly bt As New Button With {.Dock = DockStyle.Right, .Width = 20, .Text = "v", .TabStop = False, .FlatStyle = FlatStyle.Flat}
     Public Property mxMinDate As Date = New Date(1753, 1, 1)
     Public Property mxMaxDate As Date = New Date(9998, 12, 31)
     Public Property mxCustomFormat As String = ""
 
     Public Sub New()
-        Controls.Add(bt)
         SetEdit(ed)
-        AddHandler bt.Click, Sub() Calendario()
-        AddHandler ed.KeyDown, Sub(s, e)
-                                   If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then Calendario()
-                               End Sub
     End Sub
 
     ' A date from a Date, a text (dd/MM/yyyy or the culture's) or nothing (Nothing, DBNull, "", Date.MinValue).
@@ -66,11 +60,6 @@ Public Class mxEditDateTime
         End Set
     End Property
 
-    Protected Overrides Sub Aplica()
-        MyBase.Aplica()
-        bt.Enabled = Not mxReadOnly
-    End Sub
-
     ' An incomplete or impossible date, or one outside mxMinDate..mxMaxDate, is shown as an error.
     Protected Overrides Sub Confirma()
         Dim v = mxValue
@@ -81,25 +70,6 @@ Public Class mxEditDateTime
         ElseIf mxError AndAlso mxMsgError.StartsWith("Data ") Then
             SetErro("")
         End If
-    End Sub
-
-    Private Sub Calendario()
-        If mxReadOnly Then Return
-        Dim mc As New MonthCalendar With {.MaxSelectionCount = 1}
-        Try
-            mc.MinDate = mxMinDate : mc.MaxDate = mxMaxDate
-            If mxValue IsNot Nothing Then mc.SetDate(CDate(mxValue))
-        Catch
-        End Try
-        Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
-        dd.Items.Add(New ToolStripControlHost(mc) With {.Padding = Padding.Empty})
-        AddHandler mc.DateSelected, Sub(s, e)
-                                        dd.Close()
-                                        mxValue = e.Start
-                                        ed.Focus() : ConfirmaUsuario()
-                                    End Sub
-        AddHandler dd.Closed, Sub() BeginInvoke(New Action(AddressOf dd.Dispose))
-        dd.Show(Me, New Point(0, Height))
     End Sub
 End Class
 
@@ -113,6 +83,7 @@ Public Class mxEditDate_V2
     Private ReadOnly bt As New Button With {.Dock = DockStyle.Right, .Width = 22, .Text = "...", .TabStop = False, .FlatStyle = FlatStyle.Flat}
     Private _ini, _fim As Date, _incluiMes As Boolean = True
     Public Property mxItemDefault As Short
+    Public Property mxExibeButton As Boolean = True
 
     Public Sub New()
         cb.Items.AddRange({"Hoje", "Mês atual", "Mês anterior", "Últimos 3 meses", "Últimos 6 meses", "Últimos 12 meses", "Ano atual", "Personalizado"})
@@ -170,18 +141,9 @@ Public Class mxEditDate_V2
         End Set
     End Property
 
-    Public Property mxExibeButton As Boolean
-        Get
-            Return bt.Visible
-        End Get
-        Set(value As Boolean)
-            bt.Visible = value
-        End Set
-    End Property
-
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        bt.Enabled = Not mxReadOnly
+        bt.Enabled = Not mxReadOnly : bt.Visible = mxExibeButton
     End Sub
 
     Private Sub Personaliza()

@@ -7,7 +7,6 @@ Public Class mxEditImageProduto
 
     Private ReadOnly pic As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom}
     Private ReadOnly lbObs As New Label With {.Dock = DockStyle.Bottom, .AutoSize = False, .Height = 34, .Visible = False, .AutoEllipsis = True}
-    Private _obsVisivel As Boolean
     <Browsable(False)> Public Property mxConn As maxUtilitarios.Componentes.BancoDados.maxConexao
     <Browsable(False)> Public Property mxEvento As maxUtilitarios.Extensoes.maxKeys.dbEvent
     <Browsable(False)> Public Property mxProduto As Object
@@ -17,6 +16,12 @@ Public Class mxEditImageProduto
     Public Property mxReadOnly As Boolean
     Public Property mxShowBotoes As Boolean
     Public Property mxWEB As Boolean
+    Public Property mxShowObservacoes As Boolean
+
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        lbObs.Visible = mxShowObservacoes
+    End Sub
 
     Public Sub New()
         Controls.Add(pic) : Controls.Add(lbObs)
@@ -38,15 +43,6 @@ Public Class mxEditImageProduto
         End Get
         Set(value As String)
             lbObs.Text = value
-        End Set
-    End Property
-
-    Public Property mxShowObservacoes As Boolean
-        Get
-            Return _obsVisivel
-        End Get
-        Set(value As Boolean)
-            _obsVisivel = value : lbObs.Visible = value
         End Set
     End Property
 

@@ -8,8 +8,10 @@ Public Class mxEditNumericBox2
     ' The typing box; its parent is the numeric box (callers pass it as sender).
     Public ReadOnly Property NumericUpDown1 As New TextBox With {.TextAlign = HorizontalAlignment.Right}
     Private ReadOnly lbSimbolo As New Label With {.AutoSize = True, .Dock = DockStyle.Right, .TextAlign = ContentAlignment.MiddleLeft, .Visible = False}
-    Private _valor As Decimal, _dec As Integer = 2, _max As Double, _sep As Boolean = True, _exib As mxEditNumericBox_Exibicao
+    Private _valor As Decimal, _dec As Integer = 2, _max As Double
+    Public Property mxShowSeparador As Boolean = True
     Public Property mxAceitaNegativo As Boolean
+    Public Property mxExibicao As mxEditNumericBox_Exibicao
     Public Property mxBorderStyle As DevComponents.DotNetBar.eStyleBorderType
 
     Public Sub New()
@@ -68,27 +70,6 @@ Public Class mxEditNumericBox2
         End Set
     End Property
 
-    Public Property mxShowSeparador As Boolean
-        Get
-            Return _sep
-        End Get
-        Set(value As Boolean)
-            _sep = value : Formata()
-        End Set
-    End Property
-
-    Public Property mxExibicao As mxEditNumericBox_Exibicao
-        Get
-            Return _exib
-        End Get
-        Set(value As mxEditNumericBox_Exibicao)
-            If _exib IsNot Nothing Then RemoveHandler _exib.Alterado, AddressOf Exibe
-            _exib = value
-            If _exib IsNot Nothing Then AddHandler _exib.Alterado, AddressOf Exibe
-            Exibe()
-        End Set
-    End Property
-
     ' Fixes the width (the designers give a maximum size).
     Public Sub FixedWidth(nLargura As Integer)
         MaximumSize = New Size(nLargura, MaximumSize.Height)
@@ -97,12 +78,12 @@ Public Class mxEditNumericBox2
     End Sub
 
     Private Sub Exibe()
-        If _exib Is Nothing Then lbSimbolo.Visible = False : Return
-        lbSimbolo.Text = If(_exib.mxTipo = mxEditNumericBox_Exibicao.eTipo.Percentual, "%", _exib.mxSimbolo)
+        If mxExibicao Is Nothing Then lbSimbolo.Visible = False : Return
+        lbSimbolo.Text = If(mxExibicao.mxTipo = mxEditNumericBox_Exibicao.eTipo.Percentual, "%", mxExibicao.mxSimbolo)
         lbSimbolo.Visible = Not String.IsNullOrEmpty(lbSimbolo.Text)
-        lbSimbolo.Dock = If(_exib.mxAlinhamento = mxEditNumericBox_Exibicao.eAlinha.Inicio, DockStyle.Left, DockStyle.Right)
-        If _exib.mxFonteTexto IsNot Nothing Then lbSimbolo.Font = _exib.mxFonteTexto
-        NumericUpDown1.TextAlign = {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}(CInt(_exib.mxAlinhamentoTexto))
+        lbSimbolo.Dock = If(mxExibicao.mxAlinhamento = mxEditNumericBox_Exibicao.eAlinha.Inicio, DockStyle.Left, DockStyle.Right)
+        If mxExibicao.mxFonteTexto IsNot Nothing Then lbSimbolo.Font = mxExibicao.mxFonteTexto
+        NumericUpDown1.TextAlign = {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}(CInt(mxExibicao.mxAlinhamentoTexto))
     End Sub
 
     Private Shared Function Numero(v As Object) As Decimal
@@ -126,7 +107,13 @@ Public Class mxEditNumericBox2
     End Function
 
     Protected Overrides Sub Formata()
-        NumericUpDown1.Text = _valor.ToString(If(_sep, "N", "F") & _dec)
+        Exibe()
+        NumericUpDown1.Text = _valor.ToString(If(mxShowSeparador, "N", "F") & _dec)
+    End Sub
+
+    Protected Overrides Sub Aplica()
+        MyBase.Aplica()
+        Formata()
     End Sub
 
     Protected Overrides Sub Confirma()
@@ -136,7 +123,7 @@ Public Class mxEditNumericBox2
     End Sub
 End Class
 
-' How a numeric box shows its value: a symbol ("%" for Percentual, mxSimbolo for Personalizado) at its start or end.
+' How a numeric box shows its value: a symbol ("%" for Percentual, mxSimbolo otherwise) at its start or end; applied when the box formats its value.
 <TypeConverter(GetType(ExpandableObjectConverter))>
 Public Class mxEditNumericBox_Exibicao
 
@@ -151,51 +138,9 @@ Public Class mxEditNumericBox_Exibicao
         Personalizado
     End Enum
 
-    Public Event Alterado()
-    Private _al As eAlinha = eAlinha.Fim, _alT As StringAlignment = StringAlignment.Far, _fonte As Font, _simb As String = "", _tipo As eTipo
-
-    Public Property mxAlinhamento As eAlinha
-        Get
-            Return _al
-        End Get
-        Set(value As eAlinha)
-            _al = value : RaiseEvent Alterado()
-        End Set
-    End Property
-
-    Public Property mxAlinhamentoTexto As StringAlignment
-        Get
-            Return _alT
-        End Get
-        Set(value As StringAlignment)
-            _alT = value : RaiseEvent Alterado()
-        End Set
-    End Property
-
+    Public Property mxAlinhamento As eAlinha = eAlinha.Fim
+    Public Property mxAlinhamentoTexto As StringAlignment = StringAlignment.Far
     Public Property mxFonteTexto As Font
-        Get
-            Return _fonte
-        End Get
-        Set(value As Font)
-            _fonte = value : RaiseEvent Alterado()
-        End Set
-    End Property
-
-    Public Property mxSimbolo As String
-        Get
-            Return _simb
-        End Get
-        Set(value As String)
-            _simb = If(value, "") : RaiseEvent Alterado()
-        End Set
-    End Property
-
+    Public Property mxSimbolo As String = ""
     Public Property mxTipo As eTipo
-        Get
-            Return _tipo
-        End Get
-        Set(value As eTipo)
-            _tipo = value : RaiseEvent Alterado()
-        End Set
-    End Property
 End Class

@@ -9,13 +9,19 @@ Public Class mxEditTextBox
     End Enum
 
     Protected ReadOnly ed As New TextBox
-    Private _marca As String = "", _borda As Boolean = True
     Public Property mxTipoTexto As TipoTexto
     Public Property mxUsaAspasSimples As Boolean
     Public Property mxMask As String = ""
     Public Property mxLineWidth As Integer
     Public Property mxMaxLines As Integer
     Public Property mxButtonListaVisible As Boolean
+    Public Property MultiLine As Boolean
+    Public Property mxIsSenha As Boolean
+    Public Property mxMaxLen As Integer
+    Public Property mxCharCase As CharacterCasing
+    Public Property mxTextAlign As HorizontalAlignment
+    Public Property mxBorderVisible As Boolean = True
+    Public Property mxWatermarkText As String = ""
 
     Public Sub New()
         SetEdit(ed)
@@ -28,70 +34,16 @@ Public Class mxEditTextBox
         If Not mxUsaAspasSimples AndAlso e.KeyChar = "'"c Then e.Handled = True
     End Sub
 
-    Public Property MultiLine As Boolean
-        Get
-            Return ed.Multiline
-        End Get
-        Set(value As Boolean)
-            ed.Multiline = value
-            If value Then ed.ScrollBars = ScrollBars.Vertical
-        End Set
-    End Property
-
-    Public Property mxIsSenha As Boolean
-        Get
-            Return ed.UseSystemPasswordChar
-        End Get
-        Set(value As Boolean)
-            ed.UseSystemPasswordChar = value
-        End Set
-    End Property
-
-    Public Property mxMaxLen As Integer
-        Get
-            Return ed.MaxLength
-        End Get
-        Set(value As Integer)
-            ed.MaxLength = If(value <= 0, 32767, value)
-        End Set
-    End Property
-
-    Public Property mxCharCase As CharacterCasing
-        Get
-            Return ed.CharacterCasing
-        End Get
-        Set(value As CharacterCasing)
-            ed.CharacterCasing = value
-        End Set
-    End Property
-
-    Public Property mxTextAlign As HorizontalAlignment
-        Get
-            Return ed.TextAlign
-        End Get
-        Set(value As HorizontalAlignment)
-            ed.TextAlign = value
-        End Set
-    End Property
-
-    Public Property mxBorderVisible As Boolean
-        Get
-            Return _borda
-        End Get
-        Set(value As Boolean)
-            _borda = value
-            ed.BorderStyle = If(value, BorderStyle.FixedSingle, BorderStyle.None)
-        End Set
-    End Property
-
-    Public Property mxWatermarkText As String
-        Get
-            Return _marca
-        End Get
-        Set(value As String)
-            _marca = If(value, "") : Marca(_marca)
-        End Set
-    End Property
+    Protected Overrides Sub Aplica()
+        MyBase.Aplica()
+        ed.Multiline = MultiLine : ed.ScrollBars = If(MultiLine, ScrollBars.Vertical, ScrollBars.None)
+        ed.UseSystemPasswordChar = mxIsSenha
+        ed.MaxLength = If(mxMaxLen <= 0, 32767, mxMaxLen)
+        ed.CharacterCasing = mxCharCase
+        ed.TextAlign = mxTextAlign
+        ed.BorderStyle = If(mxBorderVisible, BorderStyle.FixedSingle, BorderStyle.None)
+        Marca(mxWatermarkText)
+    End Sub
 End Class
 
 ' CEP box: masked 99999-999; mxValue/mxText are the 8 digits. The address boxes (mxEndereco, mxBairro...) are kept for
@@ -100,7 +52,7 @@ Public Class mxEditCEP
     Inherits mxEditBase
 
     Private ReadOnly ed As New MaskedTextBox With {.Mask = "00000-000", .TextMaskFormat = MaskFormat.ExcludePromptAndLiterals, .HidePromptOnLeave = True}
-    Private _marca As String = ""
+    Public Property mxWatermarkText As String = ""
     Public Property mxBairro As Control
     Public Property mxCidade As Control
     Public Property mxComplemento As Control
@@ -124,14 +76,10 @@ Public Class mxEditCEP
         End Set
     End Property
 
-    Public Property mxWatermarkText As String
-        Get
-            Return _marca
-        End Get
-        Set(value As String)
-            _marca = If(value, "") : Marca(_marca)
-        End Set
-    End Property
+    Protected Overrides Sub Aplica()
+        MyBase.Aplica()
+        Marca(mxWatermarkText)
+    End Sub
 End Class
 
 ' CNPJ/CPF box: digits only; shown as 000.000.000-00 with 11 digits and 00.000.000/0000-00 with 14. mxValue/mxText are the digits.

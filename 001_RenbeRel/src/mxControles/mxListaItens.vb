@@ -5,28 +5,12 @@ Imports maxUtilitarios.Extensoes
 Public Class mxDataGridViewX
     Inherits DevComponents.DotNetBar.Controls.DataGridViewX
 
-    Private _fill, _recno As Boolean
     Public Property mxProcessKey As Boolean
-
     ' The last visible column fills the width (unless another already does).
     Public Property mxLastColFill As Boolean
-        Get
-            Return _fill
-        End Get
-        Set(value As Boolean)
-            _fill = value : Ajusta()
-        End Set
-    End Property
-
     Public Property mxShowSrRecno As Boolean
-        Get
-            Return _recno
-        End Get
-        Set(value As Boolean)
-            _recno = value : Ajusta()
-        End Set
-    End Property
 
+    ' The last visible column fills the width (unless another already does).
     ' The data row of the current grid row (Nothing when none).
     <Browsable(False)> Public ReadOnly Property mxCurrentDataRow As DataRow
         Get
@@ -46,10 +30,10 @@ Public Class mxDataGridViewX
     Friend Sub Ajusta()
         Dim cols = Columns.Cast(Of DataGridViewColumn).ToList
         For Each c In cols.Where(Function(x) String.Equals(x.DataPropertyName, "SR_RECNO", StringComparison.OrdinalIgnoreCase))
-            c.Visible = _recno
+            c.Visible = mxShowSrRecno
         Next
         Dim vis = cols.Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList
-        If _fill AndAlso vis.Count > 0 AndAlso Not vis.Any(Function(c) c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill) Then vis.Last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        If mxLastColFill AndAlso vis.Count > 0 AndAlso Not vis.Any(Function(c) c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill) Then vis.Last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
     End Sub
 End Class
 
@@ -75,12 +59,12 @@ Public Class mxListaItens
     End Class
 
     ' Raised by the buttons and keys (Insert, Enter, Delete, Escape) with mxEvent set; the handler does the work.
-    Public Event mxIncluir(sender As Object, e As EventArgs)
-    Public Event mxAlterar(sender As Object, e As EventArgs)
-    Public Event mxExcluir(sender As Object, e As EventArgs)
-    Public Event mxConsultar(sender As Object, e As EventArgs)
-    Public Event mxConfirmar(sender As Object, e As EventArgs)
-    Public Event mxCancelar(sender As Object, e As EventArgs)
+    Public Event mxIncluir As EventHandler
+    Public Event mxAlterar As EventHandler
+    Public Event mxExcluir As EventHandler
+    Public Event mxConsultar As EventHandler
+    Public Event mxConfirmar As EventHandler
+    Public Event mxCancelar As EventHandler
 
     Public ReadOnly Property mxGrid As New mxDataGridViewX With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = Color.White, .BorderStyle = BorderStyle.None}
@@ -88,14 +72,25 @@ Public Class mxListaItens
     Public ReadOnly btItensINC As New Botao With {.Text = "&Incluir"}, btItensALT As New Botao With {.Text = "&Alterar"}, btItensEXC As New Botao With {.Text = "E&xcluir"},
                     btItensCON As New Botao With {.Text = "C&onsultar"}, btItensConfirmar As New Botao With {.Text = "Con&firmar"}, btItensCancelar As New Botao With {.Text = "&Cancelar"}
     Private ReadOnly pnBarra As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .Visible = False}
-    Private ReadOnly edPesquisa As New TextBox With {.Width = 160, .Visible = False}
     Private ReadOnly _botoes As Dictionary(Of ShowButtons, Botao)
     Private _dados As DataTable, _campos As New List(Of Object), _selecao As Boolean, _colSel As DataGridViewCheckBoxColumn
-    Private _mostra As ShowButtons() = {ShowButtons.btIncluir, ShowButtons.btAlterar, ShowButtons.btExcluir, ShowButtons.btConsultar, ShowButtons.btConfirmar, ShowButtons.btCancelar}
-    Private _consulta, _edicao, _permite, _pesquisa As Boolean, _cor As Color
+    Private _edicao As Boolean
     Public Property mxEvent As maxKeys.dbEvent
-    Public Property mxFilterAll As Boolean = True
+    Public Property mxFilterAll As Boolean
     Public Property mxTabela As String = ""
+    ' Look and behaviour, applied when the list is created and on Carregar.
+    Public Property mxShowButtons As ShowButtons() = {ShowButtons.btIncluir, ShowButtons.btAlterar, ShowButtons.btExcluir, ShowButtons.btConsultar, ShowButtons.btConfirmar, ShowButtons.btCancelar}
+    Public Property mxModoConsulta As Boolean
+    Public Property mxPermiteEdicao As Boolean ' the grid's data cells can be edited
+    Public Property mxMultSelecao As Boolean
+    Public Property mxLastColFill As Boolean
+    Public Property mxShowSrRecno As Boolean
+    Public Property mxShowToolBar As Boolean
+    Public Property mxShowPesquisa As Boolean ' kept: no search box
+    Public Property mxShowBorder As Boolean
+    Public Property mxColorButtons As Color
+    Public Property mxTitle As String = ""
+    Public Property mxTitleAlignment As StringAlignment = StringAlignment.Center
 
     Public Sub New()
         _botoes = New Dictionary(Of ShowButtons, Botao) From {{ShowButtons.btIncluir, btItensINC}, {ShowButtons.btAlterar, btItensALT}, {ShowButtons.btExcluir, btItensEXC},
@@ -106,15 +101,12 @@ Public Class mxListaItens
             AddHandler kv.Value.Click, Sub() Executa(b)
             pnBarra.Controls.Add(kv.Value)
         Next
-        pnBarra.Controls.Add(edPesquisa)
         itensPnTitle.Style.BackColor1.Color = Color.FromArgb(223, 231, 242)
-        itensPnTitle.Style.Alignment = StringAlignment.Center
         Controls.AddRange({mxGrid, pnBarra, itensPnTitle})
         AddHandler mxGrid.KeyDown, AddressOf Tecla
         AddHandler mxGrid.CurrentCellDirtyStateChanged, Sub()
                                                             If mxGrid.IsCurrentCellDirty AndAlso TypeOf mxGrid.CurrentCell Is DataGridViewCheckBoxCell Then mxGrid.CommitEdit(DataGridViewDataErrorContexts.Commit)
                                                         End Sub
-        AddHandler edPesquisa.TextChanged, Sub() Filtra()
         StateButtons(True)
     End Sub
 
@@ -128,117 +120,21 @@ Public Class mxListaItens
         End Set
     End Property
 
-    Public Property mxShowButtons As ShowButtons()
-        Get
-            Return _mostra
-        End Get
-        Set(value As ShowButtons())
-            _mostra = If(value, {}) : StateButtons(Not _edicao)
-        End Set
-    End Property
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        Aplica()
+    End Sub
 
-    Public Property mxModoConsulta As Boolean
-        Get
-            Return _consulta
-        End Get
-        Set(value As Boolean)
-            _consulta = value : StateButtons(Not _edicao) : Colunas()
-        End Set
-    End Property
-
-    ' The grid's data cells can be edited (outside consult mode).
-    Public Property mxPermiteEdicao As Boolean
-        Get
-            Return _permite
-        End Get
-        Set(value As Boolean)
-            _permite = value : Colunas()
-        End Set
-    End Property
-
-    Public Property mxMultSelecao As Boolean
-        Get
-            Return mxGrid.MultiSelect
-        End Get
-        Set(value As Boolean)
-            mxGrid.MultiSelect = value
-        End Set
-    End Property
-
-    Public Property mxLastColFill As Boolean
-        Get
-            Return mxGrid.mxLastColFill
-        End Get
-        Set(value As Boolean)
-            mxGrid.mxLastColFill = value
-        End Set
-    End Property
-
-    Public Property mxShowSrRecno As Boolean
-        Get
-            Return mxGrid.mxShowSrRecno
-        End Get
-        Set(value As Boolean)
-            mxGrid.mxShowSrRecno = value
-        End Set
-    End Property
-
-    Public Property mxShowToolBar As Boolean
-        Get
-            Return pnBarra.Visible
-        End Get
-        Set(value As Boolean)
-            pnBarra.Visible = value
-        End Set
-    End Property
-
-    Public Property mxShowPesquisa As Boolean
-        Get
-            Return _pesquisa
-        End Get
-        Set(value As Boolean)
-            _pesquisa = value : edPesquisa.Visible = value
-        End Set
-    End Property
-
-    Public Property mxShowBorder As Boolean
-        Get
-            Return BorderStyle <> BorderStyle.None
-        End Get
-        Set(value As Boolean)
-            BorderStyle = If(value, BorderStyle.FixedSingle, BorderStyle.None)
-        End Set
-    End Property
-
-    Public Property mxColorButtons As Color
-        Get
-            Return _cor
-        End Get
-        Set(value As Color)
-            _cor = value
-            For Each b In _botoes.Values
-                b.BackColor = If(value.IsEmpty, SystemColors.Control, value)
-            Next
-        End Set
-    End Property
-
-    Public Property mxTitle As String
-        Get
-            Return itensPnTitle.Text
-        End Get
-        Set(value As String)
-            itensPnTitle.Text = value : itensPnTitle.Visible = Not String.IsNullOrEmpty(value)
-        End Set
-    End Property
-
-    Public Property mxTitleAlignment As StringAlignment
-        Get
-            Return itensPnTitle.Style.Alignment
-        End Get
-        Set(value As StringAlignment)
-            itensPnTitle.Style.Alignment = value : itensPnTitle.Invalidate()
-        End Set
-    End Property
+    Private Sub Aplica()
+        mxGrid.MultiSelect = mxMultSelecao : mxGrid.mxLastColFill = mxLastColFill : mxGrid.mxShowSrRecno = mxShowSrRecno
+        pnBarra.Visible = mxShowToolBar
+        BorderStyle = If(mxShowBorder, BorderStyle.FixedSingle, BorderStyle.None)
+        For Each b In _botoes.Values
+            b.BackColor = If(mxColorButtons.IsEmpty, SystemColors.Control, mxColorButtons)
+        Next
+        itensPnTitle.Text = mxTitle : itensPnTitle.Visible = Not String.IsNullOrEmpty(mxTitle) : itensPnTitle.Style.Alignment = mxTitleAlignment
+        StateButtons(Not _edicao)
+    End Sub
 
     ' Shows dtDados (or mxDados; or, with neither, the table mxTabela) again, with the columns set by incCampo and the selection column.
     Public Sub Carregar(Optional dtDados As DataTable = Nothing, Optional lFoco As Boolean = True)
@@ -253,10 +149,10 @@ Public Class mxListaItens
                 r("SELECAO") = 0
             Next
         End If
+        Aplica()
         mxGrid.DataSource = Nothing
         mxGrid.DataSource = _dados
         Colunas()
-        Filtra()
         If lFoco Then SetFocus()
     End Sub
 
@@ -302,49 +198,30 @@ Public Class mxListaItens
         _edicao = Not lNavega
         For Each kv In _botoes
             Dim lEdita = kv.Key = ShowButtons.btConfirmar OrElse kv.Key = ShowButtons.btCancelar
-            kv.Value.Visible = _mostra.Contains(kv.Key) AndAlso (Not _consulta OrElse kv.Key = ShowButtons.btConsultar)
+            kv.Value.Visible = mxShowButtons.Contains(kv.Key) AndAlso (Not mxModoConsulta OrElse kv.Key = ShowButtons.btConsultar)
             kv.Value.Enabled = lEdita <> lNavega
         Next
     End Sub
 
     Private Sub Executa(b As ShowButtons)
-        Select Case b
-            Case ShowButtons.btIncluir
-                mxEvent = maxKeys.dbEvent.Incluir
-                If mxPermiteEdicao Then StateButtons(False)
-                RaiseEvent mxIncluir(Me, EventArgs.Empty)
-            Case ShowButtons.btAlterar
-                mxEvent = maxKeys.dbEvent.Alterar
-                If mxPermiteEdicao Then StateButtons(False)
-                RaiseEvent mxAlterar(Me, EventArgs.Empty)
-            Case ShowButtons.btExcluir
-                mxEvent = maxKeys.dbEvent.Excluir
-                RaiseEvent mxExcluir(Me, EventArgs.Empty)
-            Case ShowButtons.btConsultar
-                mxEvent = maxKeys.dbEvent.Consultar
-                RaiseEvent mxConsultar(Me, EventArgs.Empty)
-            Case ShowButtons.btConfirmar
-                mxGrid.EndEdit()
-                mxEvent = maxKeys.dbEvent.Processar
-                RaiseEvent mxConfirmar(Me, EventArgs.Empty)
-                StateButtons(True)
-            Case ShowButtons.btCancelar
-                mxGrid.CancelEdit()
-                mxEvent = maxKeys.dbEvent.Cancelar
-                RaiseEvent mxCancelar(Me, EventArgs.Empty)
-                StateButtons(True)
-        End Select
+        If b = ShowButtons.btConfirmar Then mxGrid.EndEdit()
+        If b = ShowButtons.btCancelar Then mxGrid.CancelEdit()
+        mxEvent = {maxKeys.dbEvent.Nenhum, maxKeys.dbEvent.Incluir, maxKeys.dbEvent.Alterar, maxKeys.dbEvent.Excluir, maxKeys.dbEvent.Consultar, maxKeys.dbEvent.Processar, maxKeys.dbEvent.Cancelar}(b)
+        If mxPermiteEdicao AndAlso (b = ShowButtons.btIncluir OrElse b = ShowButtons.btAlterar) Then StateButtons(False)
+        Dim ev = {Nothing, mxIncluirEvent, mxAlterarEvent, mxExcluirEvent, mxConsultarEvent, mxConfirmarEvent, mxCancelarEvent}(b)
+        ev?.Invoke(Me, EventArgs.Empty)
+        If b >= ShowButtons.btConfirmar Then StateButtons(True)
     End Sub
 
     Private Sub Tecla(sender As Object, e As KeyEventArgs)
         Dim b = ShowButtons.None
         Select Case e.KeyCode
             Case Keys.Insert : b = ShowButtons.btIncluir
-            Case Keys.Enter : b = If(_mostra.Contains(ShowButtons.btAlterar) AndAlso Not _consulta, ShowButtons.btAlterar, ShowButtons.btConsultar)
+            Case Keys.Enter : b = If(mxShowButtons.Contains(ShowButtons.btAlterar) AndAlso Not mxModoConsulta, ShowButtons.btAlterar, ShowButtons.btConsultar)
             Case Keys.Delete : b = ShowButtons.btExcluir
             Case Keys.Escape : If _edicao Then b = ShowButtons.btCancelar
         End Select
-        If b = ShowButtons.None OrElse Not _mostra.Contains(b) OrElse Not _botoes(b).Enabled OrElse (_consulta AndAlso b <> ShowButtons.btConsultar) Then Return
+        If b = ShowButtons.None OrElse Not mxShowButtons.Contains(b) OrElse Not _botoes(b).Enabled OrElse (mxModoConsulta AndAlso b <> ShowButtons.btConsultar) Then Return
         e.Handled = True
         Executa(b)
     End Sub
@@ -355,22 +232,22 @@ Public Class mxListaItens
         Dim dados = mxGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.IsDataBound).ToList
         For Each c In dados
             If c.Name = c.Name.ToLower Then c.Name = c.Name.ToUpper
-            c.ReadOnly = c IsNot _colSel AndAlso (_consulta OrElse Not _permite OrElse String.Equals(c.DataPropertyName, "SR_RECNO", StringComparison.OrdinalIgnoreCase))
+            c.ReadOnly = c IsNot _colSel AndAlso (mxModoConsulta OrElse Not mxPermiteEdicao OrElse String.Equals(c.DataPropertyName, "SR_RECNO", StringComparison.OrdinalIgnoreCase))
             If _campos.Count > 0 AndAlso c IsNot _colSel Then c.Visible = False
         Next
         Dim n = If(_colSel IsNot Nothing, 1, 0)
         For Each p In _campos
-            Dim c = dados.FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, Texto(Membro(p, "mxCampo")), StringComparison.OrdinalIgnoreCase))
+            Dim m = Function(cNome As String) Membro(p, cNome), num = Function(cNome As String) Numero(Membro(p, cNome))
+            Dim c = dados.FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, Texto(m("mxCampo")), StringComparison.OrdinalIgnoreCase))
             If c Is Nothing Then Continue For
-            Dim v = Membro(p, "mxVisible")
-            c.Visible = v Is Nothing OrElse CBool(v)
-            c.HeaderText = If(Texto(Membro(p, "mxTitulo")), c.HeaderText)
-            If Numero(Membro(p, "mxWidth")) > 0 Then c.Width = Numero(Membro(p, "mxWidth"))
-            If Numero(Membro(p, "mxMinimumWidth")) > 0 Then c.MinimumWidth = Numero(Membro(p, "mxMinimumWidth"))
-            If Numero(Membro(p, "mxAlinhamento")) > 0 Then c.DefaultCellStyle.Alignment = CType(Numero(Membro(p, "mxAlinhamento")), DataGridViewContentAlignment)
-            If Numero(Membro(p, "mxSizeMode")) > 0 Then c.AutoSizeMode = CType(Numero(Membro(p, "mxSizeMode")), DataGridViewAutoSizeColumnMode)
-            If Texto(Membro(p, "mxMascara")) <> "" Then c.DefaultCellStyle.Format = Texto(Membro(p, "mxMascara"))
-            If TypeOf Membro(p, "mxBackColorCell") Is Color AndAlso Not CType(Membro(p, "mxBackColorCell"), Color).IsEmpty Then c.DefaultCellStyle.BackColor = CType(Membro(p, "mxBackColorCell"), Color)
+            c.Visible = m("mxVisible") Is Nothing OrElse CBool(m("mxVisible"))
+            c.HeaderText = If(Texto(m("mxTitulo")), c.HeaderText)
+            If num("mxWidth") > 0 Then c.Width = num("mxWidth")
+            If num("mxMinimumWidth") > 0 Then c.MinimumWidth = num("mxMinimumWidth")
+            If num("mxAlinhamento") > 0 Then c.DefaultCellStyle.Alignment = CType(num("mxAlinhamento"), DataGridViewContentAlignment)
+            If num("mxSizeMode") > 0 Then c.AutoSizeMode = CType(num("mxSizeMode"), DataGridViewAutoSizeColumnMode)
+            If Texto(m("mxMascara")) <> "" Then c.DefaultCellStyle.Format = Texto(m("mxMascara"))
+            If TypeOf m("mxBackColorCell") Is Color AndAlso Not CType(m("mxBackColorCell"), Color).IsEmpty Then c.DefaultCellStyle.BackColor = CType(m("mxBackColorCell"), Color)
             c.DisplayIndex = Math.Min(n, mxGrid.Columns.Count - 1) : n += 1
         Next
         mxGrid.Ajusta()
@@ -412,16 +289,6 @@ Public Class mxListaItens
         If TypeOf v Is String Then Return {"S", "1", "T"}.Contains(CStr(v).Trim.ToUpper)
         Return Convert.ToDecimal(v) <> 0
     End Function
-
-    ' Filters the rows shown by the search text (all text of the row, or the current column's when not mxFilterAll).
-    Private Sub Filtra()
-        If _dados Is Nothing OrElse Not _pesquisa Then Return
-        Dim t = edPesquisa.Text.Trim.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]")
-        Dim cols = _dados.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)
-        Dim atual = mxGrid.CurrentCell?.OwningColumn?.DataPropertyName
-        If Not mxFilterAll AndAlso Not String.IsNullOrEmpty(atual) Then cols = {atual}
-        _dados.DefaultView.RowFilter = If(t = "", "", String.Join(" OR ", cols.Select(Function(c) $"CONVERT([{c}], 'System.String') LIKE '%{t}%'")))
-    End Sub
 
     Private Shared Function Membro(o As Object, cNome As String) As Object
         If o Is Nothing Then Return Nothing

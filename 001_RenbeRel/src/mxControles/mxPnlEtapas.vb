@@ -11,8 +11,22 @@ Public Class mxPnlEtapas
     Public ReadOnly Property mxBtCancelar As New ButtonX With {.Name = "btCancelar", .Text = "&Cancelar", .Width = 100}
     Private ReadOnly btAux1 As New ButtonX With {.Name = "btAuxiliar", .Width = 100}, btAux2 As New ButtonX With {.Width = 100}, btAux3 As New ButtonX With {.Width = 100}
     Private ReadOnly pnBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 32, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(0, 3, 0, 0)}
-    Private _tab As TabControl, _etapa As Integer = 1, _total As Integer = 1, _titulos As String() = {}, _cores As Color() = {}, _corPainel As Color = Color.FromArgb(230, 238, 246)
-    Private _paineis As Boolean = True, _corPadrao As Boolean = True
+    Private _tab As TabControl, _etapa As Integer = 1, _total As Integer = 1
+    Public Property mxTitulos As String() = {}
+    Public Property mxCoresEtapas As Color() = {}
+    Public Property mxCorPainel As Color = Color.FromArgb(230, 238, 246)
+    ' Steps drawn with the standard blue (True) or mxCoresEtapas; mxShowPaineis shows the steps header.
+    Public Property mxUsaCorPadrao As Boolean = True
+    Public Property mxShowPaineis As Boolean = True
+    ' The buttons' texts and font icons, applied when the panel is created.
+    Public Property mxBtCancelarText As String = "&Cancelar"
+    Public Property mxBtAuxiliarText As String = ""
+    Public Property mxBtAuxiliar2Text As String = ""
+    Public Property mxBtAuxiliar3Text As String = ""
+    Public Property mxBtCancelarIcon As Char
+    Public Property mxBtAuxiliarIcon As Char
+    Public Property mxBtAuxiliar2Icon As Char
+    Public Property mxBtAuxiliar3Icon As Char
     ' Per auxiliary button: the step where it shows (0: never) and whether the step rules its visibility / enabled state.
     Public Property mxBtAuxiliarEtapa As Integer
     Public Property mxBtAuxiliar2Etapa As Integer
@@ -78,125 +92,18 @@ Public Class mxPnlEtapas
         _etapa = _tab.SelectedTabIndex + 1 : Invalidate()
     End Sub
 
-    Public Property mxTitulos As String()
-        Get
-            Return _titulos
-        End Get
-        Set(value As String())
-            _titulos = If(value, {}) : Invalidate()
-        End Set
-    End Property
-
-    Public Property mxCoresEtapas As Color()
-        Get
-            Return _cores
-        End Get
-        Set(value As Color())
-            _cores = If(value, {}) : Invalidate()
-        End Set
-    End Property
-
-    Public Property mxCorPainel As Color
-        Get
-            Return _corPainel
-        End Get
-        Set(value As Color)
-            _corPainel = value : pnBotoes.BackColor = value : Invalidate()
-        End Set
-    End Property
-
     ' Steps drawn with the standard blue (True) or mxCoresEtapas.
-    Public Property mxUsaCorPadrao As Boolean
-        Get
-            Return _corPadrao
-        End Get
-        Set(value As Boolean)
-            _corPadrao = value : Invalidate()
-        End Set
-    End Property
-
     ' The steps header shown.
-    Public Property mxShowPaineis As Boolean
-        Get
-            Return _paineis
-        End Get
-        Set(value As Boolean)
-            _paineis = value : Invalidate()
-        End Set
-    End Property
-
-    Public Property mxBtCancelarText As String
-        Get
-            Return mxBtCancelar.Text
-        End Get
-        Set(value As String)
-            mxBtCancelar.Text = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliarText As String
-        Get
-            Return btAux1.Text
-        End Get
-        Set(value As String)
-            btAux1.Text = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliar2Text As String
-        Get
-            Return btAux2.Text
-        End Get
-        Set(value As String)
-            btAux2.Text = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliar3Text As String
-        Get
-            Return btAux3.Text
-        End Get
-        Set(value As String)
-            btAux3.Text = value
-        End Set
-    End Property
-
     ' The buttons' font icons (kept as their symbol).
-    Public Property mxBtCancelarIcon As Char
-        Get
-            Return If(mxBtCancelar.Symbol, " ").FirstOrDefault
-        End Get
-        Set(value As Char)
-            mxBtCancelar.Symbol = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliarIcon As Char
-        Get
-            Return If(btAux1.Symbol, " ").FirstOrDefault
-        End Get
-        Set(value As Char)
-            btAux1.Symbol = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliar2Icon As Char
-        Get
-            Return If(btAux2.Symbol, " ").FirstOrDefault
-        End Get
-        Set(value As Char)
-            btAux2.Symbol = value
-        End Set
-    End Property
-
-    Public Property mxBtAuxiliar3Icon As Char
-        Get
-            Return If(btAux3.Symbol, " ").FirstOrDefault
-        End Get
-        Set(value As Char)
-            btAux3.Symbol = value
-        End Set
-    End Property
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        pnBotoes.BackColor = mxCorPainel
+        For Each b In {Tuple.Create(mxBtCancelar, mxBtCancelarText, mxBtCancelarIcon), Tuple.Create(btAux1, mxBtAuxiliarText, mxBtAuxiliarIcon),
+                       Tuple.Create(btAux2, mxBtAuxiliar2Text, mxBtAuxiliar2Icon), Tuple.Create(btAux3, mxBtAuxiliar3Text, mxBtAuxiliar3Icon)}
+            b.Item1.Text = b.Item2 : b.Item1.Symbol = If(b.Item3 = Nothing, Nothing, CStr(b.Item3))
+        Next
+        Estado(_etapa)
+    End Sub
 
     ' The buttons for step n: return from the 2nd on, advance up to the last but one, each auxiliary on its step.
     Private Sub Estado(n As Integer)
@@ -212,18 +119,18 @@ Public Class mxPnlEtapas
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
-        If Not _paineis OrElse _total < 1 Then Return
+        If Not mxShowPaineis OrElse _total < 1 Then Return
         Dim g = e.Graphics, h = 40, w = (Width - 8) \ _total
-        Using fundo As New SolidBrush(_corPainel)
+        Using fundo As New SolidBrush(mxCorPainel)
             g.FillRectangle(fundo, 0, 0, Width, h - 6)
         End Using
         For i = 1 To _total
-            Dim cor = If(i > _etapa, Color.Silver, If(Not _corPadrao AndAlso _cores.Length >= i, _cores(i - 1), Color.FromArgb(54, 102, 219)))
+            Dim cor = If(i > _etapa, Color.Silver, If(Not mxUsaCorPadrao AndAlso mxCoresEtapas.Length >= i, mxCoresEtapas(i - 1), Color.FromArgb(54, 102, 219)))
             Dim r As New Rectangle(4 + (i - 1) * w, 4, 26, 26)
             Using b As New SolidBrush(cor), f As New Font(Font, FontStyle.Bold)
                 g.FillEllipse(b, r)
                 TextRenderer.DrawText(g, i.ToString, f, r, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-                Dim titulo = If(_titulos.Length >= i, _titulos(i - 1), "")
+                Dim titulo = If(mxTitulos.Length >= i, mxTitulos(i - 1), "")
                 TextRenderer.DrawText(g, titulo, If(i = _etapa, f, Font), New Rectangle(r.Right + 4, 4, w - 34, 26), If(i > _etapa, Color.Gray, cor),
                                       TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
             End Using
