@@ -161,7 +161,7 @@ Public Class mxEditCodigo
     ' Looks the code up (its value as @p0, with mxFiltroLista): shows its description, or clears it; lErro shows "Código não cadastrado.".
     Private Sub Busca(lErro As Boolean)
         _linha = Nothing
-        If lErro Then SetErro("")
+        If lErro OrElse mxMsgError = "Código não cadastrado." Then SetErro("")
         If Not mxCodigoRelacionado OrElse String.IsNullOrEmpty(mxModuloRelacionado) Then Return
         If Vazio() Then lb.Text = "" : Return
         Dim cErro As String = Nothing

@@ -104,9 +104,6 @@ Public Class mxListaItens
         itensPnTitle.Style.BackColor1.Color = Color.FromArgb(223, 231, 242)
         Controls.AddRange({mxGrid, pnBarra, itensPnTitle})
         AddHandler mxGrid.KeyDown, AddressOf Tecla
-        AddHandler mxGrid.CurrentCellDirtyStateChanged, Sub()
-                                                            If mxGrid.IsCurrentCellDirty AndAlso TypeOf mxGrid.CurrentCell Is DataGridViewCheckBoxCell Then mxGrid.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                                                        End Sub
         StateButtons(True)
     End Sub
 
@@ -153,6 +150,7 @@ Public Class mxListaItens
         mxGrid.DataSource = Nothing
         mxGrid.DataSource = _dados
         Colunas()
+        Sincroniza()
         If lFoco Then SetFocus()
     End Sub
 
@@ -183,6 +181,7 @@ Public Class mxListaItens
         If r Is Nothing OrElse Not r.Table.Columns.Contains("SELECAO") Then Return
         mxGrid.EndEdit()
         r("SELECAO") = ValorSel(r.Table, Not Marcado(r("SELECAO")))
+        Sincroniza()
     End Sub
 
     Public Sub SetFocus()
@@ -253,18 +252,25 @@ Public Class mxListaItens
         mxGrid.Ajusta()
     End Sub
 
+    ' The selection column: an unbound check box copied from the row's SELECAO (Mono does not map TrueValue for numbers), toggled by a click.
     Private Sub ColunaSelecao()
-        Dim dc = _dados.Columns("SELECAO")
         For Each c In mxGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x IsNot _colSel AndAlso String.Equals(x.DataPropertyName, "SELECAO", StringComparison.OrdinalIgnoreCase)).ToList
             mxGrid.Columns.Remove(c)
         Next
-        If _colSel Is Nothing Then
-            _colSel = New DataGridViewCheckBoxColumn With {.Name = "SELECAO", .HeaderText = "", .Width = 30, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None}
-            mxGrid.Columns.Insert(0, _colSel)
-        End If
-        _colSel.DataPropertyName = dc.ColumnName
-        _colSel.TrueValue = ValorSel(_dados, True) : _colSel.FalseValue = ValorSel(_dados, False)
-        _colSel.DisplayIndex = 0 : _colSel.ReadOnly = False
+        If _colSel IsNot Nothing Then Return
+        _colSel = New DataGridViewCheckBoxColumn With {.Name = "SELECAO", .HeaderText = "", .Width = 30, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None, .ReadOnly = True}
+        mxGrid.Columns.Insert(0, _colSel)
+        AddHandler mxGrid.DataBindingComplete, Sub() Sincroniza()
+        AddHandler mxGrid.CellClick, Sub(s, e)
+                                         If e.RowIndex >= 0 AndAlso e.ColumnIndex = _colSel.Index Then CurrentRowMarcaDesmarcaSelecao()
+                                     End Sub
+    End Sub
+
+    Private Sub Sincroniza()
+        If _colSel Is Nothing OrElse _colSel.DataGridView Is Nothing Then Return
+        For Each r As DataGridViewRow In mxGrid.Rows
+            r.Cells(_colSel.Index).Value = Marcado(TryCast(r.DataBoundItem, DataRowView)?("SELECAO"))
+        Next
     End Sub
 
     ' Marks (1), unmarks (0) or inverts (-1) the rows shown.
@@ -274,6 +280,7 @@ Public Class mxListaItens
         For Each r As DataRowView In _dados.DefaultView
             r("SELECAO") = ValorSel(_dados, If(n < 0, Not Marcado(r("SELECAO")), n = 1))
         Next
+        Sincroniza()
     End Sub
 
     Private Shared Function ValorSel(dt As DataTable, lMarca As Boolean) As Object

@@ -10,7 +10,7 @@ Public Class mxPnlEtapas
     Public ReadOnly Property mxBtAvancar As New ButtonX With {.Text = "&Avançar >", .Width = 100}
     Public ReadOnly Property mxBtCancelar As New ButtonX With {.Name = "btCancelar", .Text = "&Cancelar", .Width = 100}
     Private ReadOnly btAux1 As New ButtonX With {.Name = "btAuxiliar", .Width = 100}, btAux2 As New ButtonX With {.Width = 100}, btAux3 As New ButtonX With {.Width = 100}
-    Private ReadOnly pnBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 32, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(0, 3, 0, 0)}
+    Private ReadOnly pnBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 32, .FlowDirection = FlowDirection.RightToLeft, .WrapContents = False, .Padding = New Padding(0, 3, 0, 0)}
     Private _tab As TabControl, _etapa As Integer = 1, _total As Integer = 1
     Public Property mxTitulos As String() = {}
     Public Property mxCoresEtapas As Color() = {}
