@@ -258,7 +258,7 @@ Friend Module mxBusca
     ' The first column of dt among the names given, or "".
     Function Existe(dt As DataTable, ParamArray aNomes() As String) As String
         For Each c In aNomes
-            If c <> "" AndAlso dt IsNot Nothing AndAlso dt.Columns.Contains(c) Then Return c
+            If c <> "" AndAlso dt IsNot Nothing AndAlso dt.Columns.Contains(c) Then Return dt.Columns(c).ColumnName
         Next
         Return ""
     End Function

@@ -312,6 +312,7 @@ Friend Class mxPicker
     Friend ReadOnly pnIntervalo As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .Visible = False}
     Friend ReadOnly edDe As New TextBox With {.Width = 90}, edAte As New TextBox With {.Width = 90}
     Private ReadOnly cTabela, cChave, cDescricao, cFiltro, cOrdem As String, lMulti As Boolean
+    Private _des As String
     Public ReadOnly Marcados As New List(Of Object)
     Public Valor As Object
 
@@ -333,6 +334,7 @@ Friend Class mxPicker
                                        End Sub
         AddHandler gr.CurrentCellDirtyStateChanged, Sub() If gr.IsCurrentCellDirty Then gr.CommitEdit(DataGridViewDataErrorContexts.Commit)
         AddHandler gr.CellValueChanged, AddressOf Marca
+        AddHandler gr.DataBindingComplete, Sub() Colunas()
         AddHandler edBusca.KeyDown, Sub(s, e)
                                         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True : Carrega()
                                         If e.KeyCode = Keys.Down Then gr.Focus()
@@ -357,12 +359,15 @@ Friend Class mxPicker
         For Each r As DataRow In dt.Rows
             r("SEL") = Marcados.Any(Function(m) Convert.ToString(m) = Convert.ToString(r(1)))
         Next
-        gr.DataSource = dt
+        _des = cDes : gr.DataSource = dt
+    End Sub
+
+    Private Sub Colunas()
         For Each c As DataGridViewColumn In gr.Columns
-            c.ReadOnly = c.Index > 0 : c.Visible = (c.Index = 0 AndAlso lMulti) OrElse c.Index = 1 OrElse c.DataPropertyName = cDes
+            c.ReadOnly = c.Index > 0 : c.Visible = (c.Index = 0 AndAlso lMulti) OrElse c.Index = 1 OrElse c.DataPropertyName = _des
             c.HeaderText = {"", "Código", "Descrição"}(Math.Min(c.Index, 2))
         Next
-        gr.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.None : gr.Columns(0).Width = 30
+        If gr.Columns.Count > 0 Then gr.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.None : gr.Columns(0).Width = 30
     End Sub
 
     Private Sub Marca(sender As Object, e As DataGridViewCellEventArgs)
