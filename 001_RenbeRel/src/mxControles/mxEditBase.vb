@@ -86,13 +86,13 @@ Public Class mxEditBase
         Invalidate()
     End Sub
 
-    <Browsable(False)> Public ReadOnly Property mxError As Boolean
+    Public ReadOnly Property mxError As Boolean
         Get
             Return _msg <> ""
         End Get
     End Property
 
-    <Browsable(False)> Public ReadOnly Property mxMsgError As String
+    Public ReadOnly Property mxMsgError As String
         Get
             Return _msg
         End Get
@@ -117,10 +117,6 @@ Public Class mxEditBase
 
     Protected Shared Function Opaca(c As Color, padrao As Color) As Color
         Return If(c.IsEmpty OrElse c.A < 255, padrao, c)
-    End Function
-
-    Protected Shared Function Texto(v As Object) As String
-        Return If(v Is Nothing OrElse IsDBNull(v), "", Convert.ToString(v))
     End Function
 
     ' Raises mxValueChanged when mxValue differs from the last value told.
@@ -228,6 +224,10 @@ End Class
 
 ' Database helpers of the code boxes: full column names and queries that never throw.
 Friend Module mxBusca
+    Function Texto(v As Object) As String
+        Return If(v Is Nothing OrElse IsDBNull(v), "", Convert.ToString(v))
+    End Function
+
     ' "CFIDESALB" stays, "DESALB" becomes CFIDESALB, "DES" becomes CFIDES plus the module.
     Function Coluna(cCampo As String, cModulo As String) As String
         If String.IsNullOrWhiteSpace(cCampo) Then Return ""

@@ -1,5 +1,5 @@
-' Check boxes: a list of check (or radio) boxes, mxText one "S"/"N" per item (mxEditCheckBox); and an on/off switch whose mxValue is ValueTrue or "N" (mxEditSwitchButton).
-Imports System.ComponentModel
+' Check boxes: a list of check boxes, mxText one "S"/"N" per item (mxEditCheckBox); and an on/off switch whose mxValue is ValueTrue or "N" (mxEditSwitchButton).
+Imports DevComponents.DotNetBar
 
 Public Class mxEditCheckBox
     Inherits mxEditBase
@@ -13,8 +13,8 @@ Public Class mxEditCheckBox
     Private ReadOnly pn As New FlowLayoutPanel With {.WrapContents = False, .FlowDirection = FlowDirection.TopDown, .BackColor = Color.Transparent}
     Private _itens As mxCheckBoxItem() = {}
     Public Property mxLines As String()
-    Public Property mxCheckBoxStyle As DevComponents.DotNetBar.eCheckBoxStyle
-    Public Property mxLayout As DevComponents.DotNetBar.eOrientation = DevComponents.DotNetBar.eOrientation.Vertical
+    Public Property mxCheckBoxStyle As eCheckBoxStyle ' kept: the items are check boxes
+    Public Property mxLayout As eOrientation = eOrientation.Vertical
     ' Smaller font for the items.
     Public Property mxTamanhoReduzido As Boolean
 
@@ -31,18 +31,15 @@ Public Class mxEditCheckBox
         End Set
     End Property
 
-    ' Smaller font for the items.
     Private Sub Monta()
         pn.Controls.Clear()
         For Each it In _itens
             Dim item = it
-            Dim c As ButtonBase = If(mxCheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton, CType(New RadioButton With {.Checked = it.Marcado}, ButtonBase), New CheckBox With {.Checked = it.Marcado})
-            c.Text = it.Descricao : c.Enabled = it.Ativo : c.AutoSize = True
-            Dim h As EventHandler = Sub(s, e)
-                                        item.Marcado = CBool(CType(s, Object).Checked)
-                                        Notifica()
-                                    End Sub
-            If TypeOf c Is CheckBox Then AddHandler CType(c, CheckBox).CheckedChanged, h Else AddHandler CType(c, RadioButton).CheckedChanged, h
+            Dim c As New CheckBox With {.Checked = it.Marcado, .Text = it.Descricao, .Enabled = it.Ativo, .AutoSize = True}
+            AddHandler c.CheckedChanged, Sub(s, e)
+                                             item.Marcado = c.Checked
+                                             Notifica()
+                                         End Sub
             pn.Controls.Add(c)
         Next
         Aplica()
@@ -55,7 +52,7 @@ Public Class mxEditCheckBox
         Set(value As String)
             For i = 0 To _itens.Length - 1
                 _itens(i).Marcado = If(value, "").Length > i AndAlso value(i) = "S"c
-                If i < pn.Controls.Count Then CType(pn.Controls(i), Object).Checked = _itens(i).Marcado
+                If i < pn.Controls.Count Then CType(pn.Controls(i), CheckBox).Checked = _itens(i).Marcado
             Next
             Notifica()
         End Set
@@ -64,9 +61,9 @@ Public Class mxEditCheckBox
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
         pn.Enabled = True : pn.BackColor = Color.Transparent
-        pn.FlowDirection = If(mxLayout = DevComponents.DotNetBar.eOrientation.Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
+        pn.FlowDirection = If(mxLayout = eOrientation.Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
         For Each c As Control In pn.Controls
-            CType(c, Object).AutoCheck = Not mxReadOnly
+            CType(c, CheckBox).AutoCheck = Not mxReadOnly
             c.Font = If(mxTamanhoReduzido, New Font(Font.FontFamily, Font.Size - 1.5F), Font)
         Next
     End Sub
@@ -77,7 +74,7 @@ Public Class mxEditSwitchButton
     Inherits mxEditBase
 
     Private ReadOnly ck As New CheckBox With {.Appearance = Appearance.Button, .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleCenter}
-    Public ReadOnly Property BackgroundStyle As New DevComponents.DotNetBar.ElementStyle
+    Public ReadOnly Property BackgroundStyle As New ElementStyle
     Public Property BorderColor As Color = Color.LightGray
     Public Property OffBackColor As Color = Color.DarkRed
     Public Property OffText As String = "Não"
@@ -87,7 +84,7 @@ Public Class mxEditSwitchButton
     Public Property OnTextColor As Color = Color.White
     Public Property SwitchBackColor As Color = Color.WhiteSmoke
     Public Property SwitchBorderColor As Color = Color.Silver
-    Public Property Style As DevComponents.DotNetBar.eDotNetBarStyle
+    Public Property Style As eDotNetBarStyle
     Public Property ValueTrue As Object = "S"
 
     Public Sub New()

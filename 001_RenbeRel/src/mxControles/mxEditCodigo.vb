@@ -1,5 +1,7 @@
 ' Code boxes: a code looked up in its module's table MX<module>CFI (mxEditCodigo) or a filter of codes, range or picked list (mxEditCodigo_V2); and their picker.
 Imports System.ComponentModel
+Imports DevComponents.DotNetBar
+Imports maxUtilitarios.Componentes.BancoDados
 
 Public Class mxEditCodigo
     Inherits mxEditBase
@@ -28,7 +30,7 @@ Public Class mxEditCodigo
     Public Property mxDescricaoBackColor As Color = Color.Transparent
     Public Property mxDescricaoForeColor As Color = Color.Empty
     Public Property mxDescricaoFont As Font
-    Public Property mxDescricaoBorderStyle As DevComponents.DotNetBar.eStyleBorderType
+    Public Property mxDescricaoBorderStyle As eStyleBorderType
     Public Property mxModuloRelacionado As String = ""
     Public Property mxDescricaoCampo As String = ""
     Public Property mxCampoRetornoLista As String
@@ -41,7 +43,7 @@ Public Class mxEditCodigo
     Public Property mxOwner As Control
     Public Property mxGridRelacionado As DataGridView
     Public Property mxDescricaoAux As String
-    Public Property mxDescricaoColorScheme As DevComponents.DotNetBar.eColorSchemePart
+    Public Property mxDescricaoColorScheme As eColorSchemePart
     Public Property mxDescricaoBorderColor As Color
 
     Public Sub New()
@@ -138,7 +140,7 @@ Public Class mxEditCodigo
         lb.Visible = mxDescricaoVisible : lb.BackColor = mxDescricaoBackColor
         lb.ForeColor = If(mxDescricaoForeColor.IsEmpty, ForeColor, mxDescricaoForeColor)
         If mxDescricaoFont IsNot Nothing Then lb.Font = mxDescricaoFont
-        lb.BorderStyle = If(mxDescricaoBorderStyle = DevComponents.DotNetBar.eStyleBorderType.None, BorderStyle.None, BorderStyle.FixedSingle)
+        lb.BorderStyle = If(mxDescricaoBorderStyle = eStyleBorderType.None, BorderStyle.None, BorderStyle.FixedSingle)
     End Sub
 
     Protected Overrides Sub Formata()
@@ -165,7 +167,7 @@ Public Class mxEditCodigo
         If Not mxCodigoRelacionado OrElse String.IsNullOrEmpty(mxModuloRelacionado) Then Return
         If Vazio() Then lb.Text = "" : Return
         Dim cErro As String = Nothing
-        Dim dt = Consulta(cErro, $"SELECT * FROM {maxUtilitarios.Componentes.BancoDados.maxConexao.mxTabela(mxModuloRelacionado)} WHERE {Chave} = @p0{E(mxFiltroLista)} LIMIT 1", mxValue)
+        Dim dt = Consulta(cErro, $"SELECT * FROM {maxConexao.mxTabela(mxModuloRelacionado)} WHERE {Chave} = @p0{E(mxFiltroLista)} LIMIT 1", mxValue)
         If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then _linha = dt.Rows(0)
         Dim c = Existe(_linha?.Table, Coluna(mxDescricaoCampo, mxModuloRelacionado), "CFIDES" & mxModuloRelacionado, "CFINOM" & mxModuloRelacionado)
         lb.Text = If(c = "", "", Texto(_linha(c)).Trim)
@@ -317,7 +319,7 @@ Friend Class mxPicker
     Public Valor As Object
 
     Public Sub New(cMod As String, cCol As String, cDes As String, cFil As String, cOrd As String, lVarios As Boolean)
-        cTabela = maxUtilitarios.Componentes.BancoDados.maxConexao.mxTabela(cMod) : cChave = cCol : cFiltro = cFil : cOrdem = cOrd : lMulti = lVarios
+        cTabela = maxConexao.mxTabela(cMod) : cChave = cCol : cFiltro = cFil : cOrdem = cOrd : lMulti = lVarios
         cDescricao = If(cDes, "")
         If cDescricao = "" Then cDescricao = "CFIDES" & cMod
         Text = "Selecione - " & cTabela

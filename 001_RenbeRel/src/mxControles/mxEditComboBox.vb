@@ -177,7 +177,7 @@ Public Class mxEditComboBox
             Return cb.DataSource
         End Get
         Set(value As Object)
-            cb.Sorted = False : cb.Items.Clear() : cb.DataSource = value
+            cb.DataSource = Nothing : cb.Items.Clear() : cb.Sorted = False : cb.DataSource = value
         End Set
     End Property
 

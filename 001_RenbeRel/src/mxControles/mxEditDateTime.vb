@@ -146,18 +146,8 @@ Public Class mxEditDate_V2
         bt.Enabled = Not mxReadOnly : bt.Visible = mxExibeButton
     End Sub
 
+    ' The button asks for the period as text ("01/01/2024|31/01/2024").
     Private Sub Personaliza()
-        If mxReadOnly Then Return
-        Using f As New Form With {.Text = "Período", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
-                                  .ClientSize = New Size(262, 70), .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
-            Dim d1 As New mxEditDateTime With {.Location = New Point(8, 8), .Size = New Size(118, 22), .mxValue = _ini},
-                d2 As New mxEditDateTime With {.Location = New Point(136, 8), .Size = New Size(118, 22), .mxValue = _fim},
-                ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(94, 40)}
-            f.Controls.AddRange({d1, d2, ok}) : f.AcceptButton = ok
-            If f.ShowDialog(FindForm) <> DialogResult.OK OrElse d1.mxValue Is Nothing OrElse d2.mxValue Is Nothing Then Return
-            _ini = CDate(d1.mxValue) : _fim = CDate(d2.mxValue)
-        End Using
-        If cb.SelectedIndex <> Personalizado Then cb.SelectedIndex = Personalizado
-        Notifica() : ConfirmaUsuario()
+        If Not mxReadOnly Then mxText = InputBox("Período (dd/mm/aaaa|dd/mm/aaaa):", "Período", mxText) : ConfirmaUsuario()
     End Sub
 End Class

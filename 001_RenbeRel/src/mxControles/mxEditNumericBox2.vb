@@ -87,17 +87,9 @@ Public Class mxEditNumericBox2
     End Sub
 
     Private Shared Function Numero(v As Object) As Decimal
-        If v Is Nothing OrElse IsDBNull(v) Then Return 0
-        If TypeOf v Is String Then
-            Dim n As Decimal
-            Dim s = CStr(v).Replace(CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "").Replace("%", "").Trim
-            Return If(Decimal.TryParse(s, NumberStyles.Number, CultureInfo.CurrentCulture, n), n, 0D)
-        End If
-        Try
-            Return Convert.ToDecimal(v)
-        Catch
-            Return 0
-        End Try
+        Dim n As Decimal
+        If TypeOf v Is String OrElse Not Decimal.TryParse(Convert.ToString(v, CultureInfo.CurrentCulture), n) Then Decimal.TryParse(Texto(v).Replace("%", ""), NumberStyles.Currency, CultureInfo.CurrentCulture, n)
+        Return n
     End Function
 
     Private Function Ajusta(n As Decimal) As Decimal

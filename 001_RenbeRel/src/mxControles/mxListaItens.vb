@@ -1,5 +1,6 @@
 ' Grids: the program's grid (mxDataGridViewX) and the list of items (mxListaItens): title, tool bar, grid bound to mxDados, selection column with a mark/unmark menu, and an event per action.
 Imports System.ComponentModel
+Imports DevComponents.DotNetBar
 Imports maxUtilitarios.Extensoes
 
 Public Class mxDataGridViewX
@@ -52,7 +53,7 @@ Public Class mxListaItens
 
     ' A tool bar button whose PerformClick also works while the bar is hidden.
     Public Class Botao
-        Inherits DevComponents.DotNetBar.ButtonX
+        Inherits ButtonX
         Public Shadows Sub PerformClick()
             OnClick(EventArgs.Empty)
         End Sub
@@ -68,7 +69,7 @@ Public Class mxListaItens
 
     Public ReadOnly Property mxGrid As New mxDataGridViewX With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = Color.White, .BorderStyle = BorderStyle.None}
-    Public ReadOnly Property itensPnTitle As New DevComponents.DotNetBar.PanelEx With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
+    Public ReadOnly Property itensPnTitle As New PanelEx With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
     Public ReadOnly btItensINC As New Botao With {.Text = "&Incluir"}, btItensALT As New Botao With {.Text = "&Alterar"}, btItensEXC As New Botao With {.Text = "E&xcluir"},
                     btItensCON As New Botao With {.Text = "C&onsultar"}, btItensConfirmar As New Botao With {.Text = "Con&firmar"}, btItensCancelar As New Botao With {.Text = "&Cancelar"}
     Private ReadOnly pnBarra As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True, .Visible = False}
@@ -240,7 +241,7 @@ Public Class mxListaItens
             Dim c = dados.FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, Texto(m("mxCampo")), StringComparison.OrdinalIgnoreCase))
             If c Is Nothing Then Continue For
             c.Visible = m("mxVisible") Is Nothing OrElse CBool(m("mxVisible"))
-            c.HeaderText = If(Texto(m("mxTitulo")), c.HeaderText)
+            If m("mxTitulo") IsNot Nothing Then c.HeaderText = Texto(m("mxTitulo"))
             If num("mxWidth") > 0 Then c.Width = num("mxWidth")
             If num("mxMinimumWidth") > 0 Then c.MinimumWidth = num("mxMinimumWidth")
             If num("mxAlinhamento") > 0 Then c.DefaultCellStyle.Alignment = CType(num("mxAlinhamento"), DataGridViewContentAlignment)
@@ -302,10 +303,6 @@ Public Class mxListaItens
         Dim p = o.GetType.GetProperty(cNome)
         If p IsNot Nothing Then Return p.GetValue(o)
         Return o.GetType.GetField(cNome)?.GetValue(o)
-    End Function
-
-    Private Shared Function Texto(v As Object) As String
-        Return If(v Is Nothing OrElse IsDBNull(v), Nothing, Convert.ToString(v))
     End Function
 
     Private Shared Function Numero(v As Object) As Integer

@@ -1,5 +1,4 @@
 ' Steps panel of a wizard: the numbered steps with their titles on top, the buttons (return, advance, auxiliaries, cancel) below; the steps are the tabs of mxAddTabCtrl.
-Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 
 Public Class mxPnlEtapas
