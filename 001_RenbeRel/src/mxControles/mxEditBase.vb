@@ -1,5 +1,4 @@
 ' Base of the mx edit controls: the common contract (mxValue, mxText, mxReadOnly, mxCampoObrigatorio, mxValidate, mxValueChanged), error and required highlight.
-Imports System.ComponentModel
 
 Public Interface ImxEdit
     Property mxValue As Object
@@ -9,8 +8,8 @@ Public Interface ImxEdit
     Sub SetErro(Optional cMensagem As String = "")
 End Interface
 
-' A UserControl holding the editing control (Edit). mxValueChanged is raised whenever mxValue changes: at once when code
-' sets it or a list/check is picked, on leaving for typed text. mxValidate is raised when the user leaves after a change.
+' A UserControl holding the editing control (Edit). mxValueChanged: whenever mxValue changes (typed text: on leaving).
+' mxValidate: when the user leaves after a change.
 Public Class mxEditBase
     Inherits UserControl
     Implements ImxEdit
@@ -21,7 +20,7 @@ Public Class mxEditBase
     Protected Edit As Control
     Private _ro, _obr As Boolean, _msg As String = "", _erro As ErrorProvider, _inicio, _ultimo As Object, _marca As Label
     Public Property mxDicionario As DataSet
-    <Browsable(False)> Public Property mxValorAnterior As Object
+    Public Property mxValorAnterior As Object
 
     Public Sub New()
         SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw, True)
@@ -78,7 +77,7 @@ Public Class mxEditBase
     Public Property mxForeColor As Color = SystemColors.WindowText
     Public Property mxBorderColor As Color = Color.Empty
 
-    ' The error shown on the control ("" clears it); the callers' checks use it, mxError tells whether one is shown.
+    ' The error shown on the control ("" clears it); mxError tells whether one is shown.
     Public Sub SetErro(Optional cMensagem As String = "") Implements ImxEdit.SetErro
         _msg = If(cMensagem, "")
         If _erro Is Nothing AndAlso _msg <> "" Then _erro = New ErrorProvider With {.BlinkStyle = ErrorBlinkStyle.NeverBlink}
@@ -98,7 +97,7 @@ Public Class mxEditBase
         End Get
     End Property
 
-    ' Applies the look again (colours, read-only, highlight) and the text format; the dictionary (mxDicionario) is only kept.
+    ' Applies the look and the text format again; the dictionary (mxDicionario) is only kept.
     Public Sub mxFormataCampo()
         Aplica() : Formata()
     End Sub

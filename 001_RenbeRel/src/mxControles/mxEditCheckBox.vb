@@ -69,7 +69,7 @@ Public Class mxEditCheckBox
     End Sub
 End Class
 
-' On/off switch (a push-button check box showing OnText/OffText in their colours); mxValue is ValueTrue when on, else "N" (False when ValueTrue is not text).
+' On/off switch (a push-button check box with OnText/OffText); mxValue is ValueTrue when on, else "N" (False for a non-text ValueTrue).
 Public Class mxEditSwitchButton
     Inherits mxEditBase
 

@@ -103,7 +103,7 @@ Public Class mxEditCodigo
     End Property
 
     ' The value of the description column of the code found.
-    <Browsable(False)> Public ReadOnly Property mxValorCampo As Object
+    Public ReadOnly Property mxValorCampo As Object
         Get
             Dim c = Existe(_linha?.Table, Coluna(mxDescricaoCampo, mxModuloRelacionado))
             Return If(c = "", CObj(mxDescricao), _linha(c))
@@ -111,19 +111,19 @@ Public Class mxEditCodigo
     End Property
 
     ' Any column of the record of the code found (Nothing when none was found).
-    <Browsable(False)> Public ReadOnly Property mxValoresLista(cCampo As String) As Object
+    Public ReadOnly Property mxValoresLista(cCampo As String) As Object
         Get
             Dim c = Existe(_linha?.Table, cCampo, Coluna(cCampo, mxModuloRelacionado))
             Return If(c = "", Nothing, _linha(c))
         End Get
     End Property
 
-    ' The map button runs oAcao instead of opening the module's screen.
+    ' The map button runs oAcao.
     Public Sub ChangeMapaToCustom(oImagem As Image, oAcao As Action)
         btMapa.Image = oImagem : _mapa = oAcao : btMapa.Visible = mxShowBotaoMapa
     End Sub
 
-    ' Shows cDescricao, or (when empty) looks the code up again, showing "Código não cadastrado." when lValida.
+    ' Shows cDescricao; when empty looks the code up again (lValida: flags an unknown code).
     Public Sub SetDescricao(cDescricao As String, Optional lValida As Boolean = True)
         If String.IsNullOrEmpty(cDescricao) Then Busca(lValida) Else mxDescricao = cDescricao
     End Sub
@@ -160,7 +160,7 @@ Public Class mxEditCodigo
         Return If(mxEditType = editType.etNumeric, CDec(mxValue) = 0, CStr(mxValue) = "")
     End Function
 
-    ' Looks the code up (its value as @p0, with mxFiltroLista): shows its description, or clears it; lErro shows "Código não cadastrado.".
+    ' Looks the code up (value as @p0, plus mxFiltroLista) to show its description; lErro flags an unknown code.
     Private Sub Busca(lErro As Boolean)
         _linha = Nothing
         If lErro OrElse mxMsgError = "Código não cadastrado." Then SetErro("")
@@ -206,7 +206,7 @@ Public Class mxEditCodigo_V2
     Public Property mxOwner As Control
     Public Property mxPermiteEdicao As Boolean
     Public Property mxTextAlign As HorizontalAlignment
-    <Browsable(False)> Public ReadOnly Property mxSelecao As New List(Of Object)
+    Public ReadOnly Property mxSelecao As New List(Of Object)
 
     Public Sub New()
         Controls.Add(bt)
@@ -339,7 +339,6 @@ Friend Class mxPicker
         AddHandler gr.DataBindingComplete, Sub() Colunas()
         AddHandler edBusca.KeyDown, Sub(s, e)
                                         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True : Carrega()
-                                        If e.KeyCode = Keys.Down Then gr.Focus()
                                     End Sub
         AddHandler KeyDown, Sub(s, e)
                                 If e.KeyCode = Keys.Enter AndAlso gr.Focused Then e.Handled = True : Confirma()
@@ -348,7 +347,7 @@ Friend Class mxPicker
         Carrega()
     End Sub
 
-    ' Up to 500 records whose text (any column) has the search text; the code and description columns are shown.
+    ' Up to 500 records having the search text in any column.
     Private Sub Carrega()
         Dim cBusca = edBusca.Text.Trim, cErro As String = Nothing
         Dim dt = Consulta(cErro, $"SELECT * FROM {cTabela} t WHERE TRUE{E(cFiltro)}{If(cBusca = "", "", " AND CAST(t AS TEXT) ILIKE @p0")} ORDER BY {If(String.IsNullOrWhiteSpace(cOrdem), cChave, cOrdem)} LIMIT 500",

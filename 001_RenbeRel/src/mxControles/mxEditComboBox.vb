@@ -218,7 +218,7 @@ Public Class mxEditComboBox
     End Property
 
     ' The text shown for the selected item.
-    <Browsable(False)> Public ReadOnly Property mxSelectedText As String
+    Public ReadOnly Property mxSelectedText As String
         Get
             Return cb.Text
         End Get

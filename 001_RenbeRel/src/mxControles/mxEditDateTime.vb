@@ -108,7 +108,7 @@ Public Class mxEditDate_V2
         Notifica()
     End Sub
 
-    ' Setting a range makes it the typed-in period; a text saved by the designer for a listed period is recomputed instead.
+    ' A range set is the typed-in period; a designer-saved text of a listed period is recomputed instead.
     Public Overrides Property mxText As String
         Get
             Return $"{_ini.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)}|{_fim.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)}"

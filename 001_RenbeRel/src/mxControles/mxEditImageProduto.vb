@@ -1,4 +1,4 @@
-' Product picture: shows mxImagem or the product's file Imagens\<mxProduto>.(jpg|jpeg|png|bmp|gif) beside the program, enlarged on double-click; notes below.
+' Product picture: mxImagem or the file Imagens\<mxProduto>.jpg (png...) beside the program, enlarged on double-click.
 Imports System.ComponentModel
 Imports System.IO
 

@@ -1,5 +1,4 @@
 ' Numeric box: accepts only numbers, keeps mxCasasDecimais decimals and the mxMaxValue limit, mxValue is a Decimal; and its display settings (symbol).
-Imports System.ComponentModel
 Imports System.Globalization
 
 Public Class mxEditNumericBox2
@@ -115,8 +114,7 @@ Public Class mxEditNumericBox2
     End Sub
 End Class
 
-' How a numeric box shows its value: a symbol ("%" for Percentual, mxSimbolo otherwise) at its start or end; applied when the box formats its value.
-<TypeConverter(GetType(ExpandableObjectConverter))>
+' How a numeric box shows its value: a symbol ("%" for Percentual, else mxSimbolo) at its start or end.
 Public Class mxEditNumericBox_Exibicao
 
     Public Enum eAlinha

@@ -46,8 +46,7 @@ Public Class mxEditTextBox
     End Sub
 End Class
 
-' CEP box: masked 99999-999; mxValue/mxText are the 8 digits. The address boxes (mxEndereco, mxBairro...) are kept for
-' the caller; there is no CEP table to fill them from.
+' CEP box: masked 99999-999, mxValue/mxText the 8 digits; the address boxes (mxEndereco...) are only kept (no CEP table).
 Public Class mxEditCEP
     Inherits mxEditBase
 

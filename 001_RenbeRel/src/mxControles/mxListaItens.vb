@@ -1,4 +1,4 @@
-' Grids: the program's grid (mxDataGridViewX) and the list of items (mxListaItens): title, tool bar, grid bound to mxDados, selection column with a mark/unmark menu, and an event per action.
+' Grids: mxDataGridViewX and the list of items (title, tool bar, grid bound to mxDados, selection column and menu, an event per action).
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 Imports maxUtilitarios.Extensoes
@@ -13,7 +13,7 @@ Public Class mxDataGridViewX
 
     ' The last visible column fills the width (unless another already does).
     ' The data row of the current grid row (Nothing when none).
-    <Browsable(False)> Public ReadOnly Property mxCurrentDataRow As DataRow
+    Public ReadOnly Property mxCurrentDataRow As DataRow
         Get
             Return TryCast(CurrentRow?.DataBoundItem, DataRowView)?.Row
         End Get
@@ -193,7 +193,7 @@ Public Class mxListaItens
         End If
     End Sub
 
-    ' Browsing (True): include, alter, delete and consult on, confirm and cancel off; editing (False) the other way round.
+    ' Browsing (True): confirm and cancel off, the others on; editing (False) the other way round.
     Public Sub StateButtons(lNavega As Boolean)
         _edicao = Not lNavega
         For Each kv In _botoes
@@ -253,7 +253,7 @@ Public Class mxListaItens
         mxGrid.Ajusta()
     End Sub
 
-    ' The selection column: an unbound check box copied from the row's SELECAO (Mono does not map TrueValue for numbers), toggled by a click.
+    ' The selection column: an unbound check box copied from the row's SELECAO (Mono maps no TrueValue for numbers).
     Private Sub ColunaSelecao()
         For Each c In mxGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x IsNot _colSel AndAlso String.Equals(x.DataPropertyName, "SELECAO", StringComparison.OrdinalIgnoreCase)).ToList
             mxGrid.Columns.Remove(c)

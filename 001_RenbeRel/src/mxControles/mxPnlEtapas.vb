@@ -26,7 +26,7 @@ Public Class mxPnlEtapas
     Public Property mxBtAuxiliarIcon As Char
     Public Property mxBtAuxiliar2Icon As Char
     Public Property mxBtAuxiliar3Icon As Char
-    ' Per auxiliary button: the step where it shows (0: never) and whether the step rules its visibility / enabled state.
+    ' Per auxiliary button: its step (0: never shown) and whether the step rules its visibility / enabled state.
     Public Property mxBtAuxiliarEtapa As Integer
     Public Property mxBtAuxiliar2Etapa As Integer
     Public Property mxBtAuxiliar3Etapa As Integer
