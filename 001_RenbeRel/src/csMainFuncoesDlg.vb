@@ -15,4 +15,10 @@ Public Module csMainFuncoesDlg
     Public Function ConfMsg(cMensagem As String, Optional cPadrao As String = "1", Optional oOwner As Object = Nothing) As Boolean
         Return mxExibirMensagem.Invoke(Convert.ToString(cMensagem).Replace(";", vbCrLf), True)
     End Function
+
+    ' Shows a panel dialog over oOwner's form and gives its result: modal, or, given oAoFechar, not modal, with
+    ' oAoFechar run when it closes.
+    Public Function ShowDlg(oOwner As Control, oDlg As mxPnlDlg, Optional oAoFechar As Action = Nothing) As DialogResult
+        Return oDlg.Mostra(oOwner, oAoFechar)
+    End Function
 End Module
