@@ -62,6 +62,14 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             End Using
         End Function
 
+        ' A query's first row (Nothing where it finds none); gives whether it found one.
+        Public Function ExecuteSQL(cSql As String, ByRef drRet As DataRow, Optional aValores() As Object = Nothing) As Boolean
+            Dim dt As DataTable = Nothing
+            ExecuteSQL(cSql, dt, aValores)
+            drRet = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
+            Return drRet IsNot Nothing
+        End Function
+
         Public Function ExecuteSQL_DT(cSql As String) As DataTable
             Dim dtRet As DataTable = Nothing
             ExecuteSQL(cSql, dtRet)
@@ -69,7 +77,7 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
         End Function
 
         Public Function mxAcha(cAlias As String, cWhere As String) As Boolean
-            Return ExecuteSQL($"SELECT 1 FROM {mxTabela(cAlias)} WHERE {cWhere} LIMIT 1", Nothing)
+            Return ExecuteSQL($"SELECT 1 FROM {mxTabela(cAlias)} WHERE {cWhere} LIMIT 1", CType(Nothing, DataTable))
         End Function
 
         Public Function mxGetField(cAlias As String, cCampo As String, Optional cWhere As String = "", Optional cOrder As String = "", Optional oPadrao As Object = Nothing) As Object
@@ -122,6 +130,14 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             If oConexao IsNot Nothing Then Return oConexao.ExecuteSQL(cSql, dtRet)
             Using oConn As New maxConexao(eTipo)
                 Return oConn.ExecuteSQL(cSql, dtRet)
+            End Using
+        End Function
+
+        ' The first row of a built query (Nothing where it finds none); gives whether it found one.
+        Public Function ExecuteSQL(eTipo As eConnection, oConsulta As maxSql.Consulta, ByRef drRet As DataRow, Optional oConexao As maxConexao = Nothing) As Boolean
+            If oConexao IsNot Nothing Then Return oConexao.ExecuteSQL(oConsulta.cSql, drRet, oConsulta.aValores)
+            Using oConn As New maxConexao(eTipo)
+                Return oConn.ExecuteSQL(oConsulta.cSql, drRet, oConsulta.aValores)
             End Using
         End Function
 

@@ -8,11 +8,19 @@ Namespace Global.maxUtilitarios.Extensoes
             [Nothing] = 0
             Incluir = 1
             dbINSERT = 1
+            Append = 1
+            Insert = 1
+            dbCodigoDuplicado = 1
             Alterar = 2
             Altera = 2
+            Edit = 2
+            dbDuplicar = 2
             Excluir = 3
             Exclui = 3
+            dbInclusao = 3
             Consultar = 4
+            View = 4
+            dbIncluir = 4
             Cancelar = 5
             Processar = 6
             Processa = 6
@@ -27,6 +35,28 @@ Namespace Global.maxUtilitarios.Extensoes
             If TypeOf oValor Is Date Then Return CDate(oValor) = Date.MinValue
             If IsNumeric(oValor) AndAlso Not TypeOf oValor Is Boolean Then Return CDec(oValor) = 0
             Return False
+        End Function
+    End Module
+
+    Public Module maxCompara
+        ' Whether the first value is less than the second (numbers, dates or text).
+        Public Function Menor(oValor1 As Object, oValor2 As Object) As Boolean
+            Return oValor1 < oValor2
+        End Function
+    End Module
+
+    Public Module maxStr
+        ' The part of the text from nInicio (1 is the first character), nTamanho long; empty beyond its end.
+        <System.Runtime.CompilerServices.Extension>
+        Public Function Subs(cTexto As String, nInicio As Integer, nTamanho As Integer) As String
+            Return Mid(cTexto, nInicio, nTamanho)
+        End Function
+
+        ' The text between cPrefixo and cSufixo (trimmed first where lTrim), or empty where it is empty.
+        <System.Runtime.CompilerServices.Extension>
+        Public Function NoEmpty(cTexto As String, cPrefixo As String, cSufixo As String, lTrim As Boolean) As String
+            If lTrim Then cTexto = cTexto?.Trim
+            Return If(String.IsNullOrEmpty(cTexto), "", cPrefixo & cTexto & cSufixo)
         End Function
     End Module
 

@@ -7,6 +7,15 @@ Namespace Global.maxUtilitarios.Componentes
         Public Class Retorno
             Public Property mxValido As Boolean
             Public Property mxMensagem As String = ""
+            ' The record found, where the operation looks one up.
+            Public Property mxRow As DataRow
+        End Class
+
+        Public Class MSG
+            ' The message of a record that can't be saved, with its reason where given.
+            Public Shared Function ErroCadastro(Optional cMotivo As String = "") As String
+                Return "Não foi possível confirmar: verifique os dados informados." & If(String.IsNullOrEmpty(cMotivo), "", ";" & cMotivo)
+            End Function
         End Class
 
     End Class
