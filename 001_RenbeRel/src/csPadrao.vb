@@ -9,19 +9,21 @@ Imports maxUtilitarios.Extensoes
 Public Class csPadrao
 
     ' What the screen shows and reads.
-    Public Class FormVars
+    Public Class mxFormVars
         Public cCaption As String = ""
         Public cSQL As String = ""
         Public cOrder As String = ""
         Public cModulo As String = ""
         Public dsPrincipal As New DataSet
         Public lExcluirCancela As Boolean
+        ' True while Confirmar checks the record.
+        Public lFormConsistindo As Boolean
     End Class
 
     Public Event mxFormDefinicoes(sender As Object, e As EventArgs)
     Public Event mxInicializarVariaveis(sender As Object, e As EventArgs)
 
-    Public oFormVars As New FormVars
+    Public oFormVars As New mxFormVars
     Public nEvent As maxKeys.dbEvent = maxKeys.dbEvent.Nenhum
     Public mxConn As maxConexao
     ' The record being edited: one row with the table's columns.
@@ -186,7 +188,9 @@ Public Class csPadrao
     Private Sub ConfirmaPadrao(sender As Object, e As EventArgs)
         If nEvent = maxKeys.dbEvent.Excluir AndAlso Not csMainFuncoesDlg.ConfMsg("Confirma a exclusão do registro?") Then Return
         Dim oOperacao = CriaOperacao()
+        oFormVars.lFormConsistindo = True
         Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(oOperacao))
+        oFormVars.lFormConsistindo = False
         If oRet.mxValido AndAlso mxExecuteGravacao IsNot Nothing Then oRet = mxExecuteGravacao(oOperacao)
         If Not oRet.mxValido Then
             csMainFuncoesDlg.MsgDlg(oRet.mxMensagem)

@@ -704,6 +704,8 @@ Public Class mxLabelEtiqueta
 
         ' Any font change from outside a zoom rebuilds Font from nFonteSize at the current zoom.
         ' The new family and style are kept, but a size assigned directly to Font is replaced.
+        ' DefineZoom's own Font assignment raises this again (Mono raises FontChanged on every set): ignored.
+        If lZoomFont Then Return
         lZoomFont = True
         ' Fonte alterada, redimensionar o componente.
         If Not lZoomZoom Then DefineZoom()

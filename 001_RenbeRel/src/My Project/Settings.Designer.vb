@@ -59,6 +59,13 @@ Namespace My
                 Return CType(Me("ConexaoOnLine"), Boolean)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property MultiplosEstoques() As Boolean
+            Get
+                Return CType(Me("MultiplosEstoques"), Boolean)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

@@ -8,5 +8,11 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
                 Return Global.RenbeRel.My.MySettings.Default.ConexaoOnLine
             End Get
         End Property
+        ' The company keeps more than one stock (the stock code is then asked for).
+        Public Shared ReadOnly Property MULTIPLOS_ESTOQUE As Boolean
+            Get
+                Return Global.RenbeRel.My.MySettings.Default.MultiplosEstoques
+            End Get
+        End Property
     End Class
 End Namespace
