@@ -1,7 +1,8 @@
 Imports maxUtilitarios.Componentes.Etiquetas
 Imports RenbeRel
 
-' The label-editor labels: places them on a form, zooms one and sets the EPL font scale of the other.
+' The label-editor labels: places them on a form, zooms one and sets the EPL font scale of the other;
+' then the product helpers: commission fields set from the commission type, the commission base and the ABC colours.
 Public Module Exemplo
 
     Public Sub Main()
@@ -18,6 +19,28 @@ Public Module Exemplo
             For Each oEscala In {eEscalaFonteEPL.Tamanho3, eEscalaFonteEPL.Tamanho5}
                 lbEPL.FonteEscala = oEscala
                 Console.WriteLine($"EPL {oEscala}: fonte {lbEPL.Font.Size}")
+            Next
+
+            Dim edTCM As New mxEditComboBox With {.Width = 120}, edBAS As New mxEditComboBox
+            Dim aComissao = {New mxEditNumericBox2 With {.mxExibicao = New mxEditNumericBox_Exibicao},
+                             New mxEditNumericBox2 With {.mxExibicao = New mxEditNumericBox_Exibicao}}
+            edTCM.mxAddItens({"V|Valor", "P|Percentual", "N|Nenhuma"})
+            edBAS.mxAddItens({"R|Real", "N|Nenhuma", "P|Preço"})
+            oForm.Controls.AddRange({edTCM, edBAS, aComissao(0), aComissao(1)})
+            For Each cTipo In {"V", "P", "N"}
+                edTCM.mxText = cTipo
+                aComissao(0).mxValue = 123.456
+                defComLis(aComissao, edTCM, edBAS)
+                With aComissao(0)
+                    Console.WriteLine(FormattableString.Invariant($"Comissão {cTipo}: {.mxExibicao.mxTipo}, {.mxCasasDecimais} decimais, até {.mxMaxValue}, valor {.mxValue}, {If(.mxReadOnly, "bloqueada", "editável")}, largura {.Width}, base {edBAS.mxText}"))
+                End With
+            Next
+            For Each cTipo In {"R", "N", "V", ""}
+                Console.WriteLine($"DefinirBasLis(""{cTipo}""): {DefinirBasLis(cTipo)}")
+            Next
+            For Each cABC In {"A", "B", "C", "D"}
+                Dim oCor = proABCRowColor(cABC)
+                Console.WriteLine($"proABCRowColor(""{cABC}""): {oCor.R},{oCor.G},{oCor.B}")
             Next
         End Using
     End Sub
