@@ -7,10 +7,13 @@ Public Class csMainControlPadrao
         Public Property Color_Green_Panel As Color = Color.FromArgb(56, 142, 60)
         Public Property Color_Blue_Panel As Color = Color.FromArgb(33, 150, 243)
         Public Property Color_Orange_Panel As Color = Color.FromArgb(239, 108, 0)
-        Public Property Color_Red_Font As Color = Color.FromArgb(198, 40, 40)
         Public Property Color_Blue_Fundo_Grid As Color = Color.FromArgb(227, 242, 253)
         Public Property Color_Red_Fundo_Grid As Color = Color.FromArgb(255, 235, 238)
         Public Property Color_Yellow_Fundo_Grid As Color = Color.FromArgb(255, 249, 219)
+        ' Font colours of the ABC classes (A blue, B green, C red).
+        Public Property Color_Blue_Font As Color = Color.FromArgb(25, 118, 217)
+        Public Property Color_Green_Font As Color = Color.FromArgb(56, 142, 60)
+        Public Property Color_Red_Font As Color = Color.FromArgb(211, 47, 47)
     End Class
 
     Public Shared ReadOnly Property mxDefColors As New DefColors

@@ -15,6 +15,23 @@ CREATE TABLE IF NOT EXISTS MXRABCFI (
     CFIALBRAB INTEGER NOT NULL DEFAULT 0
 );
 
+-- Banks (BCO): the bank fields (mxEditBancos) list their numbers and names.
+CREATE TABLE IF NOT EXISTS MXBCOCFI (
+    SR_RECNO SERIAL PRIMARY KEY,
+    CFICODBCO CHAR(3) NOT NULL DEFAULT '',
+    CFINOMBCO VARCHAR(60) NOT NULL DEFAULT ''
+);
+
+INSERT INTO MXBCOCFI (CFICODBCO, CFINOMBCO)
+SELECT v.cod, v.nom FROM (VALUES
+    ('001', 'BANCO DO BRASIL'), ('004', 'BANCO DO NORDESTE'), ('021', 'BANESTES'), ('033', 'SANTANDER'), ('041', 'BANRISUL'),
+    ('070', 'BRB'), ('077', 'BANCO INTER'), ('085', 'AILOS'), ('104', 'CAIXA ECONOMICA FEDERAL'), ('136', 'UNICRED'),
+    ('208', 'BTG PACTUAL'), ('212', 'BANCO ORIGINAL'), ('237', 'BRADESCO'), ('260', 'NU PAGAMENTOS'), ('290', 'PAGSEGURO'),
+    ('323', 'MERCADO PAGO'), ('336', 'C6 BANK'), ('341', 'ITAU UNIBANCO'), ('389', 'BANCO MERCANTIL DO BRASIL'),
+    ('422', 'SAFRA'), ('745', 'CITIBANK'), ('748', 'SICREDI'), ('756', 'SICOOB')
+) AS v(cod, nom)
+WHERE NOT EXISTS (SELECT 1 FROM MXBCOCFI b WHERE b.CFICODBCO = v.cod);
+
 -- Purchase suggestions (SGC) with their items (ISG) and purchase/transfer split (ESG), and what they are computed
 -- from: products (LIS) with their groups (GRP), manufacturers (FAB), packagings (EMB), stock per store (EST) and
 -- suppliers (FOR, links IFO); stores (LOJ); sales (PED with items ITE); purchase orders (COM with items ITC).

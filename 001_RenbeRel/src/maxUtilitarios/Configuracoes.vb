@@ -11,6 +11,7 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
 
         ' The installation's options (from the settings; a screen or test may change them while the program runs).
         Public Shared Property CNX_MASTER As Boolean = Global.RenbeRel.My.MySettings.Default.ConexaoMaster
+        ' The company keeps more than one stock (the stock code is then asked for).
         Public Shared Property MULTIPLOS_ESTOQUE As Boolean = Global.RenbeRel.My.MySettings.Default.MultiplosEstoques
         Public Shared Property USA_COMPRA As Boolean = Global.RenbeRel.My.MySettings.Default.UsaCompra
         ' Grid masks of cost and sale prices.

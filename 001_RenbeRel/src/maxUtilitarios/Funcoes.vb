@@ -105,19 +105,6 @@ Namespace Global.maxUtilitarios.Extensoes
     End Module
 End Namespace
 
-Namespace Global.maxUtilitarios.Componentes
-
-    ' The program's standard message texts.
-    Public Module MSG
-        Public Function WaitProgress(cAcao As String, nAtual As Integer, nTotal As Integer) As String
-            Return $"{cAcao} ({nAtual}/{nTotal})..."
-        End Function
-
-        Public Function OpcaoInvalida(cMotivo As String) As String
-            Return "Opção inválida: " & cMotivo
-        End Function
-    End Module
-End Namespace
 
 Namespace Global.maxUtilitarios.Extensoes
 
@@ -147,13 +134,6 @@ Namespace Global.maxUtilitarios.Extensoes
         Public Sub DoEvents()
             Application.DoEvents()
         End Sub
-    End Module
-
-    Public Module maxStr
-        ' The part of the text from nInicio (1 is the first character), nTamanho long.
-        Public Function Subs(cTexto As String, nInicio As Integer, nTamanho As Integer) As String
-            Return Mid(cTexto, nInicio, nTamanho)
-        End Function
     End Module
 End Namespace
 

@@ -1,5 +1,4 @@
 ' Base of the mx edit controls: the common contract (mxValue, mxText, mxReadOnly, mxCampoObrigatorio, mxValidate, mxValueChanged), error and required highlight.
-Imports System.ComponentModel
 
 Public Interface ImxEdit
     Property mxValue As Object
@@ -9,8 +8,8 @@ Public Interface ImxEdit
     Sub SetErro(Optional cMensagem As String = "")
 End Interface
 
-' A UserControl holding the editing control (Edit). mxValueChanged is raised whenever mxValue changes: at once when code
-' sets it or a list/check is picked, on leaving for typed text. mxValidate is raised when the user leaves after a change.
+' A UserControl holding the editing control (Edit). mxValueChanged: whenever mxValue changes (typed text: on leaving).
+' mxValidate: when the user leaves after a change.
 Public Class mxEditBase
     Inherits UserControl
     Implements ImxEdit
@@ -20,9 +19,8 @@ Public Class mxEditBase
     Public Shared ReadOnly CorObrigatorio As Color = Color.FromArgb(230, 145, 20), CorErro As Color = Color.FromArgb(186, 20, 25)
     Protected Edit As Control
     Private _ro, _obr As Boolean, _msg As String = "", _erro As ErrorProvider, _inicio, _ultimo As Object, _marca As Label
-    Private _back As Color = SystemColors.Window, _fore As Color = SystemColors.WindowText, _borda As Color = Color.Empty
     Public Property mxDicionario As DataSet
-    <Browsable(False)> Public Property mxValorAnterior As Object
+    Public Property mxValorAnterior As Object
 
     Public Sub New()
         SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw, True)
@@ -74,34 +72,12 @@ Public Class mxEditBase
         End Set
     End Property
 
-    Public Property mxBackColor As Color
-        Get
-            Return _back
-        End Get
-        Set(value As Color)
-            _back = value : Aplica()
-        End Set
-    End Property
+    ' Look: applied when the control is created, on mxFormataCampo and on a change of mxReadOnly.
+    Public Property mxBackColor As Color = SystemColors.Window
+    Public Property mxForeColor As Color = SystemColors.WindowText
+    Public Property mxBorderColor As Color = Color.Empty
 
-    Public Property mxForeColor As Color
-        Get
-            Return _fore
-        End Get
-        Set(value As Color)
-            _fore = value : Aplica()
-        End Set
-    End Property
-
-    Public Property mxBorderColor As Color
-        Get
-            Return _borda
-        End Get
-        Set(value As Color)
-            _borda = value : Invalidate()
-        End Set
-    End Property
-
-    ' The error shown on the control ("" clears it); the callers' checks use it, mxError tells whether one is shown.
+    ' The error shown on the control ("" clears it); mxError tells whether one is shown.
     Public Sub SetErro(Optional cMensagem As String = "") Implements ImxEdit.SetErro
         _msg = If(cMensagem, "")
         If _erro Is Nothing AndAlso _msg <> "" Then _erro = New ErrorProvider With {.BlinkStyle = ErrorBlinkStyle.NeverBlink}
@@ -109,19 +85,19 @@ Public Class mxEditBase
         Invalidate()
     End Sub
 
-    <Browsable(False)> Public ReadOnly Property mxError As Boolean
+    Public ReadOnly Property mxError As Boolean
         Get
             Return _msg <> ""
         End Get
     End Property
 
-    <Browsable(False)> Public ReadOnly Property mxMsgError As String
+    Public ReadOnly Property mxMsgError As String
         Get
             Return _msg
         End Get
     End Property
 
-    ' Applies the look again (colours, read-only, highlight) and the text format; the dictionary (mxDicionario) is only kept.
+    ' Applies the look and the text format again; the dictionary (mxDicionario) is only kept.
     Public Sub mxFormataCampo()
         Aplica() : Formata()
     End Sub
@@ -133,17 +109,13 @@ Public Class mxEditBase
         If Edit Is Nothing OrElse Edit Is Me Then Invalidate() : Return
         Dim tb = TryCast(Edit, TextBoxBase)
         If tb IsNot Nothing Then tb.ReadOnly = _ro Else Edit.Enabled = Not _ro
-        Edit.BackColor = If(_ro, SystemColors.Control, Opaca(_back, SystemColors.Window))
-        Edit.ForeColor = Opaca(_fore, SystemColors.WindowText)
+        Edit.BackColor = If(_ro, SystemColors.Control, Opaca(mxBackColor, SystemColors.Window))
+        Edit.ForeColor = Opaca(mxForeColor, SystemColors.WindowText)
         Invalidate()
     End Sub
 
     Protected Shared Function Opaca(c As Color, padrao As Color) As Color
         Return If(c.IsEmpty OrElse c.A < 255, padrao, c)
-    End Function
-
-    Protected Shared Function Texto(v As Object) As String
-        Return If(v Is Nothing OrElse IsDBNull(v), "", Convert.ToString(v))
     End Function
 
     ' Raises mxValueChanged when mxValue differs from the last value told.
@@ -172,6 +144,11 @@ Public Class mxEditBase
         _inicio = v
         AoValidar()
         RaiseEvent mxValidate(Me, EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        Aplica()
     End Sub
 
     Protected Overrides Sub OnEnter(e As EventArgs)
@@ -214,7 +191,7 @@ Public Class mxEditBase
 
     ' The watermark: a grey label inside the edit box, shown while it is empty and unfocused.
     Protected Sub Marca(Optional cTexto As String = Nothing)
-        If cTexto IsNot Nothing Then
+        If cTexto IsNot Nothing AndAlso (_marca IsNot Nothing OrElse cTexto <> "") Then
             If _marca Is Nothing Then
                 _marca = New Label With {.AutoSize = True, .ForeColor = Color.Gray, .BackColor = Color.Transparent, .Location = New Point(1, 1), .Cursor = Cursors.IBeam}
                 AddHandler _marca.Click, Sub() Edit.Focus()
@@ -231,7 +208,7 @@ Public Class mxEditBase
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
-        Dim c = If(_msg <> "", CorErro, If(_obr, CorObrigatorio, _borda))
+        Dim c = If(_msg <> "", CorErro, If(_obr, CorObrigatorio, mxBorderColor))
         If c.IsEmpty OrElse c.A = 0 Then Return
         Using p As New Pen(c)
             e.Graphics.DrawRectangle(p, 0, 0, Width - 1, Height - 1)
@@ -246,6 +223,10 @@ End Class
 
 ' Database helpers of the code boxes: full column names and queries that never throw.
 Friend Module mxBusca
+    Function Texto(v As Object) As String
+        Return If(v Is Nothing OrElse IsDBNull(v), "", Convert.ToString(v))
+    End Function
+
     ' "CFIDESALB" stays, "DESALB" becomes CFIDESALB, "DES" becomes CFIDES plus the module.
     Function Coluna(cCampo As String, cModulo As String) As String
         If String.IsNullOrWhiteSpace(cCampo) Then Return ""
@@ -276,7 +257,7 @@ Friend Module mxBusca
     ' The first column of dt among the names given, or "".
     Function Existe(dt As DataTable, ParamArray aNomes() As String) As String
         For Each c In aNomes
-            If c <> "" AndAlso dt IsNot Nothing AndAlso dt.Columns.Contains(c) Then Return c
+            If c <> "" AndAlso dt IsNot Nothing AndAlso dt.Columns.Contains(c) Then Return dt.Columns(c).ColumnName
         Next
         Return ""
     End Function

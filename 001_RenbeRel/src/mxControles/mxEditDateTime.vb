@@ -1,11 +1,10 @@
-' Date boxes: a date typed as dd/mm/yyyy or picked on a calendar (mxEditDateTime, mxValue a Date or Nothing) and a period picked from a list (mxEditDate_V2, "start|end").
+' Date boxes: a date typed as dd/mm/yyyy (mxEditDateTime, mxValue a Date or Nothing) and a period picked from a list (mxEditDate_V2, "start|end").
 Imports System.Globalization
 
 Public Class mxEditDateTime
     Inherits mxEditBase
 
     Private ReadOnly ed As New MaskedTextBox With {.Mask = "00/00/0000", .TextMaskFormat = MaskFormat.ExcludePromptAndLiterals, .HidePromptOnLeave = True}
-    Private ReadOnly bt As New Button With {.Dock = DockStyle.Right, .Width = 20, .Text = "v", .TabStop = False, .FlatStyle = FlatStyle.Flat}
     Public Property mxMinDate As Date = New Date(1753, 1, 1)
     Public Property mxMaxDate As Date = New Date(9998, 12, 31)
     Public Property mxCustomFormat As String = ""
@@ -13,12 +12,7 @@ Public Class mxEditDateTime
     Public Property mxValidaDiaUtil As maxUtilitarios.Extensoes.maxData.eTipoDia
 
     Public Sub New()
-        Controls.Add(bt)
         SetEdit(ed)
-        AddHandler bt.Click, Sub() Calendario()
-        AddHandler ed.KeyDown, Sub(s, e)
-                                   If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then Calendario()
-                               End Sub
     End Sub
 
     ' A date from a Date, a text (dd/MM/yyyy or the culture's) or nothing (Nothing, DBNull, "", Date.MinValue).
@@ -68,11 +62,6 @@ Public Class mxEditDateTime
         End Set
     End Property
 
-    Protected Overrides Sub Aplica()
-        MyBase.Aplica()
-        bt.Enabled = Not mxReadOnly
-    End Sub
-
     ' An incomplete or impossible date, or one outside mxMinDate..mxMaxDate, is shown as an error.
     Protected Overrides Sub Confirma()
         Dim v = mxValue
@@ -86,25 +75,6 @@ Public Class mxEditDateTime
             SetErro("")
         End If
     End Sub
-
-    Private Sub Calendario()
-        If mxReadOnly Then Return
-        Dim mc As New MonthCalendar With {.MaxSelectionCount = 1}
-        Try
-            mc.MinDate = mxMinDate : mc.MaxDate = mxMaxDate
-            If mxValue IsNot Nothing Then mc.SetDate(CDate(mxValue))
-        Catch
-        End Try
-        Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
-        dd.Items.Add(New ToolStripControlHost(mc) With {.Padding = Padding.Empty})
-        AddHandler mc.DateSelected, Sub(s, e)
-                                        dd.Close()
-                                        mxValue = e.Start
-                                        ed.Focus() : ConfirmaUsuario()
-                                    End Sub
-        AddHandler dd.Closed, Sub() BeginInvoke(New Action(AddressOf dd.Dispose))
-        dd.Show(Me, New Point(0, Height))
-    End Sub
 End Class
 
 ' A period picked from a list (today, this or last month, last 3/6/12 months, this year) or typed in (the button);
@@ -117,6 +87,7 @@ Public Class mxEditDate_V2
     Private ReadOnly bt As New Button With {.Dock = DockStyle.Right, .Width = 22, .Text = "...", .TabStop = False, .FlatStyle = FlatStyle.Flat}
     Private _ini, _fim As Date, _incluiMes As Boolean = True
     Public Property mxItemDefault As Short
+    Public Property mxExibeButton As Boolean = True
 
     Public Sub New()
         cb.Items.AddRange({"Hoje", "Mês atual", "Mês anterior", "Últimos 3 meses", "Últimos 6 meses", "Últimos 12 meses", "Ano atual", "Personalizado"})
@@ -141,7 +112,7 @@ Public Class mxEditDate_V2
         Notifica()
     End Sub
 
-    ' Setting a range makes it the typed-in period; a text saved by the designer for a listed period is recomputed instead.
+    ' A range set is the typed-in period; a designer-saved text of a listed period is recomputed instead.
     Public Overrides Property mxText As String
         Get
             Return $"{_ini.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)}|{_fim.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)}"
@@ -174,32 +145,13 @@ Public Class mxEditDate_V2
         End Set
     End Property
 
-    Public Property mxExibeButton As Boolean
-        Get
-            Return bt.Visible
-        End Get
-        Set(value As Boolean)
-            bt.Visible = value
-        End Set
-    End Property
-
     Protected Overrides Sub Aplica()
         MyBase.Aplica()
-        bt.Enabled = Not mxReadOnly
+        bt.Enabled = Not mxReadOnly : bt.Visible = mxExibeButton
     End Sub
 
+    ' The button asks for the period as text ("01/01/2024|31/01/2024").
     Private Sub Personaliza()
-        If mxReadOnly Then Return
-        Using f As New Form With {.Text = "Período", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
-                                  .ClientSize = New Size(262, 70), .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
-            Dim d1 As New mxEditDateTime With {.Location = New Point(8, 8), .Size = New Size(118, 22), .mxValue = _ini},
-                d2 As New mxEditDateTime With {.Location = New Point(136, 8), .Size = New Size(118, 22), .mxValue = _fim},
-                ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(94, 40)}
-            f.Controls.AddRange({d1, d2, ok}) : f.AcceptButton = ok
-            If f.ShowDialog(FindForm) <> DialogResult.OK OrElse d1.mxValue Is Nothing OrElse d2.mxValue Is Nothing Then Return
-            _ini = CDate(d1.mxValue) : _fim = CDate(d2.mxValue)
-        End Using
-        If cb.SelectedIndex <> Personalizado Then cb.SelectedIndex = Personalizado
-        Notifica() : ConfirmaUsuario()
+        If Not mxReadOnly Then mxText = InputBox("Período (dd/mm/aaaa|dd/mm/aaaa):", "Período", mxText) : ConfirmaUsuario()
     End Sub
 End Class
