@@ -86,4 +86,92 @@ Public Class SugestoesComprasTests
             Assert.Equal(dtSGC.Rows(0)("CFICODSGC"), oTela.grPrincipal.Rows(0).Cells("CFICODSGC").Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GiroNaMatrizEscolheLojasDoPeriodo()
+        DadosVendas()
+        Dim lMaster = maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER
+        maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = True
+        Try
+            Using oMain As New csPrincipal()
+                Mensagens(True)
+                Dim oTela = AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras")
+                Dim oAssistente = AbreAssistente(oMain, oTela, 2)
+                Assert.Equal("scGIR", oAssistente.Name)
+                With oAssistente.pnSugestaoParametros
+                    Assert.True(.edDATBAS.Visible)
+                    .edDATBAS.mxText = $"{Date.Today.AddDays(-9):dd/MM/yyyy}|{Date.Today:dd/MM/yyyy}"
+                    .edDIAPRE.mxValue = 10 : .edDIAENT.mxValue = 5
+                End With
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.Equal(2, oAssistente.pnEtapas.mxEtapa)
+                Dim liLojas As mxListaItens = Controle(oAssistente, "liDefLojas")
+                Assert.Equal({1, 1}, liLojas.mxDados.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("SELECAO"))).ToArray())
+                liLojas.mxDados.Rows(1)("SELECAO") = 0
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
+                Assert.Equal({"P1 1 10 36", "P2 1 10 22"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) $"{r("CFIPROISG")} {r("CFILOJISG")} {r("CFIDVEISG")} {CDec(r("CFIQTDISG")):0}").ToArray())
+                CType(Controle(oAssistente.pnEtapas, "btAuxiliar"), Button).PerformClick()
+                Dim dtSGC = Sql("SELECT CFIMODSGC, CFISLJSGC, CFIDTISGC, CFIDVESGC FROM MXSGCCFI")
+                Assert.Equal({"G", "1", Date.Today.AddDays(-9), 10}, dtSGC.Rows(0).ItemArray.Select(Function(o) If(TypeOf o Is String, CStr(o).Trim, o)).ToArray())
+                Assert.Equal(2, Sql("SELECT * FROM MXISGCFI").Rows.Count)
+            End Using
+        Finally
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = lMaster
+        End Try
+    End Sub
+
+    ' Today's sales counted (USAHOJ), negative stock as zero (CZNSGC), pending purchases not deducted (ACOSGC) and
+    ' no rounding to whole packages (FORVPF).
+    <Fact>
+    Public Sub OpcoesDoCalculo()
+        DadosVendas()
+        Sql("INSERT INTO MXESTCFI (CFIPROEST, CFINLJEST, CFIESTEST) VALUES ('P2', 1, -5)")
+        Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIDTEPED, CFISTAPED) VALUES (103, 1, CURRENT_DATE, 'Venda')")
+        Sql("INSERT INTO MXITECFI (CFIPEDITE, CFINLJITE, CFIPROITE, CFIQTDITE, CFIPRCITE) VALUES (103, 1, 'P1', 10, 4)")
+        Using oMain As New csPrincipal()
+            Mensagens(True)
+            Dim oAssistente = AbreAssistente(oMain, AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras"), 1)
+            With oAssistente.pnSugestaoParametros
+                .edDIAPRE.mxValue = 10 : .edDIAENT.mxValue = 5
+                .edUSAHOJ.mxValue = "S" : .edCZNSGC.mxValue = "S" : .edACOSGC.mxValue = "N" : .edFORVPF.mxValue = "S"
+            End With
+            oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+            Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
+            Assert.Equal({"P1 40 10 0 50", "P2 20 -5 0 30"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) $"{r("CFIPROISG")} {CDec(r("CFIQTVISG")):0} {CDec(r("CFIESTISG")):0} {CDec(r("CFICOMISG")):0} {CDec(r("CFIQTDISG")):0}").ToArray())
+        End Using
+    End Sub
+
+    ' On the head office a store must be marked; a choice with nothing to buy is refused with its message; both keep
+    ' the wizard on the stores' step, and Cancelar closes it without writing.
+    <Fact>
+    Public Sub RecusasECancelamento()
+        DadosVendas()
+        Dim lMaster = maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER
+        maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = True
+        Try
+            Using oMain As New csPrincipal()
+                Dim aMensagens = Mensagens(True)
+                Dim oAssistente = AbreAssistente(oMain, AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras"), 1)
+                oAssistente.pnSugestaoParametros.edDIAPRE.mxValue = 10
+                oAssistente.pnSugestaoParametros.edProdutos.mxText = "P4|P4"
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Dim liLojas As mxListaItens = Controle(oAssistente, "liDefLojas")
+                For Each oRow As DataRow In liLojas.mxDados.Rows
+                    oRow("SELECAO") = 0
+                Next
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.Equal("É necessário selecionar uma unidade de negócios!", aMensagens.Last())
+                liLojas.mxDados.Rows(0)("SELECAO") = 1
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.StartsWith("Não há produtos que necessitam de reposição de estoque", aMensagens.Last())
+                Assert.Equal(2, oAssistente.pnEtapas.mxEtapa)
+                oAssistente.pnEtapas.mxBtCancelar.PerformClick()
+                Assert.Empty(oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro))
+                Assert.Equal(0, Sql("SELECT * FROM MXSGCCFI").Rows.Count)
+            End Using
+        Finally
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = lMaster
+        End Try
+    End Sub
 End Class
