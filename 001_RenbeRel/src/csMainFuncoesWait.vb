@@ -15,6 +15,9 @@ Public Module csMainFuncoesWait
                                      .Size = New Size(360, 90), .StartPosition = FormStartPosition.CenterScreen, .Text = "Aguarde"}
             oEspera.Controls.Add(New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .Font = New Font("Segoe UI", 10.0!)})
             oEsperas(oChave) = oEspera
+            ' The message goes with its owner's form.
+            Dim oForm As Form = TryCast(oOwner, Control)?.FindForm
+            If oForm IsNot Nothing Then AddHandler oForm.FormClosed, Sub() ReleaseMessageWait(oOwner)
             oEspera.Show()
         End If
         If oEspera.Controls(0).Text <> cMensagem Then oEspera.Controls(0).Text = cMensagem
@@ -35,8 +38,9 @@ Public Module csMainFuncoesWait
         ExecOnThread(Sub(ByRef cMsgWait As String, lExecutar As Boolean) oExec(), cMensagem, oOwner, fMensagem, oParam5, nIntervalo)
     End Sub
 
-    ' Runs the work on a worker thread and waits for it, showing cMensagem (or, while it runs, the text of fMensagem,
-    ' else the progress the work reports); an exception of the work is thrown again here.
+    ' Runs the work on a worker thread and waits for it, showing (in its own wait message, or in the owner's already
+    ' shown) the progress the work reports, else the text of fMensagem, else cMensagem; an exception of the work is
+    ' thrown again here.
     Public Sub ExecOnThread(oExec As delExecProcesso, Optional cMensagem As String = Nothing, Optional oOwner As Object = Nothing, Optional fMensagem As Func(Of String) = Nothing,
                             Optional oParam5 As Object = Nothing, Optional nIntervalo As Integer = 100)
         Dim cProgresso As String = cMensagem, oErro As Exception = Nothing
@@ -49,8 +53,8 @@ Public Module csMainFuncoesWait
                                             End Sub)
         oThread.Start()
         While Not oThread.Join(nIntervalo)
-            Dim cTexto As String = If(fMensagem?.Invoke(), cProgresso)
-            If Not String.IsNullOrEmpty(cMensagem) OrElse oEsperas.ContainsKey(If(oOwner, GetType(csMainFuncoesWait))) Then ShowMessageWait(oOwner, , If(String.IsNullOrEmpty(cTexto), cMensagem, cTexto))
+            Dim cTexto As String = {If(cProgresso <> cMensagem, cProgresso, Nothing), fMensagem?.Invoke(), cMensagem}.FirstOrDefault(Function(c) Not String.IsNullOrEmpty(c))
+            If cTexto IsNot Nothing AndAlso (Not String.IsNullOrEmpty(cMensagem) OrElse oEsperas.ContainsKey(If(oOwner, GetType(csMainFuncoesWait)))) Then ShowMessageWait(oOwner, , cTexto)
             Application.DoEvents()
         End While
         If Not String.IsNullOrEmpty(cMensagem) Then ReleaseMessageWait(oOwner)

@@ -27,7 +27,7 @@ Public Class SugestoesComprasTests
     ' P4 well stocked), a cancelled sale and another store's sale.
     Private Sub DadosVendas()
         Sql("DELETE FROM MXSGCCFI; DELETE FROM MXISGCFI; DELETE FROM MXESGCFI; DELETE FROM MXLOJCFI; DELETE FROM MXFORCFI; DELETE FROM MXIFOCFI; DELETE FROM MXLISCFI; " &
-            "DELETE FROM MXESTCFI; DELETE FROM MXPEDCFI; DELETE FROM MXITECFI; DELETE FROM MXCOMCFI; DELETE FROM MXITCCFI")
+            "DELETE FROM MXESTCFI; DELETE FROM MXPEDCFI; DELETE FROM MXITECFI; DELETE FROM MXCOMCFI; DELETE FROM MXITCCFI; DELETE FROM MXGRPCFI; DELETE FROM MXFABCFI")
         Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFINOMLOJ, CFIFANLOJ, CFIONLLOJ) VALUES (1, 'LOJA UM', 'UM', 'S'), (2, 'LOJA DOIS', 'DOIS', 'S')")
         Sql("INSERT INTO MXFORCFI (CFICODFOR, CFINOMFOR, CFIFANFOR) VALUES (50, 'FORNECEDOR A LTDA', 'FORN A')")
         Sql("INSERT INTO MXIFOCFI (CFICPRIFO, CFICFOIFO) VALUES ('P2', 50)")
@@ -69,6 +69,7 @@ Public Class SugestoesComprasTests
             Assert.Equal(3, oAssistente.pnEtapas.mxEtapa)
             Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
             Dim aItens = liItens.mxDados.Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("CFIPROISG")))
+            Assert.Equal("Média vendas", liItens.mxGrid.Columns("CFIMVDISG").HeaderText)
             Assert.Equal({"P1", "P2"}, aItens.Keys.ToArray())
             With aItens("P1")
                 Assert.Equal({30D, 3D, 49.5D, 10D, 48D, 50D}, {"CFIQTVISG", "CFIMVDISG", "CFINCOISG", "CFIESTISG", "CFIQTDISG", "CFIFORISG"}.Select(Function(c) CDec(.Item(c))).ToArray())

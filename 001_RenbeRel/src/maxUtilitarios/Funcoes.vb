@@ -103,10 +103,6 @@ Namespace Global.maxUtilitarios.Extensoes
             Trace.TraceError(ex.ToString)
         End Sub
     End Module
-End Namespace
-
-
-Namespace Global.maxUtilitarios.Extensoes
 
     Public Module maxFuncoes
         ' Runs a button's action where lExecuta, the button disabled meanwhile.
@@ -128,9 +124,7 @@ Namespace Global.maxUtilitarios.Extensoes
                 Return New Componentes.maxInput.Retorno With {.mxValido = lOk, .mxMensagem = If(lOk, oDlg.FileName, "")}
             End Using
         End Function
-    End Module
 
-    Public Module maxTela
         Public Sub DoEvents()
             Application.DoEvents()
         End Sub

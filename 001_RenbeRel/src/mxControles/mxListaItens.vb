@@ -105,6 +105,8 @@ Public Class mxListaItens
         itensPnTitle.Style.BackColor1.Color = Color.FromArgb(223, 231, 242)
         Controls.AddRange({mxGrid, pnBarra, itensPnTitle})
         AddHandler mxGrid.KeyDown, AddressOf Tecla
+        ' The grid makes its columns again when it binds anew (as when first shown): they take their settings again.
+        AddHandler mxGrid.DataBindingComplete, Sub() If _campos.Count > 0 Then Colunas()
         StateButtons(True)
     End Sub
 
