@@ -109,7 +109,7 @@ Partial Public Class csComComprasItem2
         If mxPedidoCompra.mxPreco.CodTrib(edTRIITC.mxText) Then
             CallBackComVldTrib()
         Else
-            _dlgCST = New csProProdutosCST(csProdutosCST.ePadrao.ICM, New ProCodigosTrib(edTRIITC.mxText))
+            _dlgCST = New csProProdutosCST(csProProdutosCST.ePadrao.ICM, New ProCodigosTrib(edTRIITC.mxText))
             ShowDlg(Me, _dlgCST, Sub()
                                      CallBackComVldTrib()
                                  End Sub)

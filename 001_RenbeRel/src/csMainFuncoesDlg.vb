@@ -7,6 +7,18 @@ Public Module csMainFuncoesDlg
         Function(cMensagem, lPergunta) MessageBox.Show(cMensagem, "RenbeRel", If(lPergunta, MessageBoxButtons.YesNo, MessageBoxButtons.OK),
                                                        If(lPergunta, MessageBoxIcon.Question, MessageBoxIcon.Information)) = DialogResult.Yes
 
+    ' Asks a password (typed hidden) and gives it, "" where the user gives up; replaceable like mxExibirMensagem.
+    Public Property mxLerSenha As Func(Of String, String) =
+        Function(cPergunta)
+            Using f As New Form With {.Text = "RenbeRel", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterScreen, .ClientSize = New Size(300, 80), .MinimizeBox = False, .MaximizeBox = False},
+                  ed As New TextBox With {.UseSystemPasswordChar = True, .Bounds = New Rectangle(10, 30, 200, 22)},
+                  bt As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Bounds = New Rectangle(220, 29, 70, 24)}
+                f.Controls.AddRange({New Label With {.Text = cPergunta, .AutoSize = True, .Location = New Point(10, 8)}, ed, bt})
+                f.AcceptButton = bt
+                Return If(f.ShowDialog() = DialogResult.OK, ed.Text, "")
+            End Using
+        End Function
+
     Public Sub MsgDlg(cMensagem As String, Optional oOwner As Object = Nothing, Optional nTipo As Integer = 0, Optional eAlinhamento As StringAlignment = StringAlignment.Center,
                       Optional cTitulo As String = "", Optional oParam6 As Object = Nothing, Optional oParam7 As Object = Nothing, Optional lParam8 As Boolean = False)
         mxExibirMensagem.Invoke(Convert.ToString(cMensagem).Replace(";", vbCrLf), False)

@@ -13,6 +13,7 @@ Public Class csPrincipal
         mnuPrincipal = New MenuStrip()
         mnuOutrasOpcoes = New ToolStripMenuItem("Outras opções")
         mnuPrincipal.Items.Add(mnuOutrasOpcoes)
+        AddOpcao("Compras", "Itens do pedido de compra", Sub() AbreForm(New csComPainelProdutos()))
         AddOpcao("Financeiro", "Relaciona agrupamento de extrato", Sub() AbreForm(New csFinRelacionaAgrupamentoExtrato()))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)

@@ -14,4 +14,36 @@ Public Module ApoioDialogos
                                 End Sub
         oTimer.Start()
     End Sub
+
+    Private oErroForm As Exception
+
+    ' Runs oAcao on the next form of type T that the program shows (modal ones too). An error in it closes the form and is
+    ' thrown by ConfereForm, which the test calls once the form is closed.
+    Public Sub AoMostrarForm(Of T As Form)(oAcao As Action(Of T))
+        oErroForm = Nothing
+        Dim oTimer As New Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim oForm = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                                    If oForm Is Nothing Then Return
+                                    oTimer.Dispose()
+                                    Try
+                                        oAcao(oForm)
+                                    Catch ex As Exception
+                                        oErroForm = ex
+                                        oForm.Hide()
+                                    End Try
+                                End Sub
+        oTimer.Start()
+    End Sub
+
+    Public Sub ConfereForm()
+        If oErroForm IsNot Nothing Then Throw New Exception("Error in the dialog", oErroForm)
+    End Sub
+
+    ' Types the text into an edit control as a user does: enters it, types, and leaves it (its checks then run).
+    Public Sub Digita(oCampo As mxEditBase, cTexto As String)
+        oCampo.Focus()
+        oCampo.Controls.OfType(Of TextBox).First().Text = cTexto
+        oCampo.FindForm().SelectNextControl(oCampo, True, True, True, True)
+    End Sub
 End Module

@@ -66,6 +66,30 @@ Namespace My
                 Return CType(Me("MultiplosEstoques"), Boolean)
             End Get
         End Property
+
+        'The company is under the Simples Nacional tax regime.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property SimplesNacional() As Boolean
+            Get
+                Return CType(Me("SimplesNacional"), Boolean)
+            End Get
+        End Property
+
+        'The purchase module is in use (entry notes check their prices against it).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")>
+        Public ReadOnly Property UsaCompra() As Boolean
+            Get
+                Return CType(Me("UsaCompra"), Boolean)
+            End Get
+        End Property
+
+        'The customer whose own rules the program follows (e.g. INOVACAO), empty for none.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public ReadOnly Property Cliente() As String
+            Get
+                Return CType(Me("Cliente"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

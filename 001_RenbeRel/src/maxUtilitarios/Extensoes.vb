@@ -24,7 +24,19 @@ Namespace Global.maxUtilitarios.Extensoes
             Cancelar = 5
             Processar = 6
             Processa = 6
+            ' The purchase item form's names: INCLUSÃO, ALTERAÇÃO (editing) and CONSULTA (navigating, read-only).
+            mxCaixaRecebimento = 1
+            mxProdutoBalanca = 2
+            EdtRecord = 2
+            Modificar = 2
+            mxProcurar = 4
+            EventNavigate = 4
         End Enum
+
+        ' Holds (or frees) the user's input while a process runs: the wait cursor shows on every window.
+        Public Shared Sub mxBlockInput(lBloquear As Boolean)
+            Application.UseWaitCursor = lBloquear
+        End Sub
     End Class
 
     Public Module maxValid
@@ -48,7 +60,7 @@ Namespace Global.maxUtilitarios.Extensoes
     Public Module maxStr
         ' The part of the text from nInicio (1 is the first character), nTamanho long; empty beyond its end.
         <System.Runtime.CompilerServices.Extension>
-        Public Function Subs(cTexto As String, nInicio As Integer, nTamanho As Integer) As String
+        Public Function Subs(cTexto As String, nInicio As Integer, Optional nTamanho As Integer = 1) As String
             Return Mid(cTexto, nInicio, nTamanho)
         End Function
 
@@ -58,6 +70,23 @@ Namespace Global.maxUtilitarios.Extensoes
             If lTrim Then cTexto = cTexto?.Trim
             Return If(String.IsNullOrEmpty(cTexto), "", cPrefixo & cTexto & cSufixo)
         End Function
+
+        Public Function GetPtBR() As Globalization.CultureInfo
+            Return Globalization.CultureInfo.GetCultureInfo("pt-BR")
+        End Function
+
+        ' A value in pt-BR: "M" money (R$ 1.234,50), "P" percent (2,50%), else the number alone; lSimbolo False leaves out R$ and %.
+        <System.Runtime.CompilerServices.Extension>
+        Public Function FormataValor(nValor As Decimal, Optional cTipo As String = "M", Optional nDecimais As Integer = 2, Optional lSimbolo As Boolean = True) As String
+            Dim cValor As String = nValor.ToString("N" & nDecimais, GetPtBR())
+            If Not lSimbolo Then Return cValor
+            Return If(cTipo = "M", "R$ " & cValor, If(cTipo = "P", cValor & "%", cValor))
+        End Function
+
+        ' The text without its mask characters (CFOP 1.102 gives 1102, CNPJ 12.345.678/0001-90 gives 12345678000190).
+        Public Function TiraMascara(oTexto As Object) As String
+            Return System.Text.RegularExpressions.Regex.Replace(Convert.ToString(oTexto), "[\s.\-/()_,]", "")
+        End Function
     End Module
 
     Public Module maxConv
@@ -65,5 +94,31 @@ Namespace Global.maxUtilitarios.Extensoes
         Public Function GetNoEmpty(oValor As Object, Optional oPadrao As Object = "") As Object
             Return If(maxValid.Empty(oValor), oPadrao, oValor)
         End Function
+
+        ' A number as text nTamanho wide with nDecimais decimals (pt-BR), padded on the left.
+        Public Function StrDef(nValor As Decimal, nTamanho As Integer, nDecimais As Integer) As String
+            Return nValor.ToString("F" & nDecimais, maxStr.GetPtBR()).PadLeft(nTamanho)
+        End Function
+    End Module
+
+    Public Module maxTeclado
+        ' Drops the keys typed ahead: waits nEspera ms, then the key messages still queued are discarded.
+        Public Sub ClearKeybBuffer(nEspera As Integer)
+            Threading.Thread.Sleep(nEspera)
+            Dim oFiltro As New FiltroTeclas
+            Application.AddMessageFilter(oFiltro)
+            Try
+                Application.DoEvents()
+            Finally
+                Application.RemoveMessageFilter(oFiltro)
+            End Try
+        End Sub
+
+        Private Class FiltroTeclas
+            Implements IMessageFilter
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                Return m.Msg >= &H100 AndAlso m.Msg <= &H109   ' WM_KEYDOWN .. WM_UNICHAR
+            End Function
+        End Class
     End Module
 End Namespace

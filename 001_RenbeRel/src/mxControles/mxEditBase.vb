@@ -142,6 +142,7 @@ Public Class mxEditBase
         If Not Object.Equals(v, _ultimo) Then _ultimo = v : RaiseEvent mxValueChanged(Me, EventArgs.Empty)
         If Object.Equals(v, _inicio) Then Return
         _inicio = v
+        If mxError Then SetErro("")    ' the checks below show it again where the new value is still wrong
         AoValidar()
         RaiseEvent mxValidate(Me, EventArgs.Empty)
     End Sub
