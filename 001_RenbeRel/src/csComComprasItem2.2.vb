@@ -164,8 +164,8 @@ Partial Public Class csComComprasItem2
     Private Sub CallBackComVldTrib()
         Try
             If _dlgCST IsNot Nothing Then
-                ' Any result other than Yes throws into the catch. The CST dialog is then neither
-                ' disposed nor cleared, and the tax code is neither validated nor written.
+                ' Any result other than Yes throws into the catch, which drops the CST dialog; the tax
+                ' code is then neither validated nor written.
                 If _dlgCST.mxDialogResult = Windows.Forms.DialogResult.Yes Then
                     edTRIITC.mxText = _dlgCST.mxIcmSelecao
                     TRIANT = _dlgCST.mxIcmSelecao
@@ -186,6 +186,7 @@ Partial Public Class csComComprasItem2
             GravaCampo(edTRIITC, Nothing)
 
         Catch ex As Exception
+            _dlgCST?.Dispose() : _dlgCST = Nothing
             edTRIITC.SetErro(ex.Message)
         End Try
     End Sub

@@ -63,4 +63,119 @@ Public Class ComprasItemTests
             ConfereForm()
         End Using
     End Sub
+
+    ' Runs oAcao on the item form that editing the product opens, then cancels it where it is still open.
+    Private Sub EditaItem(oPainel As csComPainelProdutos, cProduto As String, oAcao As Action(Of csComComprasItem2), Optional oColuna As DataGridViewColumn = Nothing)
+        AoMostrarForm(Of csComComprasItem2)(Sub(f)
+                                                oAcao(f)
+                                                If f.Visible Then Controle(f, "btnCancela").PerformClick()
+                                            End Sub)
+        Clica(oPainel, If(oColuna, oPainel.colEdit), cProduto)
+        ConfereForm()
+    End Sub
+
+    Private Function Valores(f As csComComprasItem2, ParamArray aCampos() As String) As Decimal()
+        Return aCampos.Select(Function(c) CDec(Controle(f, c).mxValue)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub NewItemTakesProductListOrPriceTableValues()
+        Using oMain As New csPrincipal()
+            Dim oPainel = AbrePainel(oMain)
+            EditaItem(oPainel, "T10B", Sub(f)
+                                           Assert.Equal("Item de compra (INCLUSÃO)", f.Text)
+                                           Assert.Equal({0D, 20D, 2D, 1D, 0.5D, 4D, 12D, 35D}, Valores(f, "edQTDITC", "edPRCITC", "edDSCITC", "edDS1ITC", "edDS2ITC", "edIPIITC", "edBICITS", "edMVAITS"))
+                                           Assert.Equal("060", Controle(f, "edTRIITC").mxText)
+                                       End Sub)
+            oPainel.edTIPLIS.mxValue = 2
+            EditaItem(oPainel, "T10B", Sub(f) Assert.Equal({17.5D, 0D, 0D, 0D, 0D}, Valores(f, "edPRCITC", "edDSCITC", "edDS1ITC", "edDS2ITC", "edIPIITC")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrongTaxCodeOrIpiIsRefusedWithItsMessage()
+        Using oMain As New csPrincipal()
+            Dim oPainel = AbrePainel(oMain, cAtividade:="3")
+            Dim aMensagens = Mensagens(False)
+            EditaItem(oPainel, "T10B", Sub(f)
+                                           Dim edTRIITC As mxEditBase = Controle(f, "edTRIITC")
+                                           Assert.Equal("010", edTRIITC.mxText)   ' CST 60 from an industry
+                                           ' An unknown code opens the tax code dialog; cancelling it refuses the code, and Confirm too.
+                                           Digita(edTRIITC, "099")
+                                           Dim oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           oDlg.btnCancela.PerformClick()
+                                           Assert.Equal("CST inválido, verifique.", edTRIITC.mxMsgError)
+                                           Controle(f, "btnConfirma").PerformClick()
+                                           Assert.Equal(DialogResult.Retry, f.mxDialogResult)
+                                           ' The dialog picks a code; CST 60 from an industry is asked about, and refused where the user declines.
+                                           Digita(edTRIITC, "199")
+                                           oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           oDlg.edCST.mxValue = "41"
+                                           oDlg.btnConfirma.PerformClick()
+                                           Assert.Equal("141", edTRIITC.mxText)
+                                           Assert.False(edTRIITC.mxError)
+                                           Digita(edTRIITC, "060")
+                                           Assert.StartsWith("O fornecedor é indústria", edTRIITC.mxMsgError)
+                                           ' IPI on an item not taxed is asked about, and put back where the user declines.
+                                           Digita(edTRIITC, "141")
+                                           Digita(Controle(f, "edIPIITC"), "5")
+                                           Assert.Contains("não tributada", aMensagens.Last())
+                                           Assert.Equal(4D, CDec(Controle(f, "edIPIITC").mxValue))
+                                       End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmSavesTheItemCancelAndEscLeaveIt()
+        Using oMain As New csPrincipal()
+            Dim oPainel = AbrePainel(oMain)
+            EditaItem(oPainel, "T10A", Sub(f)
+                                           Digita(Controle(f, "edQTDITC"), "6")
+                                           Digita(Controle(f, "edPRCITC"), "9")
+                                           Controle(f, "btnConfirma").PerformClick()
+                                       End Sub)
+            Assert.Equal({6D, 9D, 10D, 5D}, Sql("SELECT CFIQTDITC, CFIPRCITC, CFIDSCITC, CFIDS1ITC FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10A'").Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
+            Assert.Equal(6D, CDec(oPainel.grLIS.Rows(Linha(oPainel, "T10A")).Cells("CFIQTDITC").Value))
+            ' A new item needs its quantity.
+            EditaItem(oPainel, "T10B", Sub(f)
+                                           Controle(f, "btnConfirma").PerformClick()
+                                           Assert.True(f.Visible)
+                                           Assert.Equal("Campo obrigatório.", Controle(f, "edQTDITC").mxMsgError)
+                                           Digita(Controle(f, "edQTDITC"), "3")
+                                           Controle(f, "btnConfirma").PerformClick()
+                                       End Sub)
+            Dim drNovo = Sql("SELECT * FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFINLJITC = 1 AND CFIPROITC = 'T10B'").Rows(0)
+            Assert.Equal({"PORCA T10", "UN", "FAB T10", "060"}, {"CFIDESITC", "CFIEMBITC", "CFIFABITC", "CFITRIITC"}.Select(Function(c) CStr(drNovo(c))).ToArray())
+            Assert.Equal({3D, 20D, 2D, 1D, 0.5D, 4D, 12D, 35D}, {"QTD", "PRC", "DSC", "DS1", "DS2", "IPI", "ICM", "MVA"}.Select(Function(c) CDec(drNovo("CFI" & c & "ITC"))).ToArray())
+            ' Cancel and Esc leave the item as it was.
+            EditaItem(oPainel, "T10A", Sub(f)
+                                           Digita(Controle(f, "edQTDITC"), "7")
+                                           Controle(f, "btnCancela").PerformClick()
+                                       End Sub)
+            EditaItem(oPainel, "T10A", Sub(f)
+                                           Digita(Controle(f, "edQTDITC"), "8")
+                                           GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.Escape)})
+                                           Assert.False(f.Visible)
+                                       End Sub)
+            Assert.Equal(6D, CDec(Sql("SELECT CFIQTDITC FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10A'").Rows(0)(0)))
+            Assert.True(oPainel.colEdit.Visible AndAlso oPainel.colAdd.Visible AndAlso oPainel.colSub.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddAndSubtractColumnsChangeTheQuantityByOne()
+        Using oMain As New csPrincipal()
+            Dim oPainel = AbrePainel(oMain)
+            Dim Quantidade = Function() CDec(Sql("SELECT CFIQTDITC FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10A'").Rows(0)(0))
+            Clica(oPainel, oPainel.colAdd, "T10A")
+            Assert.Equal(5D, Quantidade())
+            For i = 1 To 6
+                Clica(oPainel, oPainel.colSub, "T10A")
+            Next
+            Assert.Equal(0D, Quantidade())
+            ' + on a product without an item opens the item form on a new one.
+            EditaItem(oPainel, "T10B", Sub(f) Assert.Equal("Item de compra (INCLUSÃO)", f.Text), oPainel.colAdd)
+            Assert.Equal(0, Sql("SELECT * FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10B'").Rows.Count)
+        End Using
+    End Sub
 End Class
