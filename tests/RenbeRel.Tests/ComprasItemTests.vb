@@ -178,4 +178,20 @@ Public Class ComprasItemTests
             Assert.Equal(0, Sql("SELECT * FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10B'").Rows.Count)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub StorePasswordPassesOnlyTheStoresOwn()
+        Dim SenLoj = Function(cDigitada As String)
+                         csMainFuncoesDlg.mxLerSenha = Function(c) cDigitada
+                         Return maxUtilitarios.Componentes.maxInput.SenLoj("NOE", 11)
+                     End Function
+        Dim aMensagens = Mensagens()
+        Sql("DELETE FROM MXLOJCFI WHERE CFICODLOJ = 1; INSERT INTO MXLOJCFI (CFICODLOJ, CFISENLOJ) VALUES (1, '')")
+        Assert.False(SenLoj(""))
+        Assert.Equal("Senha da loja não cadastrada.", aMensagens.Last())
+        Sql("UPDATE MXLOJCFI SET CFISENLOJ = 'x9' WHERE CFICODLOJ = 1")
+        Assert.False(SenLoj("x8"))
+        Assert.Equal("Senha inválida.", aMensagens.Last())
+        Assert.True(SenLoj("x9"))
+    End Sub
 End Class
