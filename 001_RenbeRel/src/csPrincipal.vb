@@ -13,8 +13,9 @@ Public Class csPrincipal
         mnuPrincipal = New MenuStrip()
         mnuOutrasOpcoes = New ToolStripMenuItem("Outras opções")
         mnuPrincipal.Items.Add(mnuOutrasOpcoes)
-        AddOpcao("Compras", "Itens do pedido de compra", Sub() AbreForm(New csComPainelProdutos()))
         AddOpcao("Financeiro", "Relaciona agrupamento de extrato", Sub() AbreForm(New csFinRelacionaAgrupamentoExtrato()))
+        AddOpcao("Compras", "Sugestões de compras", Sub() AbreForm(New csComAnalisarSugestoesGiro()))
+        AddOpcao("Compras", "Itens do pedido de compra", Sub() AbreForm(New csComPainelProdutos()))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me

@@ -3,7 +3,7 @@ Option Explicit On
 
 Namespace My.Resources
 
-    'The program's images (My Project\Resources.resx; blank placeholders).
+    'The program's images (blank placeholders where the art is missing).
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
     Friend Module Resources
 
@@ -12,18 +12,29 @@ Namespace My.Resources
 
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
-                If resourceMan Is Nothing Then resourceMan = New Global.System.Resources.ResourceManager("RenbeRel.Resources", GetType(Resources).Assembly)
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("RenbeRel.Resources", GetType(Resources).Assembly)
+                End If
                 Return resourceMan
             End Get
         End Property
 
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
+        Friend ReadOnly Property erroEmail() As Global.System.Drawing.Bitmap
             Get
-                Return resourceCulture
+                Return CType(ResourceManager.GetObject("erroEmail", resourceCulture), Global.System.Drawing.Bitmap)
             End Get
-            Set(value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
+        End Property
+
+        Friend ReadOnly Property okemail() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("okemail", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property cs_im_Incluir16() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("cs_im_Incluir16", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
         End Property
 
         Friend ReadOnly Property cs_im_btConfir22() As Global.System.Drawing.Bitmap

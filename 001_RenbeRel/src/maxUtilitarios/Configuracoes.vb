@@ -8,34 +8,31 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
                 Return Global.RenbeRel.My.MySettings.Default.ConexaoOnLine
             End Get
         End Property
+
+        ' The installation's options (from the settings; a screen or test may change them while the program runs).
+        Public Property CNX_MASTER As Boolean = Global.RenbeRel.My.MySettings.Default.ConexaoMaster
         ' The company keeps more than one stock (the stock code is then asked for).
-        Public ReadOnly Property MULTIPLOS_ESTOQUE As Boolean
-            Get
-                Return Global.RenbeRel.My.MySettings.Default.MultiplosEstoques
-            End Get
-        End Property
-        ' The company is under the Simples Nacional (no ICMS credit, no ICMS question on purchases).
-        Public ReadOnly Property lSimplesNacional_Geral As Boolean
-            Get
-                Return Global.RenbeRel.My.MySettings.Default.SimplesNacional
-            End Get
-        End Property
-        ' The purchase module is in use.
-        Public ReadOnly Property USA_COMPRA As Boolean
-            Get
-                Return Global.RenbeRel.My.MySettings.Default.UsaCompra
-            End Get
-        End Property
+        Public Property MULTIPLOS_ESTOQUE As Boolean = Global.RenbeRel.My.MySettings.Default.MultiplosEstoques
+        Public Property USA_COMPRA As Boolean = Global.RenbeRel.My.MySettings.Default.UsaCompra
+        ' The company is under the Simples Nacional (no question on a purchase's ICMS).
+        Public Property lSimplesNacional_Geral As Boolean = Global.RenbeRel.My.MySettings.Default.SimplesNacional
+        ' Grid masks of cost and sale prices.
+        Public Const MASK_PCU As String = "N4"
+        Public Const MASK_PRC As String = "N2"
     End Module
 
+    ' The store's control record (CTR): the store code and its options.
     Public Module maxCFG
-        ' The store this installation runs in.
-        Public ReadOnly Property CFINLJCTR As Short
-            Get
-                Return Global.RenbeRel.My.MySettings.Default.Loja
-            End Get
-        End Property
+        Public ReadOnly Property CFINLJCTR As Short = Global.RenbeRel.My.MySettings.Default.Loja
+        ' "S": pending purchases are not deducted from suggestions (nor old suggestion items checked).
+        Public Property CFIICOCTR As String = Global.RenbeRel.My.MySettings.Default.IgnoraCompras
+        Public ReadOnly Property CFITTSCTR As String = Global.RenbeRel.My.MySettings.Default.TabelaTransferencia
+        Public ReadOnly Property CFIDCPCTR As Short = Global.RenbeRel.My.MySettings.Default.DecimaisPreco
     End Module
+
+    Public Class maxSet
+        Public Shared ReadOnly Property CSSET_ARQMORTO As Boolean = Global.RenbeRel.My.MySettings.Default.ArquivoMorto
+    End Class
 End Namespace
 
 Namespace Global.maxUtilitarios.Componentes

@@ -34,6 +34,15 @@ Namespace Global.maxUtilitarios.Componentes
             Public Shared Function ErroCadastro(Optional cMotivo As String = "") As String
                 Return "Não foi possível confirmar: verifique os dados informados." & If(String.IsNullOrEmpty(cMotivo), "", ";" & cMotivo)
             End Function
+
+            ' The progress of a long task: "Gravando (3/10)...".
+            Public Shared Function WaitProgress(cAcao As String, nAtual As Integer, nTotal As Integer) As String
+                Return $"{cAcao} ({nAtual}/{nTotal})..."
+            End Function
+
+            Public Shared Function OpcaoInvalida(cMotivo As String) As String
+                Return "Opção inválida: " & cMotivo
+            End Function
         End Class
 
     End Class

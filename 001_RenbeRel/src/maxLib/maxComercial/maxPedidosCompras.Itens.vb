@@ -1,6 +1,5 @@
 ' The purchase order's items (MXITCCFI): a new item's tax code and ICMS, the supplier, and an item's cost.
 Imports maxLib.maxPrincipal
-Imports maxLib.maxProdutos
 Imports maxUtilitarios.Componentes.BancoDados
 Imports maxUtilitarios.Componentes.Configuracoes
 Imports maxUtilitarios.Extensoes
@@ -28,22 +27,8 @@ Namespace Global.maxLib.maxComercial
         ' Set once the user has been through an item's IPI.
         Public Shared Property CSSET_COMCONFIPI As Boolean
 
-        Public Property mxConexao As maxConexao
-        Public Property MXLISCFI As maxDataSet
-        Public Property MXFORCFI As maxDataSet
         ' The item being edited is a new one.
         Public Property InclusaoItem As Boolean
-        Private _oPrc As maxPrecos
-
-        ' The product's prices, over the order's connection and product cursor.
-        Public ReadOnly Property mxPreco As maxPrecos
-            Get
-                If _oPrc Is Nothing Then _oPrc = New maxPrecos
-                _oPrc.mxConexao = mxConexao
-                _oPrc.MXLISCFI = MXLISCFI
-                Return _oPrc
-            End Get
-        End Property
 
         ' The supplier cursor (made on first use), positioned on supplier nCodFor where one is given.
         Public Sub setFORCFI(nCodFor As Integer)
@@ -59,7 +44,7 @@ Namespace Global.maxLib.maxComercial
             Return cTri
         End Function
 
-        ' A new item's ICMS rate: the product's (CFIICMLIS) from a supplier of the store's state (or where a state is unknown);
+        ' A new item's ICMS rate: the product's (CFINICLIS) from a supplier of the store's state (or where a state is unknown);
         ' from another state the interstate rate: 7% from the South and Southeast (but ES) to the other states, else 12%.
         Public Function comDefIcm() As Decimal
             Dim cOrigem As String = Convert.ToString(MXFORCFI?.mxFieldValue("CFIESTFOR")).Trim
@@ -67,7 +52,7 @@ Namespace Global.maxLib.maxComercial
             Using oCmd = mxConexao.mxComando("SELECT CFIESTLOJ FROM MXLOJCFI WHERE CFICODLOJ = @p0", CFINLJCTR)
                 cDestino = Convert.ToString(oCmd.ExecuteScalar()).Trim
             End Using
-            If cOrigem = "" OrElse cDestino = "" OrElse cOrigem = cDestino Then Return CDec(maxConv.GetNoEmpty(MXLISCFI?.mxFieldValue("CFIICMLIS"), 0D))
+            If cOrigem = "" OrElse cDestino = "" OrElse cOrigem = cDestino Then Return CDec(maxConv.GetNoEmpty(MXLISCFI?.mxFieldValue("CFINICLIS"), 0D))
             Dim aSulSudeste = {"SP", "RJ", "MG", "PR", "SC", "RS"}
             Return If(aSulSudeste.Contains(cOrigem) AndAlso Not aSulSudeste.Contains(cDestino), 7D, 12D)
         End Function
