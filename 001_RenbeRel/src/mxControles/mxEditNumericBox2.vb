@@ -91,8 +91,9 @@ Public Class mxEditNumericBox2
         Return n
     End Function
 
-    Private Function Ajusta(n As Decimal) As Decimal
-        If Not mxAceitaNegativo AndAlso n < 0 Then n = 0
+    ' Without mxAceitaNegativo a negative can't be typed; the program may still show one (a difference, a balance).
+    Private Function Ajusta(n As Decimal, Optional lDigitado As Boolean = False) As Decimal
+        If lDigitado AndAlso Not mxAceitaNegativo AndAlso n < 0 Then n = 0
         If _max > 0 AndAlso Math.Abs(n) > CDec(_max) Then n = Math.Sign(n) * CDec(_max)
         Return Math.Round(n, _dec, MidpointRounding.AwayFromZero)
     End Function
@@ -108,7 +109,7 @@ Public Class mxEditNumericBox2
     End Sub
 
     Protected Overrides Sub Confirma()
-        Dim n = Ajusta(Numero(NumericUpDown1.Text))
+        Dim n = Ajusta(Numero(NumericUpDown1.Text), True)
         If n <> _valor Then _valor = n
         Formata()
     End Sub
