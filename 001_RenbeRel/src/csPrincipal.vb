@@ -15,6 +15,7 @@ Public Class csPrincipal
         mnuPrincipal.Items.Add(mnuOutrasOpcoes)
         AddOpcao("Financeiro", "Relaciona agrupamento de extrato", Sub() AbreForm(New csFinRelacionaAgrupamentoExtrato()))
         AddOpcao("Compras", "Sugestões de compras", Sub() AbreForm(New csComAnalisarSugestoesGiro()))
+        AddOpcao("Compras", "Itens do pedido de compra", Sub() AbreForm(New csComPainelProdutos()))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me

@@ -28,11 +28,6 @@ Namespace Global.maxUtilitarios.Extensoes
             Return If(lSoPercentual, 0, nValor) + nValor * nPercentual / 100
         End Function
 
-        ' The value as text with nDecimais decimals ("V": value, thousands separated; lSimbolo: with the currency symbol).
-        <Extension> Public Function FormataValor(nValor As Decimal, cTipo As String, nDecimais As Integer, lSimbolo As Boolean) As String
-            Return If(lSimbolo, "R$ ", "") & nValor.ToString("N" & nDecimais, CultureInfo.GetCultureInfo("pt-BR"))
-        End Function
-
         Public Function NumToStr(nValor As Decimal) As String
             Return nValor.ToString(CultureInfo.GetCultureInfo("pt-BR"))
         End Function
