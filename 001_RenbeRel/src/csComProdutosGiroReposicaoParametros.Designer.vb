@@ -73,57 +73,45 @@ Partial Class csComProdutosGiroReposicaoParametros
         Me.pnParametros.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnParametros.Name = "pnParametros"
         '
-        'lbProdutos
+        'edProdutos
         '
         Me.lbProdutos.Location = New System.Drawing.Point(10, 10)
         Me.lbProdutos.Name = "lbProdutos"
         Me.lbProdutos.Size = New System.Drawing.Size(190, 22)
         Me.lbProdutos.Text = "Produtos"
-        '
-        'edProdutos
-        '
         Me.edProdutos.Location = New System.Drawing.Point(205, 10)
         Me.edProdutos.Name = "edProdutos"
         Me.edProdutos.Size = New System.Drawing.Size(260, 22)
         Me.edProdutos.mxModulo = "LIS"
         '
-        'lbGrupos
+        'edGrupos
         '
         Me.lbGrupos.Location = New System.Drawing.Point(10, 42)
         Me.lbGrupos.Name = "lbGrupos"
         Me.lbGrupos.Size = New System.Drawing.Size(190, 22)
         Me.lbGrupos.Text = "Grupos"
-        '
-        'edGrupos
-        '
         Me.edGrupos.Location = New System.Drawing.Point(205, 42)
         Me.edGrupos.Name = "edGrupos"
         Me.edGrupos.Size = New System.Drawing.Size(260, 22)
         Me.edGrupos.mxModulo = "GRP"
         '
-        'lbFabricantes
+        'edFabricantes
         '
         Me.lbFabricantes.Location = New System.Drawing.Point(10, 74)
         Me.lbFabricantes.Name = "lbFabricantes"
         Me.lbFabricantes.Size = New System.Drawing.Size(190, 22)
         Me.lbFabricantes.Text = "Fabricantes"
-        '
-        'edFabricantes
-        '
         Me.edFabricantes.Location = New System.Drawing.Point(205, 74)
         Me.edFabricantes.Name = "edFabricantes"
         Me.edFabricantes.Size = New System.Drawing.Size(260, 22)
         Me.edFabricantes.mxModulo = "FAB"
         '
-        'lbESTCOD
+        'edESTCOD
         '
         Me.lbESTCOD.Location = New System.Drawing.Point(10, 106)
         Me.lbESTCOD.Name = "lbESTCOD"
         Me.lbESTCOD.Size = New System.Drawing.Size(190, 22)
         Me.lbESTCOD.Text = "Estoque"
-        '
-        'edESTCOD
-        '
         Me.edESTCOD.Location = New System.Drawing.Point(205, 106)
         Me.edESTCOD.Name = "edESTCOD"
         Me.edESTCOD.Size = New System.Drawing.Size(100, 22)
@@ -131,150 +119,117 @@ Partial Class csComProdutosGiroReposicaoParametros
         Me.edESTCOD.mxShowBotaoLista = False
         Me.edESTCOD.mxDescricaoVisible = False
         '
-        'lbDATBAS
+        'edDATBAS
         '
         Me.lbDATBAS.Location = New System.Drawing.Point(10, 138)
         Me.lbDATBAS.Name = "lbDATBAS"
         Me.lbDATBAS.Size = New System.Drawing.Size(190, 22)
         Me.lbDATBAS.Text = "Período de vendas"
-        '
-        'edDATBAS
-        '
         Me.edDATBAS.Location = New System.Drawing.Point(205, 138)
         Me.edDATBAS.Name = "edDATBAS"
         Me.edDATBAS.Size = New System.Drawing.Size(220, 22)
         Me.edDATBAS.mxSelectedIndex = 2
         '
-        'lbUSAHOJ
+        'edUSAHOJ
         '
         Me.lbUSAHOJ.Location = New System.Drawing.Point(10, 138)
         Me.lbUSAHOJ.Name = "lbUSAHOJ"
         Me.lbUSAHOJ.Size = New System.Drawing.Size(190, 22)
         Me.lbUSAHOJ.Text = "Considerar vendas de hoje"
-        '
-        'edUSAHOJ
-        '
         Me.edUSAHOJ.Location = New System.Drawing.Point(205, 138)
         Me.edUSAHOJ.Name = "edUSAHOJ"
         Me.edUSAHOJ.Size = New System.Drawing.Size(80, 22)
         '
-        'lbDIAPRE
+        'edDIAPRE
         '
         Me.lbDIAPRE.Location = New System.Drawing.Point(10, 170)
         Me.lbDIAPRE.Name = "lbDIAPRE"
         Me.lbDIAPRE.Size = New System.Drawing.Size(190, 22)
         Me.lbDIAPRE.Text = "Dias para pedido"
-        '
-        'edDIAPRE
-        '
         Me.edDIAPRE.Location = New System.Drawing.Point(205, 170)
         Me.edDIAPRE.Name = "edDIAPRE"
         Me.edDIAPRE.Size = New System.Drawing.Size(80, 22)
         Me.edDIAPRE.mxCasasDecimais = 0
         '
-        'lbDIAENT
+        'edDIAENT
         '
         Me.lbDIAENT.Location = New System.Drawing.Point(10, 202)
         Me.lbDIAENT.Name = "lbDIAENT"
         Me.lbDIAENT.Size = New System.Drawing.Size(190, 22)
         Me.lbDIAENT.Text = "Dias para entrega"
-        '
-        'edDIAENT
-        '
         Me.edDIAENT.Location = New System.Drawing.Point(205, 202)
         Me.edDIAENT.Name = "edDIAENT"
         Me.edDIAENT.Size = New System.Drawing.Size(80, 22)
         Me.edDIAENT.mxCasasDecimais = 0
         '
-        'lbMGSSGC
+        'edMGSSGC
         '
         Me.lbMGSSGC.Location = New System.Drawing.Point(10, 234)
         Me.lbMGSSGC.Name = "lbMGSSGC"
         Me.lbMGSSGC.Size = New System.Drawing.Size(190, 22)
         Me.lbMGSSGC.Text = "% Margem de segurança"
-        '
-        'edMGSSGC
-        '
         Me.edMGSSGC.Location = New System.Drawing.Point(205, 234)
         Me.edMGSSGC.Name = "edMGSSGC"
         Me.edMGSSGC.Size = New System.Drawing.Size(80, 22)
         Me.edMGSSGC.mxCasasDecimais = 2
         '
-        'lbTPCSGC
+        'edTPCSGC
         '
         Me.lbTPCSGC.Location = New System.Drawing.Point(480, 10)
         Me.lbTPCSGC.Name = "lbTPCSGC"
         Me.lbTPCSGC.Size = New System.Drawing.Size(190, 22)
         Me.lbTPCSGC.Text = "Preço dos itens"
-        '
-        'edTPCSGC
-        '
         Me.edTPCSGC.Location = New System.Drawing.Point(675, 10)
         Me.edTPCSGC.Name = "edTPCSGC"
         Me.edTPCSGC.Size = New System.Drawing.Size(180, 22)
         '
-        'lbACOSGC
+        'edACOSGC
         '
         Me.lbACOSGC.Location = New System.Drawing.Point(480, 42)
         Me.lbACOSGC.Name = "lbACOSGC"
         Me.lbACOSGC.Size = New System.Drawing.Size(190, 22)
         Me.lbACOSGC.Text = "Abater compras pendentes"
-        '
-        'edACOSGC
-        '
         Me.edACOSGC.Location = New System.Drawing.Point(675, 42)
         Me.edACOSGC.Name = "edACOSGC"
         Me.edACOSGC.Size = New System.Drawing.Size(80, 22)
         '
-        'lbFORVPF
+        'edFORVPF
         '
         Me.lbFORVPF.Location = New System.Drawing.Point(480, 74)
         Me.lbFORVPF.Name = "lbFORVPF"
         Me.lbFORVPF.Size = New System.Drawing.Size(190, 22)
         Me.lbFORVPF.Text = "Fracionar embalagem"
-        '
-        'edFORVPF
-        '
         Me.edFORVPF.Location = New System.Drawing.Point(675, 74)
         Me.edFORVPF.Name = "edFORVPF"
         Me.edFORVPF.Size = New System.Drawing.Size(80, 22)
         '
-        'lbCZNSGC
+        'edCZNSGC
         '
         Me.lbCZNSGC.Location = New System.Drawing.Point(480, 106)
         Me.lbCZNSGC.Name = "lbCZNSGC"
         Me.lbCZNSGC.Size = New System.Drawing.Size(190, 22)
         Me.lbCZNSGC.Text = "Estoque negativo como zero"
-        '
-        'edCZNSGC
-        '
         Me.edCZNSGC.Location = New System.Drawing.Point(675, 106)
         Me.edCZNSGC.Name = "edCZNSGC"
         Me.edCZNSGC.Size = New System.Drawing.Size(80, 22)
         '
-        'lbEEDSGC
+        'edEEDSGC
         '
         Me.lbEEDSGC.Location = New System.Drawing.Point(480, 138)
         Me.lbEEDSGC.Name = "lbEEDSGC"
         Me.lbEEDSGC.Size = New System.Drawing.Size(190, 22)
         Me.lbEEDSGC.Text = "Exibir itens sem necessidade"
-        '
-        'edEEDSGC
-        '
         Me.edEEDSGC.Location = New System.Drawing.Point(675, 138)
         Me.edEEDSGC.Name = "edEEDSGC"
         Me.edEEDSGC.Size = New System.Drawing.Size(80, 22)
         '
-        'lbCPISGC
+        'edCPISGC
         '
         Me.lbCPISGC.Location = New System.Drawing.Point(480, 170)
         Me.lbCPISGC.Name = "lbCPISGC"
         Me.lbCPISGC.Size = New System.Drawing.Size(190, 22)
         Me.lbCPISGC.Text = "CPI"
         Me.lbCPISGC.Visible = False
-        '
-        'edCPISGC
-        '
         Me.edCPISGC.Location = New System.Drawing.Point(675, 170)
         Me.edCPISGC.Name = "edCPISGC"
         Me.edCPISGC.Size = New System.Drawing.Size(80, 22)
@@ -313,137 +268,107 @@ Partial Class csComProdutosGiroReposicaoParametros
         'pnEstoqueMinimo
         '
         '
-        'lbFORVPF2
+        'edFORVPF2
         '
         Me.lbFORVPF2.Location = New System.Drawing.Point(0, 0)
         Me.lbFORVPF2.Name = "lbFORVPF2"
         Me.lbFORVPF2.Size = New System.Drawing.Size(190, 22)
         Me.lbFORVPF2.Text = "Fracionar embalagem"
-        '
-        'edFORVPF2
-        '
         Me.edFORVPF2.Location = New System.Drawing.Point(195, 0)
         Me.edFORVPF2.Name = "edFORVPF2"
         Me.edFORVPF2.Size = New System.Drawing.Size(80, 22)
         '
-        'lbCLGPRO
+        'edCLGPRO
         '
         Me.lbCLGPRO.Location = New System.Drawing.Point(0, 32)
         Me.lbCLGPRO.Name = "lbCLGPRO"
         Me.lbCLGPRO.Size = New System.Drawing.Size(190, 22)
         Me.lbCLGPRO.Text = "Classificação ABC"
-        '
-        'edCLGPRO
-        '
         Me.edCLGPRO.Location = New System.Drawing.Point(195, 32)
         Me.edCLGPRO.Name = "edCLGPRO"
         Me.edCLGPRO.Size = New System.Drawing.Size(80, 22)
         '
-        'lbDIACLA
+        'edDIACLA
         '
         Me.lbDIACLA.Location = New System.Drawing.Point(0, 64)
         Me.lbDIACLA.Name = "lbDIACLA"
         Me.lbDIACLA.Size = New System.Drawing.Size(190, 22)
         Me.lbDIACLA.Text = "Dias classe A"
-        '
-        'edDIACLA
-        '
         Me.edDIACLA.Location = New System.Drawing.Point(195, 64)
         Me.edDIACLA.Name = "edDIACLA"
         Me.edDIACLA.Size = New System.Drawing.Size(80, 22)
         Me.edDIACLA.mxCasasDecimais = 0
         '
-        'lbDIACLB
+        'edDIACLB
         '
         Me.lbDIACLB.Location = New System.Drawing.Point(0, 96)
         Me.lbDIACLB.Name = "lbDIACLB"
         Me.lbDIACLB.Size = New System.Drawing.Size(190, 22)
         Me.lbDIACLB.Text = "Dias classe B"
-        '
-        'edDIACLB
-        '
         Me.edDIACLB.Location = New System.Drawing.Point(195, 96)
         Me.edDIACLB.Name = "edDIACLB"
         Me.edDIACLB.Size = New System.Drawing.Size(80, 22)
         Me.edDIACLB.mxCasasDecimais = 0
         '
-        'lbDIACLC
+        'edDIACLC
         '
         Me.lbDIACLC.Location = New System.Drawing.Point(0, 128)
         Me.lbDIACLC.Name = "lbDIACLC"
         Me.lbDIACLC.Size = New System.Drawing.Size(190, 22)
         Me.lbDIACLC.Text = "Dias classe C"
-        '
-        'edDIACLC
-        '
         Me.edDIACLC.Location = New System.Drawing.Point(195, 128)
         Me.edDIACLC.Name = "edDIACLC"
         Me.edDIACLC.Size = New System.Drawing.Size(80, 22)
         Me.edDIACLC.mxCasasDecimais = 0
         '
-        'lbDIAVEN
+        'edDIAVEN
         '
         Me.lbDIAVEN.Location = New System.Drawing.Point(480, 0)
         Me.lbDIAVEN.Name = "lbDIAVEN"
         Me.lbDIAVEN.Size = New System.Drawing.Size(190, 22)
         Me.lbDIAVEN.Text = "Dias de vendas"
-        '
-        'edDIAVEN
-        '
         Me.edDIAVEN.Location = New System.Drawing.Point(675, 0)
         Me.edDIAVEN.Name = "edDIAVEN"
         Me.edDIAVEN.Size = New System.Drawing.Size(80, 22)
         Me.edDIAVEN.mxCasasDecimais = 0
         '
-        'lbTIPCAL
+        'edTIPCAL
         '
         Me.lbTIPCAL.Location = New System.Drawing.Point(480, 32)
         Me.lbTIPCAL.Name = "lbTIPCAL"
         Me.lbTIPCAL.Size = New System.Drawing.Size(190, 22)
         Me.lbTIPCAL.Text = "Tipo de cálculo"
-        '
-        'edTIPCAL
-        '
         Me.edTIPCAL.Location = New System.Drawing.Point(675, 32)
         Me.edTIPCAL.Name = "edTIPCAL"
         Me.edTIPCAL.Size = New System.Drawing.Size(220, 22)
         '
-        'lbSITEST
+        'edSITEST
         '
         Me.lbSITEST.Location = New System.Drawing.Point(480, 64)
         Me.lbSITEST.Name = "lbSITEST"
         Me.lbSITEST.Size = New System.Drawing.Size(190, 22)
         Me.lbSITEST.Text = "Situação do estoque"
-        '
-        'edSITEST
-        '
         Me.edSITEST.Location = New System.Drawing.Point(675, 64)
         Me.edSITEST.Name = "edSITEST"
         Me.edSITEST.Size = New System.Drawing.Size(160, 22)
         '
-        'lbCONCOM
+        'edCONCOM
         '
         Me.lbCONCOM.Location = New System.Drawing.Point(480, 96)
         Me.lbCONCOM.Name = "lbCONCOM"
         Me.lbCONCOM.Size = New System.Drawing.Size(190, 22)
         Me.lbCONCOM.Text = "Compra consolidada"
-        '
-        'edCONCOM
-        '
         Me.edCONCOM.Location = New System.Drawing.Point(675, 96)
         Me.edCONCOM.Name = "edCONCOM"
         Me.edCONCOM.Size = New System.Drawing.Size(80, 22)
         '
-        'lbLOJCOM
+        'edLOJCOM
         '
         Me.lbLOJCOM.Location = New System.Drawing.Point(480, 128)
         Me.lbLOJCOM.Name = "lbLOJCOM"
         Me.lbLOJCOM.Size = New System.Drawing.Size(190, 22)
         Me.lbLOJCOM.Text = "Depósito de compra"
         Me.lbLOJCOM.Visible = False
-        '
-        'edLOJCOM
-        '
         Me.edLOJCOM.Location = New System.Drawing.Point(675, 128)
         Me.edLOJCOM.Name = "edLOJCOM"
         Me.edLOJCOM.Size = New System.Drawing.Size(250, 22)
