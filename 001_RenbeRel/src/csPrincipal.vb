@@ -15,6 +15,9 @@ Public Class csPrincipal
         mnuPrincipal.Items.Add(mnuOutrasOpcoes)
         AddOpcao("Financeiro", "Relaciona agrupamento de extrato", Sub() AbreForm(New csFinRelacionaAgrupamentoExtrato()))
         AddOpcao("Compras", "Sugestões de compras", Sub() AbreForm(New csComAnalisarSugestoesGiro()))
+        AddOpcao("Compras", "Calcular estoques mínimos", Sub()
+                                                             Using oDlg As New csComMinimosMaximosParam() : ShowDlg(Me, oDlg) : End Using
+                                                         End Sub)
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me
