@@ -36,5 +36,29 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("cs_im_Incluir16", resourceCulture), Global.System.Drawing.Bitmap)
             End Get
         End Property
+
+        Friend ReadOnly Property cs_im_btConfir22() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("cs_im_btConfir22", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property cs_im_grid_diminui() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("cs_im_grid_diminui", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property cs_im_grid_adiciona() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("cs_im_grid_adiciona", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property imPromocao() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("imPromocao", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
