@@ -120,11 +120,11 @@ Partial Public Class csComAnalisarSugestoesGiro
                                          "ESTOQUE MÍNIMO"))
 
         aEstoqueRede = New List(Of Object())
-        pnIncluirItem.Visible = nEvent = maxKeys.dbEvent.Incluir
+        pnIncluirItem.Visible = {maxKeys.dbEvent.Incluir, maxKeys.dbEvent.Alterar}.Contains(nEvent)
         pnAlteraFor.Visible = nEvent = maxKeys.dbEvent.Incluir
         setAGrupamento(False, True)
 
-        MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI)
+        MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI) : AtualizaStatusRede()
         esgLoadItens()
 
         setReadOnly({edLOJTRF, edREPTRF, edLISTRF, edOB1TRF, edOB2TRF, edOB3TRF}.AsEnumerable, nEvent <> maxKeys.dbEvent.Alterar)
@@ -182,7 +182,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         AddHandler liItens.mxGrid.CellFormatting, AddressOf liItens_CellFormatting
         AddHandler liItens.mxGrid.SelectionChanged, AddressOf liItens_SelectionChanged
 
-        grESG.mxDados = CarregaESG(liItens.mxGrid.mxCurrentDataRow?.Item("CFIPROISG"))
+        CarregaEstoqueRede()
 
         lbPedidosCompra.BackColor = grESG.itensPnTitle.Style.BackColor1.Color
         If Configuracoes.maxSTD.CNX_MASTER Then
@@ -253,10 +253,10 @@ Partial Public Class csComAnalisarSugestoesGiro
     Private Sub liItens_SelectionChanged(sender As Object, e As EventArgs)
         ' Totals are recomputed only for the network view currently shown.
         TotalizaRede(tlpTotais1.Visible)
-        grESG.mxDados = CarregaESG(liItens.mxGrid.mxCurrentDataRow?.Item("CFIPROISG"))
+        CarregaEstoqueRede()
     End Sub
 
-    Private Sub liItens_RowsRemoved(sender As Object, e As DataRowChangeEventArgs)
+    Private Sub liItens_RowsRemoved(sender As Object, e As DataRowChangeEventArgs) Handles MXISGCFI.RowDeleting
 
         If e.Row Is Nothing Then Exit Sub
 
@@ -275,7 +275,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
     End Sub
 
-    Private Sub btAgrupaItens_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub btAgrupaItens_CheckedChanged(sender As Object, e As EventArgs) Handles btAgrupaItens.CheckedChanged
 
         setAGrupamento(btAgrupaItens.Checked, False)
         liItens.SetFocus()
@@ -326,7 +326,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         End If
     End Sub
 
-    Private Sub gr_Enter(sender As Object, e As EventArgs)
+    Private Sub gr_Enter(sender As Object, e As EventArgs) Handles liItens.Enter, grEstoqueRede.Enter, grESG.Enter
         AplicarEstilos(epDetalhes.TitleStyle, mxDefColors.FundoTituloPainel, Color.Black)
         AplicarEstilos(grEstoqueRede.itensPnTitle.Style, mxDefColors.FundoTituloPainel, Color.Black)
         AplicarEstilos(grESG.itensPnTitle.Style, mxDefColors.FundoTituloPainel, Color.Black)
@@ -359,7 +359,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                 btCancelar.PerformClick()
                 Exit Sub
             End If
-        ElseIf nEvent = maxKeys.dbEvent.Incluir Then
+        ElseIf {maxKeys.dbEvent.Incluir, maxKeys.dbEvent.Alterar}.Contains(nEvent) Then
 
             AddTableDS("MXISGCFI", MXISGCFI)
 
@@ -376,9 +376,6 @@ Partial Public Class csComAnalisarSugestoesGiro
 
             End If
 
-        ElseIf nEvent = maxKeys.dbEvent.Alterar Then
-            ' The Alterar event is passed to mxOperacao before GravacaoDados runs.
-            mxOperacao.mxEvent = nEvent
         End If
 
         GravacaoDados(nEvent)

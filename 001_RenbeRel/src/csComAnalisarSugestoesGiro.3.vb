@@ -15,11 +15,11 @@ Partial Public Class csComAnalisarSugestoesGiro
 
 #Region "Produtos Grid"
 
-    Private Sub btIncluirItem_Click(sender As Object, e As EventArgs)
-        maxFuncoes.mxExecButton(sender, AddressOf ProcessaSugestoes, nEvent = maxKeys.dbEvent.dbINSERT, False)
+    Private Sub btIncluirItem_Click(sender As Object, e As EventArgs) Handles btIncluirItem.Click
+        maxFuncoes.mxExecButton(sender, AddressOf ProcessaSugestoes, {maxKeys.dbEvent.dbINSERT, maxKeys.dbEvent.Alterar}.Contains(nEvent), False)
     End Sub
 
-    Private Sub btParametriza_Click(sender As Object, e As EventArgs)
+    Private Sub btParametriza_Click(sender As Object, e As EventArgs) Handles btParametriza.Click
         maxFuncoes.mxExecButton(sender, Sub()
                                             Dim csParametrizaSugestao As Object = Activator.CreateInstance(Type.GetType("RenbeRel.csComAnalisarSugestoesAlteraParametros", True), tbEdit.Rows(0)) ' on mxFrmDlg, into the build with the editing of a suggestion
                                             ' Outside insert mode the dialog is read-only and
@@ -71,7 +71,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                         End Sub, True, False)
     End Sub
 
-    Private Sub btExibeMenos_Click(sender As Object, e As EventArgs)
+    Private Sub btExibeMenos_Click(sender As Object, e As EventArgs) Handles btExibeMenos.Click
         maxFuncoes.mxExecButton(sender, Sub()
                                             btExibeMenos.Checked = True
                                             btExibeTudo.Checked = False
@@ -92,7 +92,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                         End Sub, True, False)
     End Sub
 
-    Private Sub btExibeTudo_Click(sender As Object, e As EventArgs)
+    Private Sub btExibeTudo_Click(sender As Object, e As EventArgs) Handles btExibeTudo.Click
         maxFuncoes.mxExecButton(sender, Sub()
                                             btExibeMenos.Checked = False
                                             btExibeTudo.Checked = True
@@ -111,7 +111,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                         End Sub, True, False)
     End Sub
 
-    Private Sub btEstMinimo_Click(sender As Object, e As EventArgs)
+    Private Sub btEstMinimo_Click(sender As Object, e As EventArgs) Handles btEstMinimo.Click
         maxFuncoes.mxExecButton(sender, Sub()
                                             For Each xCampo As String In { _
                                                                           "CLG",
@@ -208,7 +208,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         ' and the result replaces MXISGCFI with a new table sorted by product and store.
         MXISGCFI = MXISGCFI.DefaultView.ToTable(True).Copy
 
-        liItens.Carregar(Nothing, False)
+        liItens.Carregar(MXISGCFI, False)
         For Each _row As DataRow In liItens.mxDados.Rows
             ' The total price is recalculated as quantity times unit price, for example 4 × 2.50 =
             ' 10.00.

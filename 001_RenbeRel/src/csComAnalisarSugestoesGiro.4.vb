@@ -32,7 +32,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
                 Using frm As New csComSugestaoItem
                     frm.mxRowSGC = tbEdit.Rows(0)
-                    frm.mxRowISG = MXISGCFI(nlLINISG)
+                    frm.mxRowISG = liItens.mxGrid.mxCurrentDataRow
 
                     frm.CarregarDados(mxCompra.mxProduto)
                     frm.ShowDialog()
@@ -113,7 +113,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
                         ' The item row takes the new supplier only after the distribution rows
                         ' have been rebuilt.
-                        Me.ISG_AtuFOR(MXISGCFI.Rows(nlLINISG), edtCod2.mxValue, Me.cadGetField("FANFOR", edtCod2.mxValue))
+                        Me.ISG_AtuFOR(liItens.mxGrid.mxCurrentDataRow, edtCod2.mxValue, Me.cadGetField("FANFOR", edtCod2.mxValue))
 
                         grESG.Carregar()
                     End If

@@ -118,7 +118,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 #Region "Validações"
 
 #Region "Campos"
-    Private Sub edLOJTRF_mxValidate(sender As Object, e As EventArgs)
+    Private Sub edLOJTRF_mxValidate(sender As Object, e As EventArgs) Handles edLOJTRF.mxValidate
         ' The other store field, CFG.CFINLJCTR, 999 and 0 are all refused as transfer store codes.
         If {edNLJTRF.mxValue, CFG.CFINLJCTR, 999S, 0}.Contains(edLOJTRF.mxValue) Then
             edLOJTRF.SetErro("Código inválido.")

@@ -223,7 +223,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
             Using oDS As New maxDataSetRepository(mxConn)
 
-                Dim cSugestaoCompras As New csComSugestoesReposicaoGiro.SugestaoCompras(Me, oDS, {cSugItens.ToString}.ToList, tbEdit.Rows(0), dbEvent.Incluir) With
+                Dim cSugestaoCompras As New csComSugestoesReposicaoGiro.SugestaoCompras(Me, oDS, {cSugItens.ToString}.ToList, tbEdit.Rows(0), dbEvent.ComSugestoesReposicaoGiro) With
                     {.mxTipoSugestao = TipoSugestao.Giro}
 
                 ExecOnThread(Sub()
@@ -323,19 +323,19 @@ Partial Public Class csComAnalisarSugestoesGiro
 
     End Sub
 
-    Private Sub AtualizaISG1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AtualizaISG1(ByVal sender As Object, ByVal e As EventArgs) Handles liItens.mxConsultar
         K_ISG()
     End Sub
 
-    Private Sub AtualizaISG2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AtualizaISG2(ByVal sender As Object, ByVal e As EventArgs) Handles liItens.mxAlterar
         K_ISG()
     End Sub
 
-    Private Sub AtualizaISG3(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AtualizaISG3(ByVal sender As Object, ByVal e As EventArgs) Handles liItens.mxExcluir
         K_ISG()
     End Sub
 
-    Private Sub AtualizaEstoqueRede(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AtualizaEstoqueRede(ByVal sender As Object, ByVal e As EventArgs) Handles grEstoqueRede.mxAlterar
         K_EstoqueRede()
     End Sub
 

@@ -112,7 +112,14 @@ Public Module csMainControls
 
         Private Sub Monta()
             Dim pnBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .AutoSize = True}
-            Dim btOk As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}, btCancela As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
+            Dim btOk As New Button With {.Text = "OK"}, btCancela As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
+            ' OK only with the fields' checks passed: no code refused, the required ones filled.
+            AddHandler btOk.Click, Sub()
+                                       Dim oCampo = aFontes.Select(Function(f) TryCast(f.boundValue, mxEditBase)).FirstOrDefault(Function(ed) ed IsNot Nothing AndAlso (ed.mxError OrElse (ed.mxCampoObrigatorio AndAlso maxUtilitarios.Extensoes.Empty(ed.mxValue))))
+                                       If oCampo Is Nothing Then mxDlgMsg.DialogResult = DialogResult.OK : Return
+                                       If Not oCampo.mxError Then oCampo.SetErro("Campo obrigatório.")
+                                       oCampo.Focus()
+                                   End Sub
             pnBotoes.Controls.AddRange({btCancela, btOk})
             mxDlgMsg.Controls.AddRange({pnCampos, pnBotoes})
             mxDlgMsg.AcceptButton = btOk : mxDlgMsg.CancelButton = btCancela

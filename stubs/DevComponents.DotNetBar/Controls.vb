@@ -184,12 +184,16 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        Public Event CheckedChanged As EventHandler
+
         Public Property Checked As Boolean
             Get
                 Return _chk
             End Get
             Set(value As Boolean)
+                If _chk = value Then Return
                 _chk = value : Invalidate()
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

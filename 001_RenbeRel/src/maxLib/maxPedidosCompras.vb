@@ -55,19 +55,24 @@ Namespace Global.maxLib.maxComercial
             If Not String.IsNullOrEmpty(cExpressao) Then oCol.Expression = cExpressao
         End Sub
 
-        ' The suggestion's items, by product and store, with the supplier's name, the totals of cost and sale and the
-        ' product's current price cCampoPreco (where given) as the cost.
+        ' The suggestion's items, by product and store, with the supplier's name, the totals of cost and sale, the
+        ' product's current price cCampoPreco (where given) as the cost, and as the suggestion computed them: the days of
+        ' sales, the daily average, the days to cover, the safety margin and the need; with room for the product's
+        ' network totals (EstoqueRede, ReposicRede).
         Public Function isgLoadItens(nCodigo As Long, nLoja As Integer, Optional oParam As Object = Nothing, Optional cCampoPreco As String = Nothing) As DataTable
             Dim dt As DataTable = Nothing
             Dim cPreco As String = If(String.IsNullOrEmpty(cCampoPreco), "CFIPCUISG", $"COALESCE(L.{cCampoPreco}, CFIPCUISG)")
-            oDS.mxConn.ExecuteSQL($"SELECT I.*, COALESCE(F.CFIFANFOR, '') AS CFIFFOISG, {cPreco} AS CFIPCUATU, CFIQTVISG * CFIPRCISG AS CFITPVISG" &
-                                  " FROM MXISGCFI I LEFT JOIN MXFORCFI F ON F.CFICODFOR = I.CFIFORISG LEFT JOIN MXLISCFI L ON L.CFICODLIS = I.CFIPROISG" &
+            oDS.mxConn.ExecuteSQL($"SELECT I.*, COALESCE(F.CFIFANFOR, '') AS CFIFFOISG, {cPreco} AS CFIPCUATU, CFIQTDISG * {cPreco} AS CFITPCISG, CFIQTVISG * CFIPRCISG AS CFITPVISG," &
+                                  " S.CFIDVESGC AS CFIDVEISG, ROUND(MXDIV(CFIQTVISG, S.CFIDVESGC), 6) AS CFIMVDISG, S.CFIDIPSGC + S.CFIDIESGC AS CFIQTRISG," &
+                                  " S.CFIMGSSGC AS CFIMGSISG, ROUND(MXDIV(CFIQTVISG, S.CFIDVESGC) * (S.CFIDIPSGC + S.CFIDIESGC) * (1 + S.CFIMGSSGC / 100), 6) AS CFINCOISG" &
+                                  " FROM MXISGCFI I JOIN MXSGCCFI S ON S.CFICODSGC = I.CFISGCISG AND S.CFINLJSGC = I.CFINLJISG" &
+                                  " LEFT JOIN MXFORCFI F ON F.CFICODFOR = I.CFIFORISG LEFT JOIN MXLISCFI L ON L.CFICODLIS = I.CFIPROISG" &
                                   " WHERE CFISGCISG = @p0 AND CFINLJISG = @p1 ORDER BY CFIPROISG, CFILOJISG", dt, {CInt(nCodigo), CShort(nLoja)})
             For Each oRow As DataRow In dt.Rows
                 oRow("CFIPCUISG") = oRow("CFIPCUATU")
             Next
             dt.Columns.Remove("CFIPCUATU")
-            isgAddCol(dt, "CFITPCISG", GetType(Decimal), 0, "CFIQTDISG * CFIPCUISG")
+            isgAddCol(dt, "EstoqueRede", GetType(Decimal), 0, Nothing) : isgAddCol(dt, "ReposicRede", GetType(Decimal), 0, Nothing)
             dt.AcceptChanges()
             Return dt
         End Function

@@ -31,12 +31,13 @@ Namespace Global.maxUtilitarios.Extensoes
             Modificar = 2
             mxProcurar = 4
             EventNavigate = 4
-            ' Item actions of the suggestion analysis (editing an item, its quantity and supplier, dropping it, a key on
-            ' the network stock) and the analysis of one product of a suggestion.
-            dbEditar = 7
-            dbEditarItem = 8
-            dbExcluirItem = 9
-            dbKEYDOWN = 10
+            ' Item actions of the suggestion analysis, as its item lists raise them: viewing an item (Consultar), its
+            ' quantity and supplier (Alterar, Enter), dropping it (Excluir, Delete), Enter on the network stock.
+            dbEditar = 4
+            dbEditarItem = 2
+            dbExcluirItem = 3
+            dbKEYDOWN = 2
+            ' The analysis of one product of a suggestion.
             ComSugestoesReposicaoGiro = 11
         End Enum
 

@@ -210,6 +210,8 @@ Public Class mxListaItens
         If b = ShowButtons.btCancelar Then mxGrid.CancelEdit()
         mxEvent = {maxKeys.dbEvent.Nenhum, maxKeys.dbEvent.Incluir, maxKeys.dbEvent.Alterar, maxKeys.dbEvent.Excluir, maxKeys.dbEvent.Consultar, maxKeys.dbEvent.Processar, maxKeys.dbEvent.Cancelar}(b)
         If mxPermiteEdicao AndAlso (b = ShowButtons.btIncluir OrElse b = ShowButtons.btAlterar) Then StateButtons(False)
+        ' An editable list drops its current row itself; the handler then sees the list without it.
+        If mxPermiteEdicao AndAlso b = ShowButtons.btExcluir AndAlso mxGrid.mxCurrentDataRow IsNot Nothing Then _dados.Rows.Remove(mxGrid.mxCurrentDataRow)
         Dim ev = {Nothing, mxIncluirEvent, mxAlterarEvent, mxExcluirEvent, mxConsultarEvent, mxConfirmarEvent, mxCancelarEvent}(b)
         ev?.Invoke(Me, EventArgs.Empty)
         If b >= ShowButtons.btConfirmar Then StateButtons(True)
