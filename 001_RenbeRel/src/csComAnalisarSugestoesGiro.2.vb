@@ -407,7 +407,7 @@ Partial Public Class csComAnalisarSugestoesGiro
             ' higher option opens the same form as "scGIR".
             Select Case nOpcao
                 Case 0
-                    Dim oSugestoes As Form = Activator.CreateInstance(Type.GetType("RenbeRel.csComSugestoes", True), nOpcao) ' csComSugestoes comes into the build with the minimum-stock suggestion
+                    Dim oSugestoes As New csComSugestoesOld(nOpcao)
                     oSugestoes.Name = "scEST"
                     oForm = oSugestoes
                     AbreForm(oForm, "COM", 9, Nothing, csMainFuncoes.TipoControleVideo.tcvLockWindow, maxKeys.dbEvent.nothing, Nothing, Nothing, Nothing, True, False, True, Nothing, Nothing)

@@ -176,6 +176,20 @@ Partial Public Class csComSugestoesOld
     End Function
 
 #Region "Classes Internas"
+    ' Runs the suggestion's processing on ExecOnThread's worker; the wait message shows the step it reports.
+    Private Class clFastExecute
+        Public oForm As csComSugestoesOld
+        Public cMensagem As String
+
+        Public Sub Executar()
+            oForm.oSugestao.Processar(cMensagem)
+        End Sub
+
+        Public Function ObterMensagem() As String
+            Return cMensagem
+        End Function
+    End Class
+
     Partial Private Class SugestaoCompras
         Private Sender As csComSugestoesOld
         Private ESTCOD As Short = 1
@@ -257,8 +271,7 @@ Partial Public Class csComSugestoesOld
                     cCodIni = If(.mxText IsNot Nothing, If(.mxText.Split("|"c)(0) IsNot Nothing, .mxText.Split("|"c)(0), String.Empty), String.Empty)
                     cCodFim = If(.mxText IsNot Nothing, If(.mxText.Split("|"c)(1) IsNot Nothing, .mxText.Split("|"c)(1), String.Empty), String.Empty)
                     If cTab <> "LIS" Then
-                        ' An empty start defaults to the lowest code in table cTab. The end is not
-                        ' defaulted.
+                        ' An empty start defaults to the lowest code in table cTab.
                         cCodIni = CStr(maxUtilitarios.Extensoes.maxConv.GetNoEmpty(cCodIni, Sender.oDS.mxConn.mxGetField(cTab, "MIN(CFICOD" + cTab + ")")))
                     Else
                         ' For products, a start made only of dots and spaces counts as empty. For
@@ -267,6 +280,8 @@ Partial Public Class csComSugestoesOld
                             cCodIni = CStr(Sender.oDS.mxConn.mxGetField(cTab, "MIN(CFICOD" + cTab + ")"))
                         End If
                     End If
+                    ' An empty end defaults to the highest code in table cTab.
+                    If cCodFim.Replace(".", "").Replace(" ", "") = "" Then cCodFim = CStr(Sender.oDS.mxConn.mxGetField(cTab, "MAX(CFICOD" + cTab + ")"))
                 End If
             End With
         End Sub

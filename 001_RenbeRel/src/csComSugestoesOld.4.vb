@@ -276,12 +276,12 @@ Partial Public Class csComSugestoesOld
                             End If
                             If Len(T_Str) >= 60 Then
                                 aStr = aStr + "^" + T_Str + "^"
-                                If k < Len(aGrupos) Then aStr = aStr + ";"
+                                If k < aGrupos.Count - 1 Then aStr = aStr + ";"
                                 T_Str = ""
                                 Nr += 1
                                 If Nr = 11 Then Exit For
                             Else
-                                If k < Len(aGrupos) Then T_Str = T_Str + ", "
+                                If k < aGrupos.Count - 1 Then T_Str = T_Str + ", "
                             End If
                         Next
 

@@ -184,9 +184,9 @@ Partial Public Class csComSugestoesOld
                         ' to CFIMINITC.
                         nQtdeSol = nSOLICI                                  ' ## Armazena o valor da sugestão
 
-                        ' When edSITEST is "A", only stores below their minimum are suggested;
+                        ' When edSITEST is "A" (Abaixo do minimo), only stores below their minimum are suggested;
                         ' otherwise every store is evaluated.
-                        If .edSITEST.Tag <> "A" OrElse nTotEst < nQtdeMin Then
+                        If Not CStr(.edSITEST.Tag).StartsWith("A") OrElse nTotEst < nQtdeMin Then
 
                             '## Calcula o estoque da sugestão de acordo com o periodo (estoque para 30 dias)
                             nSOLICI = (nSOLICI / 30) * nCobEstoque

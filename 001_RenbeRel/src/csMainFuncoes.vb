@@ -30,4 +30,14 @@ Public Module csMainFuncoes
         oForm.Show()
         If lFocar Then oForm.Activate()
     End Sub
+
+    ' The items (table of cAlias, CFI<master><alias>) of the master's current record (e.g. the order's), meeting cFiltro where given.
+    Public Function csSqlItens(oMestre As maxLib.maxPrincipal.maxDataSet, cAlias As String, oParam3 As Object, nParam4 As Short, oParam5 As Object, Optional cFiltro As String = "") As DataTable
+        Dim cM As String = oMestre.mxRetTable.TableName.Substring(2, 3), dt As DataTable = Nothing
+        Using oConn As New maxUtilitarios.Componentes.BancoDados.maxConexao()
+            oConn.ExecuteSQL($"SELECT * FROM MX{cAlias}CFI WHERE CFI{cM}{cAlias} = @p0 AND CFINLJ{cAlias} = @p1{If(String.IsNullOrEmpty(cFiltro), "", " AND " & cFiltro)} ORDER BY SR_RECNO",
+                             dt, {oMestre.mxFieldValue("CFICOD" & cM), oMestre.mxFieldValue("CFINLJ" & cM)})
+        End Using
+        Return dt
+    End Function
 End Module

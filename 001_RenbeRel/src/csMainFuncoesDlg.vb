@@ -8,7 +8,8 @@ Public Module csMainFuncoesDlg
                                                        If(lPergunta, MessageBoxIcon.Question, MessageBoxIcon.Information)) = DialogResult.Yes
 
     Public Sub MsgDlg(cMensagem As String, Optional oOwner As Object = Nothing, Optional nTipo As Integer = 0, Optional eAlinhamento As StringAlignment = StringAlignment.Center,
-                      Optional cTitulo As String = "", Optional oParam6 As Object = Nothing, Optional oParam7 As Object = Nothing, Optional lParam8 As Boolean = False)
+                      Optional cTitulo As String = "", Optional oParam6 As Object = Nothing, Optional oParam7 As Object = Nothing, Optional lIgnoraVazia As Boolean = False)
+        If lIgnoraVazia AndAlso String.IsNullOrEmpty(cMensagem) Then Return
         mxExibirMensagem.Invoke(Convert.ToString(cMensagem).Replace(";", vbCrLf), False)
     End Sub
 

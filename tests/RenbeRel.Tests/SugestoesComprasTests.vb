@@ -42,13 +42,13 @@ Public Class SugestoesComprasTests
     End Sub
 
     ' Incluir on the list, answering the kind of suggestion, gives the wizard it opens.
-    Private Function AbreAssistente(oMain As csPrincipal, oTela As csComAnalisarSugestoesGiro, nOpcao As Integer) As csComSugestoesReposicaoGiro
+    Private Function AbreAssistente(Of T As Form)(oMain As csPrincipal, oTela As csComAnalisarSugestoesGiro, nOpcao As Integer) As T
         AddHandler oTela.mxDlgTIP.Shown, Sub()
                                              oTela.mxDlgTIP.mxOpcao = nOpcao
                                              oTela.mxDlgTIP.btConfirmar.PerformClick()
                                          End Sub
         oTela.btIncluir.PerformClick()
-        Return oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro).Single()
+        Return oMain.MdiChildren.OfType(Of T).Single()
     End Function
 
     <Fact>
@@ -57,7 +57,7 @@ Public Class SugestoesComprasTests
         Using oMain As New csPrincipal()
             Dim aMensagens = Mensagens(True)
             Dim oTela = AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras")
-            Dim oAssistente = AbreAssistente(oMain, oTela, 1)
+            Dim oAssistente = AbreAssistente(Of csComSugestoesReposicaoGiro)(oMain, oTela, 1)
             Assert.Equal("scREP", oAssistente.Name)
             With oAssistente.pnSugestaoParametros
                 oAssistente.pnEtapas.mxBtAvancar.PerformClick()

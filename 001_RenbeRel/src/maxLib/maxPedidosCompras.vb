@@ -100,6 +100,11 @@ Namespace Global.maxLib.maxComercial
             Return dtItens.AsEnumerable.Where(Function(r) r.RowState <> DataRowState.Deleted).Sum(Function(r) CDec(r("CFIQTDITC")) * CDec(r("CFIPRCITC")))
         End Function
 
+        ' The components of nQtde kits cKit added to dt: only the sales suggestion calls it, which the program has no way to start.
+        Public Sub iteQtdKit(dt As DataTable, nQtde As Decimal, cKit As String)
+            Throw New NotSupportedException("Composição de kits: só a sugestão por vendas a usa, e ela não tem início no programa.")
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             _oDS?.Dispose()
         End Sub

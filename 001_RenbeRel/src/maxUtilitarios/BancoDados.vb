@@ -86,10 +86,13 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             Return oPadrao
         End Function
 
-        ' The stores this connection reaches, each {store code, connection}: one database serves them all here.
+        ' The stores this connection reaches (the head office's reaches the on-line ones), each {store code, connection}:
+        ' one database serves them all here.
         Public ReadOnly Property sndConnections As List(Of Object())
             Get
-                Return New List(Of Object()) From {New Object() {Global.RenbeRel.My.MySettings.Default.Loja, Me}}
+                Dim dt As DataTable = Nothing
+                ExecuteSQL("SELECT CFICODLOJ FROM MXLOJCFI WHERE CFIONLLOJ = 'S' ORDER BY CFICODLOJ", dt)
+                Return dt.Rows.Cast(Of DataRow).Select(Function(r) New Object() {r(0), Me}).ToList
             End Get
         End Property
 
@@ -139,6 +142,11 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             Using oConn As New maxConexao(eTipo)
                 Return oConn.ExecuteSQL(oConsulta.cSql, drRet, oConsulta.aValores)
             End Using
+        End Function
+
+        ' The table of an alias in SQL.
+        Public Function amTabSql(cAlias As String) As String
+            Return maxConexao.mxTabela(cAlias)
         End Function
 
         Public Function sqlDbDate(Optional oConexao As maxConexao = Nothing) As Date

@@ -28,6 +28,11 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
         Public Shared ReadOnly Property CFIDCPCTR As Short = Global.RenbeRel.My.MySettings.Default.DecimaisPreco
     End Class
 
+    ' Options made for particular customers' installations: none is this one's.
+    Public Class maxCliCS
+        Public Shared ReadOnly Property LILY As Boolean = False
+    End Class
+
     Public Class maxSet
         Public Shared ReadOnly Property CSSET_ARQMORTO As Boolean = Global.RenbeRel.My.MySettings.Default.ArquivoMorto
     End Class

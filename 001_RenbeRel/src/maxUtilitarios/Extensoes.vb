@@ -68,6 +68,16 @@ Namespace Global.maxUtilitarios.Extensoes
             Return Mid(cTexto, nInicio, nTamanho)
         End Function
 
+        ' Whether cParte (not empty) is found in cTexto.
+        Public Function foundStr(cParte As String, cTexto As String) As Boolean
+            Return Not String.IsNullOrEmpty(cParte) AndAlso If(cTexto, "").Contains(cParte)
+        End Function
+
+        ' The number as text of nTamanho digits, zeros on the left.
+        Public Function StrZero(nValor As Object, nTamanho As Integer) As String
+            Return Format(CDec(nValor), New String("0"c, nTamanho))
+        End Function
+
         ' The text between cPrefixo and cSufixo (trimmed first where lTrim), or empty where it is empty.
         <System.Runtime.CompilerServices.Extension>
         Public Function NoEmpty(cTexto As String, cPrefixo As String, cSufixo As String, lTrim As Boolean) As String

@@ -69,6 +69,11 @@ Namespace Global.maxUtilitarios.Extensoes
             Return Date.MinValue
         End Function
 
+        ' The date as text yyyymmdd.
+        Public Function DToS(dData As Date) As String
+            Return dData.ToString("yyyyMMdd")
+        End Function
+
         ' The database's date and time.
         Public Function DefDateTime(oConexao As Componentes.BancoDados.maxConexao) As Date
             Return CDate(oConexao.mxComando("SELECT LOCALTIMESTAMP(0)").ExecuteScalar())
@@ -120,6 +125,12 @@ Namespace Global.maxUtilitarios.Extensoes
                 If oControle IsNot Nothing Then oControle.Enabled = True
             End Try
         End Sub
+
+        ' The kind of a value: "N" number, "C" text, "D" date, "L" logical, "U" none.
+        Public Function ValType(oValor As Object) As String
+            If oValor Is Nothing OrElse IsDBNull(oValor) Then Return "U"
+            Return If(TypeOf oValor Is String OrElse TypeOf oValor Is Char, "C", If(TypeOf oValor Is Date, "D", If(TypeOf oValor Is Boolean, "L", If(IsNumeric(oValor), "N", "U"))))
+        End Function
 
         ' Asks where to save a file of the extension; valid with the path in mxMensagem.
         Public Function ShowSaveFile(cExtensao As String, cNome As String) As Componentes.maxInput.Retorno
