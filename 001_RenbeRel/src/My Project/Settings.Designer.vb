@@ -75,6 +75,14 @@ Namespace My
             End Get
         End Property
 
+        'The company is under the Simples Nacional tax regime.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property SimplesNacional() As Boolean
+            Get
+                Return CType(Me("SimplesNacional"), Boolean)
+            End Get
+        End Property
+
         'Purchases in use: pending purchase orders are deducted from suggestions (with IgnoraCompras "N").
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")>
         Public ReadOnly Property UsaCompra() As Boolean
@@ -110,6 +118,14 @@ Namespace My
         Public ReadOnly Property ArquivoMorto() As Boolean
             Get
                 Return CType(Me("ArquivoMorto"), Boolean)
+            End Get
+        End Property
+
+        'The customer whose own rules the program follows (e.g. INOVACAO), empty for none.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public ReadOnly Property Cliente() As String
+            Get
+                Return CType(Me("Cliente"), String)
             End Get
         End Property
     End Class

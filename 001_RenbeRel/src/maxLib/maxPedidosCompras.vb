@@ -6,7 +6,7 @@ Imports maxUtilitarios.Componentes.BancoDados
 
 Namespace Global.maxLib.maxComercial
 
-    Public Class maxPedidosCompras
+    Partial Public Class maxPedidosCompras
         Implements IDisposable
 
         Private _oDS As maxDataSetRepository, _oProduto As maxProduto, _oPreco As maxPrecos
@@ -89,11 +89,6 @@ Namespace Global.maxLib.maxComercial
             oRowISG("CFIQACISG") = aESG.Where(Function(r) CStr(r("CFITIPESG")) = "C").Sum(Function(r) CDec(r("CFIQTDESG")))
             oRowISG("CFIQATISG") = aESG.Where(Function(r) CStr(r("CFITIPESG")) = "T").Sum(Function(r) CDec(r("CFIQTDESG")))
         End Sub
-
-        ' The ICMS rate of the current product of MXLISCFI.
-        Public Function comDefIcm() As Decimal
-            Return CDec(If(MXLISCFI.mxFieldValue("CFINICLIS"), 0))
-        End Function
 
         ' The value of the purchase's items (quantity times price).
         Public Function comCalcula(dtItens As DataTable) As Decimal
