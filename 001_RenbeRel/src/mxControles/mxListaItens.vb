@@ -105,6 +105,7 @@ Public Class mxListaItens
         itensPnTitle.Style.BackColor1.Color = Color.FromArgb(223, 231, 242)
         Controls.AddRange({mxGrid, pnBarra, itensPnTitle})
         AddHandler mxGrid.KeyDown, AddressOf Tecla
+        AddHandler mxGrid.DataBindingComplete, Sub() Colunas() ' Mono makes the columns of a grid not shown yet only when it shows
         StateButtons(True)
     End Sub
 
