@@ -27,7 +27,7 @@ Public Class SugestoesComprasTests
     ' P4 well stocked), a cancelled sale and another store's sale.
     Private Sub DadosVendas()
         Sql("DELETE FROM MXSGCCFI; DELETE FROM MXISGCFI; DELETE FROM MXESGCFI; DELETE FROM MXLOJCFI; DELETE FROM MXFORCFI; DELETE FROM MXIFOCFI; DELETE FROM MXLISCFI; " &
-            "DELETE FROM MXESTCFI; DELETE FROM MXPEDCFI; DELETE FROM MXITECFI; DELETE FROM MXCOMCFI; DELETE FROM MXITCCFI")
+            "DELETE FROM MXESTCFI; DELETE FROM MXPEDCFI; DELETE FROM MXITECFI; DELETE FROM MXCOMCFI; DELETE FROM MXITCCFI; DELETE FROM MXGRPCFI; DELETE FROM MXFABCFI")
         Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFINOMLOJ, CFIFANLOJ, CFIONLLOJ) VALUES (1, 'LOJA UM', 'UM', 'S'), (2, 'LOJA DOIS', 'DOIS', 'S')")
         Sql("INSERT INTO MXFORCFI (CFICODFOR, CFINOMFOR, CFIFANFOR) VALUES (50, 'FORNECEDOR A LTDA', 'FORN A')")
         Sql("INSERT INTO MXIFOCFI (CFICPRIFO, CFICFOIFO) VALUES ('P2', 50)")
@@ -69,6 +69,7 @@ Public Class SugestoesComprasTests
             Assert.Equal(3, oAssistente.pnEtapas.mxEtapa)
             Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
             Dim aItens = liItens.mxDados.Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("CFIPROISG")))
+            Assert.Equal("Média vendas", liItens.mxGrid.Columns("CFIMVDISG").HeaderText)
             Assert.Equal({"P1", "P2"}, aItens.Keys.ToArray())
             With aItens("P1")
                 Assert.Equal({30D, 3D, 49.5D, 10D, 48D, 50D}, {"CFIQTVISG", "CFIMVDISG", "CFINCOISG", "CFIESTISG", "CFIQTDISG", "CFIFORISG"}.Select(Function(c) CDec(.Item(c))).ToArray())
@@ -85,5 +86,93 @@ Public Class SugestoesComprasTests
             Assert.Empty(oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro))
             Assert.Equal(dtSGC.Rows(0)("CFICODSGC"), oTela.grPrincipal.Rows(0).Cells("CFICODSGC").Value)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub GiroNaMatrizEscolheLojasDoPeriodo()
+        DadosVendas()
+        Dim lMaster = maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER
+        maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = True
+        Try
+            Using oMain As New csPrincipal()
+                Mensagens(True)
+                Dim oTela = AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras")
+                Dim oAssistente = AbreAssistente(Of csComSugestoesReposicaoGiro)(oMain, oTela, 2)
+                Assert.Equal("scGIR", oAssistente.Name)
+                With oAssistente.pnSugestaoParametros
+                    Assert.True(.edDATBAS.Visible)
+                    .edDATBAS.mxText = $"{Date.Today.AddDays(-9):dd/MM/yyyy}|{Date.Today:dd/MM/yyyy}"
+                    .edDIAPRE.mxValue = 10 : .edDIAENT.mxValue = 5
+                End With
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.Equal(2, oAssistente.pnEtapas.mxEtapa)
+                Dim liLojas As mxListaItens = Controle(oAssistente, "liDefLojas")
+                Assert.Equal({1, 1}, liLojas.mxDados.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("SELECAO"))).ToArray())
+                liLojas.mxDados.Rows(1)("SELECAO") = 0
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
+                Assert.Equal({"P1 1 10 36", "P2 1 10 22"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) $"{r("CFIPROISG")} {r("CFILOJISG")} {r("CFIDVEISG")} {CDec(r("CFIQTDISG")):0}").ToArray())
+                CType(Controle(oAssistente.pnEtapas, "btAuxiliar"), Button).PerformClick()
+                Dim dtSGC = Sql("SELECT CFIMODSGC, CFISLJSGC, CFIDTISGC, CFIDVESGC FROM MXSGCCFI")
+                Assert.Equal({"G", "1", Date.Today.AddDays(-9), 10}, dtSGC.Rows(0).ItemArray.Select(Function(o) If(TypeOf o Is String, CStr(o).Trim, o)).ToArray())
+                Assert.Equal(2, Sql("SELECT * FROM MXISGCFI").Rows.Count)
+            End Using
+        Finally
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = lMaster
+        End Try
+    End Sub
+
+    ' Today's sales counted (USAHOJ), negative stock as zero (CZNSGC), pending purchases not deducted (ACOSGC) and
+    ' no rounding to whole packages (FORVPF).
+    <Fact>
+    Public Sub OpcoesDoCalculo()
+        DadosVendas()
+        Sql("INSERT INTO MXESTCFI (CFIPROEST, CFINLJEST, CFIESTEST) VALUES ('P2', 1, -5)")
+        Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIDTEPED, CFISTAPED) VALUES (103, 1, CURRENT_DATE, 'Venda')")
+        Sql("INSERT INTO MXITECFI (CFIPEDITE, CFINLJITE, CFIPROITE, CFIQTDITE, CFIPRCITE) VALUES (103, 1, 'P1', 10, 4)")
+        Using oMain As New csPrincipal()
+            Mensagens(True)
+            Dim oAssistente = AbreAssistente(Of csComSugestoesReposicaoGiro)(oMain, AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras"), 1)
+            With oAssistente.pnSugestaoParametros
+                .edDIAPRE.mxValue = 10 : .edDIAENT.mxValue = 5
+                .edUSAHOJ.mxValue = "S" : .edCZNSGC.mxValue = "S" : .edACOSGC.mxValue = "N" : .edFORVPF.mxValue = "S"
+            End With
+            oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+            Dim liItens As mxListaItens = Controle(oAssistente, "liItensSugestao")
+            Assert.Equal({"P1 40 10 0 50", "P2 20 -5 0 30"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) $"{r("CFIPROISG")} {CDec(r("CFIQTVISG")):0} {CDec(r("CFIESTISG")):0} {CDec(r("CFICOMISG")):0} {CDec(r("CFIQTDISG")):0}").ToArray())
+        End Using
+    End Sub
+
+    ' On the head office a store must be marked; a choice with nothing to buy is refused with its message; both keep
+    ' the wizard on the stores' step, and Cancelar closes it without writing.
+    <Fact>
+    Public Sub RecusasECancelamento()
+        DadosVendas()
+        Dim lMaster = maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER
+        maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = True
+        Try
+            Using oMain As New csPrincipal()
+                Dim aMensagens = Mensagens(True)
+                Dim oAssistente = AbreAssistente(Of csComSugestoesReposicaoGiro)(oMain, AbreTela(Of csComAnalisarSugestoesGiro)(oMain, "Compras", "Sugestões de compras"), 1)
+                oAssistente.pnSugestaoParametros.edDIAPRE.mxValue = 10
+                oAssistente.pnSugestaoParametros.edProdutos.mxText = "P4|P4"
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Dim liLojas As mxListaItens = Controle(oAssistente, "liDefLojas")
+                For Each oRow As DataRow In liLojas.mxDados.Rows
+                    oRow("SELECAO") = 0
+                Next
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.Equal("É necessário selecionar uma unidade de negócios!", aMensagens.Last())
+                liLojas.mxDados.Rows(0)("SELECAO") = 1
+                oAssistente.pnEtapas.mxBtAvancar.PerformClick()
+                Assert.StartsWith("Não há produtos que necessitam de reposição de estoque", aMensagens.Last())
+                Assert.Equal(2, oAssistente.pnEtapas.mxEtapa)
+                oAssistente.pnEtapas.mxBtCancelar.PerformClick()
+                Assert.Empty(oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro))
+                Assert.Equal(0, Sql("SELECT * FROM MXSGCCFI").Rows.Count)
+            End Using
+        Finally
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.CNX_MASTER = lMaster
+        End Try
     End Sub
 End Class
