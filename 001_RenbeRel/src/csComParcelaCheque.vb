@@ -104,10 +104,10 @@ Public Class csComParcelaCheque
     Private Sub edDTPCHQ_mxValidate(sender As Object, e As EventArgs) Handles edDTPCHQ.mxValidate
         ' The old error is cleared first, so a corrected date does not keep showing it.
         edDTPCHQ.SetErro("")
-        If maxValid.Empty(edDTPCHQ()) Then
+        If maxValid.Empty(edDTPCHQ(False)) Then
             edDTPCHQ.SetErro("Campo obrigatório.")
         Else
-            If maxCompara.Menor(edDTPCHQ(), edDTECHQ()) Then
+            If maxCompara.Menor(edDTPCHQ(False), edDTECHQ(False)) Then
                 edDTPCHQ.SetErro("Data para depósito não pode ser inferior que a data de emissão.")
             End If
         End If
@@ -563,7 +563,7 @@ Public Class csComParcelaCheque
             ' lookup; keep them in step.
             pclCurrentRow.Item("CFIFPGPCL") = "2"
             pclCurrentRow.Item("CFIVALPCL") = edVALCHQ.mxValue
-            pclCurrentRow.Item("CFIDTVPCL") = edDTPCHQ()
+            pclCurrentRow.Item("CFIDTVPCL") = edDTPCHQ(False)
             pclCurrentRow.Item("CFIOBSPCL") = edOBSCHQ.mxText
 
             ' Days between the entry date and the deposit date, ignoring time of day. A deposit 10
@@ -579,8 +579,6 @@ Public Class csComParcelaCheque
             oMsg.ShowMessage(maxInput.MSG.ErroCadastro(obj.mxMensagem))
         End If
     End Sub
-
-    Private lConsistindo As Boolean
 
     Private oCheques As csFinChequesRecebidos.maxChequesRecebidos
 

@@ -32,6 +32,10 @@ Public Class csMainControlPadrao
         Next
     End Sub
 
+    Public Shared Sub DefPadraoComponents(oPainel As DevComponents.DotNetBar.ExpandablePanel, ePadrao As ePadraoComponentes)
+        DefPadraoComponents({oPainel}, ePadrao)
+    End Sub
+
     ' The standard look of the total panels: white, titled in the panel title colour (Flat: without border).
     Public Shared Sub DefPadraoPanelTotal(aPaineis As IEnumerable, ePadrao As ePadraoComponentes)
         For Each oPainel As DevComponents.DotNetBar.PanelEx In aPaineis

@@ -10,6 +10,12 @@ Public Module csMainFuncoes
         Return lDesignMode OrElse System.ComponentModel.LicenseManager.UsageMode = System.ComponentModel.LicenseUsageMode.Designtime
     End Function
 
+    ' Sends keys to a control, focused first (lEspera: waits until they are processed).
+    Public Sub mxSendKeys(cTeclas As String, oControle As Control, Optional lEspera As Boolean = False)
+        oControle.Focus()
+        If lEspera Then SendKeys.SendWait(cTeclas) Else SendKeys.Send(cTeclas)
+    End Sub
+
     ' Opens a form as an MDI child of the main window (or shows it alone where there is none).
     Public Sub AbreForm(oForm As Form, Optional cModulo As String = Nothing, Optional nOpcao As Integer = 0, Optional oParam As Object = Nothing,
                         Optional eControle As TipoControleVideo = TipoControleVideo.tcvNormal, Optional eEvent As Object = Nothing,

@@ -4,6 +4,8 @@ Public Class csPrincipal
 
     Friend WithEvents mnuPrincipal As MenuStrip
     Friend WithEvents mnuOutrasOpcoes As ToolStripMenuItem
+    ' The installments opened from the menu: the table of installments the installment dialogs edit.
+    Private dtParcelas As DataTable
 
     Public Sub New()
         Me.Text = "RenbeRel"
@@ -19,6 +21,7 @@ Public Class csPrincipal
         AddOpcao("Compras", "Calcular estoques mínimos", Sub()
                                                              Using oDlg As New csComMinimosMaximosParam() : ShowDlg(Me, oDlg) : End Using
                                                          End Sub)
+        AddOpcao("Financeiro", "Parcela em cheque", Sub() csComParcela.AbreParcela(New csComParcelaCheque, Parcelas, "2", Me))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me
@@ -33,6 +36,13 @@ Public Class csPrincipal
         End If
         oMenu.DropDownItems.Add(cOpcao, Nothing, Sub() oAbre())
     End Sub
+
+    Private ReadOnly Property Parcelas As DataTable
+        Get
+            If dtParcelas Is Nothing Then dtParcelas = maxUtilitarios.Componentes.BancoDados.maxNet.dbRetNewTable("PCL")
+            Return dtParcelas
+        End Get
+    End Property
 
     Private Sub mnuOutrasOpcoes_Click(sender As Object, e As EventArgs) Handles mnuOutrasOpcoes.Click
         AbreForm(New csMenuAlfredOut())

@@ -3,11 +3,11 @@ Imports RenbeRel
 ' The program's panel dialogs are modal: a test gives what to do with each before the action that shows it.
 Public Module ApoioDialogos
 
-    ' Runs oAcao on the next panel dialog of type T that the program shows.
+    ' Runs oAcao on the next panel dialog of type T (not of a type built on it) that the program shows.
     Public Sub AoMostrar(Of T As mxPnlDlg)(oAcao As Action(Of T))
         Dim oTimer As New Timer With {.Interval = 50}
         AddHandler oTimer.Tick, Sub()
-                                    Dim oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of T)).FirstOrDefault(Function(d) d.Visible)
+                                    Dim oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of T)).FirstOrDefault(Function(d) d.Visible AndAlso d.GetType Is GetType(T))
                                     If oDlg Is Nothing Then Return
                                     oTimer.Dispose()
                                     oAcao(oDlg)
@@ -43,7 +43,19 @@ Public Module ApoioDialogos
     ' Types the text into an edit control as a user does: enters it, types, and leaves it (its checks then run).
     Public Sub Digita(oCampo As mxEditBase, cTexto As String)
         oCampo.Focus()
-        oCampo.Controls.OfType(Of TextBox).First().Text = cTexto
+        oCampo.Controls.OfType(Of TextBoxBase).First().Text = cTexto
         oCampo.FindForm().SelectNextControl(oCampo, True, True, True, True)
     End Sub
+
+    ' Clicks an option of the main window's menu, as a user does (for the options that show dialogs).
+    Public Sub ClicaMenu(oMain As csPrincipal, cMenu As String, cOpcao As String)
+        If Not oMain.Visible Then oMain.Show()
+        Dim oMenu = oMain.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = cMenu)
+        oMenu.DropDownItems.OfType(Of ToolStripItem).First(Function(i) i.Text = cOpcao).PerformClick()
+    End Sub
+
+    ' A control of the dialog, found by name.
+    Public Function Campo(Of T As Control)(oDlg As Control, cNome As String) As T
+        Return CType(oDlg.Controls.Find(cNome, True).Single(), T)
+    End Function
 End Module

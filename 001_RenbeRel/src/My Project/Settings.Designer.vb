@@ -44,6 +44,14 @@ Namespace My
             End Get
         End Property
 
+        'Restaurant mode.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property Restaurante() As Boolean
+            Get
+                Return CType(Me("Restaurante"), Boolean)
+            End Get
+        End Property
+
         'The store this installation runs in.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public ReadOnly Property Loja() As Short

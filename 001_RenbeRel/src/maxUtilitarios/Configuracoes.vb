@@ -2,6 +2,9 @@
 Namespace Global.maxUtilitarios.Componentes.Configuracoes
 
     Public Module maxSTD
+        Public ReadOnly Property SISTEMA As String = "RenbeRel"
+        ' Restaurant mode: a cheque's customer may be left out.
+        Public Property lRestaurante As Boolean = Global.RenbeRel.My.MySettings.Default.Restaurante
         ' On-line connection to the stores: include, alter and delete are off on record screens while it is on.
         Public ReadOnly Property CNX_ONLINE As Boolean
             Get

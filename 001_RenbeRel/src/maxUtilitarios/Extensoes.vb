@@ -66,10 +66,17 @@ Namespace Global.maxUtilitarios.Extensoes
         End Function
     End Module
 
+    Public Module maxDig
+        ' The document a CPF/CNPJ field checks (none: any digits).
+        Public Enum eTipoDocumento
+            Nenhum
+        End Enum
+    End Module
+
     Public Module maxCompara
-        ' Whether the first value is less than the second (numbers, dates or text).
+        ' Whether the first value is less than the second (numbers, dates or text); a missing one (DBNull) is the least.
         Public Function Menor(oValor1 As Object, oValor2 As Object) As Boolean
-            Return oValor1 < oValor2
+            Return If(IsDBNull(oValor1), Nothing, oValor1) < If(IsDBNull(oValor2), Nothing, oValor2)
         End Function
     End Module
 

@@ -50,10 +50,13 @@ Namespace Global.maxUtilitarios.Extensoes
     End Module
 
     Public Module maxData
-        ' The kinds of day a date may fall on.
+        ' The kinds of day a date may fall on (any day, or a business day).
         Public Enum eTipoDia
             diaNone
+            eEntrada = 0
             Uteis
+            Anterior = 1
+            Posterior = 1
         End Enum
 
         ' The date of a value: a date, or a text dd/mm/yyyy (or yyyymmdd); an empty value gives the empty date.

@@ -92,6 +92,7 @@ Public Class mxEditCNPJCPF
     Private ReadOnly ed As New TextBox With {.MaxLength = 18}
     Public Property mxShowButton As Boolean
     Public Property mxTipoConsultaRF As eTipoConsultaRF
+    Public Property mxTipoValidacao As maxUtilitarios.Extensoes.maxDig.eTipoDocumento
     Public Property mxLines As String()
     Public Property mxMaxLen As Integer
 

@@ -1,0 +1,85 @@
+Imports RenbeRel
+
+' Financeiro > "Parcela em cheque": the cheque installment, with its CMC7 reading.
+Public Class ParcelaChequeTests
+
+    Private Const CMC7 As String = "<34101230<0010001235>800000123455:"
+
+    Public Sub New()
+        Sql("DELETE FROM MXCLICFI WHERE CFICODCLI = 9001")
+        Sql("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI, CFIFANCLI, CFIPESCLI, CFICPFCLF, CFINRGCLF, CFIEN1CLI, CFICI1CLI, CFIBANCLI, CFIAGECLI, CFICONCLI) " &
+            "VALUES (9001, 'JOAO DA SILVA', 'SILVA MERCEARIA', 'F', '12345678909', '998877', 'RUA A', 'CURITIBA', '1 - BANCO DO BRASIL', '4321', '55555')")
+    End Sub
+
+    ' Opens a cheque installment from the menu for customer 9001 and runs oAcao on its dialog.
+    Private Shared Sub AbreCheque(oMain As csPrincipal, oAcao As Action(Of csComParcelaCheque))
+        AoMostrar(Of mxPnlDlg)(Sub(d)
+                                   Campo(Of mxEditComboBox)(d, "edCliente").mxValue = 9001
+                                   d.btnConfirma.PerformClick()
+                               End Sub)
+        AoMostrar(Of csComParcelaCheque)(oAcao)
+        ClicaMenu(oMain, "Financeiro", "Parcela em cheque")
+    End Sub
+
+    <Fact>
+    Public Sub LerCMC7FillsBankAgencyAccountAndChequeAndRefusesAWrongCheckDigit()
+        Dim aMensagens = Mensagens()
+        Dim lAbertoComErro As Boolean, aLido As String() = Nothing
+        Using oMain As New csPrincipal()
+            AbreCheque(oMain, Sub(d)
+                                  AoMostrar(Of csFinChequesRecebidosCMC7)(Sub(c)
+                                                                              Dim edCMC7 = Campo(Of mxEditTextBox)(c, "edCMC7")
+                                                                              edCMC7.mxText = CMC7.Substring(0, 32) & "4:"
+                                                                              c.btnConfirma.PerformClick()
+                                                                              lAbertoComErro = c.Visible AndAlso Not c.IsDisposed
+                                                                              edCMC7.mxText = CMC7
+                                                                              c.btnConfirma.PerformClick()
+                                                                          End Sub)
+                                  d.btLerCMC7.PerformClick()
+                                  aLido = {"edBANCHQ", "edAGECHQ", "edCONCHQ", "edVCOCHQ", "edNCHCHQ"}.Select(Function(c) Campo(Of mxEditBase)(d, c).mxText).ToArray
+                                  d.btnCancela.PerformClick()
+                              End Sub)
+        End Using
+        Assert.True(lAbertoComErro)
+        Assert.Equal({"Banco não conveniado."}, aMensagens)
+        Assert.Equal({"341", "0123", "01234", "5", "000123"}, aLido)
+    End Sub
+
+    <Fact>
+    Public Sub ChequeIsPrefilledNeedsAValidDepositDateAndIsConfirmedIntoTheInstallment()
+        Dim aMensagens = Mensagens()
+        Dim aDoCliente As String() = Nothing, aDoAnterior As String() = Nothing, lRecusado As Boolean, oRow As DataRow = Nothing
+        Dim nDias As Object = Nothing, aValGer As New List(Of Double)
+        Dim cDias = Function(n As Integer) Date.Today.AddDays(n).ToString("ddMMyyyy")
+        Using oMain As New csPrincipal()
+            AbreCheque(oMain, Sub(d)
+                                  aDoCliente = {"edNOMCHQ", "edCPFCHQ", "edREGCHQ", "edENDCHQ", "edBANCHQ", "edAGECHQ", "edCONCHQ"}.Select(Function(c) Campo(Of mxEditBase)(d, c).mxText).ToArray
+                                  Campo(Of mxEditNumericBox2)(d, "edVALCHQ").mxValue = 100
+                                  Campo(Of mxEditTextBox)(d, "edNCHCHQ").mxText = "000123"
+                                  Campo(Of mxEditTextBox)(d, "edOBSCHQ").mxText = "PRIMEIRO"
+                                  Digita(Campo(Of mxEditDateTime)(d, "edDTPCHQ"), cDias(-1))
+                                  d.btnConfirma.PerformClick()
+                                  lRecusado = d.Visible
+                                  Digita(Campo(Of mxEditDateTime)(d, "edDTPCHQ"), cDias(10))
+                                  d.btnConfirma.PerformClick()
+                                  oRow = d.pclCurrentRow
+                                  nDias = d.edDIATMP.mxValue
+                                  aValGer.Add(d.VALGER)
+                              End Sub)
+            AbreCheque(oMain, Sub(d)
+                                  aDoAnterior = {"edNOMCHQ", "edBANCHQ", "edNCHCHQ"}.Select(Function(c) Campo(Of mxEditBase)(d, c).mxText).ToArray
+                                  Campo(Of mxEditNumericBox2)(d, "edVALCHQ").mxValue = 50
+                                  d.btnConfirma.PerformClick()
+                                  aValGer.Add(d.VALGER)
+                                  If d.Visible Then d.btnCancela.PerformClick()
+                              End Sub)
+        End Using
+        Assert.Equal({"JOAO DA SILVA", "12345678909", "998877", "RUA A", "001", "4321", "55555"}, aDoCliente)
+        Assert.True(lRecusado)
+        Assert.Contains("Data para depósito não pode ser inferior que a data de emissão.", aMensagens.Single())
+        Assert.Equal({"REC", "2", 100D, Date.Today.AddDays(10), "PRIMEIRO"}, {oRow("CFITIPPCL"), oRow("CFIFPGPCL"), oRow("CFIVALPCL"), oRow("CFIDTVPCL"), oRow("CFIOBSPCL")})
+        Assert.Equal(10D, nDias)
+        Assert.Equal({"JOAO DA SILVA", "001", "000124"}, aDoAnterior)
+        Assert.Equal({100.0, 150.0}, aValGer)
+    End Sub
+End Class
