@@ -6,15 +6,18 @@ Public Class ParcelaChequeTests
     Private Const CMC7 As String = "<34101230<0010001235>800000123455:"
 
     Public Sub New()
-        Sql("DELETE FROM MXCLICFI WHERE CFICODCLI = 9001")
+        Sql("DELETE FROM MXCLICFI WHERE CFICODCLI IN (0, 9001)")
+        Sql("DELETE FROM MXCLECFI WHERE CFICPFCLE = '11122233344'")
+        Sql("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI, CFICPFCLF) VALUES (0, 'CONSUMIDOR FINAL', '11122233344')")
+        Sql("INSERT INTO MXCLECFI (CFICPFCLE, CFINOMCLE, CFIENDCLE, CFIBANCLE, CFIAGECLE) VALUES ('11122233344', 'MARIA SOUZA', 'RUA B', '237', '0808')")
         Sql("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI, CFIFANCLI, CFIPESCLI, CFICPFCLF, CFINRGCLF, CFIEN1CLI, CFICI1CLI, CFIBANCLI, CFIAGECLI, CFICONCLI) " &
             "VALUES (9001, 'JOAO DA SILVA', 'SILVA MERCEARIA', 'F', '12345678909', '998877', 'RUA A', 'CURITIBA', '1 - BANCO DO BRASIL', '4321', '55555')")
     End Sub
 
-    ' Opens a cheque installment from the menu for customer 9001 and runs oAcao on its dialog.
-    Private Shared Sub AbreCheque(oMain As csPrincipal, oAcao As Action(Of csComParcelaCheque))
+    ' Opens a cheque installment from the menu for a customer and runs oAcao on its dialog.
+    Private Shared Sub AbreCheque(oMain As csPrincipal, oAcao As Action(Of csComParcelaCheque), Optional nCliente As Integer = 9001)
         AoMostrar(Of mxPnlDlg)(Sub(d)
-                                   Campo(Of mxEditComboBox)(d, "edCliente").mxValue = 9001
+                                   Campo(Of mxEditComboBox)(d, "edCliente").mxValue = nCliente
                                    d.btnConfirma.PerformClick()
                                End Sub)
         AoMostrar(Of csComParcelaCheque)(oAcao)
@@ -81,5 +84,28 @@ Public Class ParcelaChequeTests
         Assert.Equal(10D, nDias)
         Assert.Equal({"JOAO DA SILVA", "001", "000124"}, aDoAnterior)
         Assert.Equal({100.0, 150.0}, aValGer)
+    End Sub
+
+    <Fact>
+    Public Sub ConsumersChequeComesFromTheConsumersRecordAndNeedsTheDepositDateAndACancelledOneIsNotKept()
+        Dim aMensagens = Mensagens()
+        Dim aDoConsumidor As String() = Nothing, cDocumento As String = Nothing
+        Using oMain As New csPrincipal()
+            AbreCheque(oMain, Sub(d)
+                                  aDoConsumidor = {"edNCLCHQ", "edNOMCHQ", "edENDCHQ", "edBANCHQ", "edAGECHQ"}.Select(Function(c) Campo(Of mxEditBase)(d, c).mxText).ToArray
+                                  Campo(Of mxEditNumericBox2)(d, "edVALCHQ").mxValue = 30
+                                  Campo(Of mxEditTextBox)(d, "edNCHCHQ").mxText = "000010"
+                                  Digita(Campo(Of mxEditDateTime)(d, "edDTPCHQ"), "")
+                                  d.btnConfirma.PerformClick()
+                                  d.btnCancela.PerformClick()
+                              End Sub, 0)
+            AbreCheque(oMain, Sub(d)
+                                  cDocumento = d.edDOCPCL.mxText
+                                  d.btnCancela.PerformClick()
+                              End Sub, 0)
+        End Using
+        Assert.Equal({"CONSUMIDOR FINAL", "MARIA SOUZA", "RUA B", "237", "0808"}, aDoConsumidor)
+        Assert.EndsWith("DATA P/ DEPÓSITO: Campo obrigatório.", aMensagens.Single())
+        Assert.Equal("1", cDocumento)
     End Sub
 End Class
