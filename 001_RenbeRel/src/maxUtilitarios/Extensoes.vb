@@ -67,10 +67,17 @@ Namespace Global.maxUtilitarios.Extensoes
         End Function
     End Module
 
+    Public Module maxDig
+        ' The document a CPF/CNPJ field checks (none: any digits).
+        Public Enum eTipoDocumento
+            Nenhum
+        End Enum
+    End Module
+
     Public Module maxCompara
-        ' Whether the first value is less than the second (numbers, dates or text).
+        ' Whether the first value is less than the second (numbers, dates or text); a missing one (DBNull) is the least.
         Public Function Menor(oValor1 As Object, oValor2 As Object) As Boolean
-            Return oValor1 < oValor2
+            Return If(IsDBNull(oValor1), Nothing, oValor1) < If(IsDBNull(oValor2), Nothing, oValor2)
         End Function
     End Module
 
@@ -79,6 +86,16 @@ Namespace Global.maxUtilitarios.Extensoes
         <System.Runtime.CompilerServices.Extension>
         Public Function Subs(cTexto As String, nInicio As Integer, Optional nTamanho As Integer = 1) As String
             Return Mid(cTexto, nInicio, nTamanho)
+        End Function
+
+        ' Whether cParte (not empty) is found in cTexto.
+        Public Function foundStr(cParte As String, cTexto As String) As Boolean
+            Return Not String.IsNullOrEmpty(cParte) AndAlso If(cTexto, "").Contains(cParte)
+        End Function
+
+        ' The number as text of nTamanho digits, zeros on the left.
+        Public Function StrZero(nValor As Object, nTamanho As Integer) As String
+            Return Format(CDec(nValor), New String("0"c, nTamanho))
         End Function
 
         ' The text between cPrefixo and cSufixo (trimmed first where lTrim), or empty where it is empty.

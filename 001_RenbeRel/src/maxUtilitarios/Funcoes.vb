@@ -50,10 +50,13 @@ Namespace Global.maxUtilitarios.Extensoes
     End Module
 
     Public Module maxData
-        ' The kinds of day a date may fall on.
+        ' The kinds of day a date may fall on (any day, or a business day).
         Public Enum eTipoDia
             diaNone
+            eEntrada = 0
             Uteis
+            Anterior = 1
+            Posterior = 1
         End Enum
 
         ' The date of a value: a date, or a text dd/mm/yyyy (or yyyymmdd); an empty value gives the empty date.
@@ -62,6 +65,11 @@ Namespace Global.maxUtilitarios.Extensoes
             Dim dData As Date
             If Date.TryParseExact(Convert.ToString(oValor).Trim, {"dd/MM/yyyy", "d/M/yyyy", "yyyyMMdd", "yyyy-MM-dd"}, CultureInfo.InvariantCulture, DateTimeStyles.None, dData) Then Return dData
             Return Date.MinValue
+        End Function
+
+        ' The date as text yyyymmdd.
+        Public Function DToS(dData As Date) As String
+            Return dData.ToString("yyyyMMdd")
         End Function
 
         ' The database's date and time.
@@ -111,6 +119,12 @@ Namespace Global.maxUtilitarios.Extensoes
                 If oControle IsNot Nothing Then oControle.Enabled = True
             End Try
         End Sub
+
+        ' The kind of a value: "N" number, "C" text, "D" date, "L" logical, "U" none.
+        Public Function ValType(oValor As Object) As String
+            If oValor Is Nothing OrElse IsDBNull(oValor) Then Return "U"
+            Return If(TypeOf oValor Is String OrElse TypeOf oValor Is Char, "C", If(TypeOf oValor Is Date, "D", If(TypeOf oValor Is Boolean, "L", If(IsNumeric(oValor), "N", "U"))))
+        End Function
 
         ' Asks where to save a file of the extension; valid with the path in mxMensagem.
         Public Function ShowSaveFile(cExtensao As String, cNome As String) As Componentes.maxInput.Retorno
