@@ -11,8 +11,6 @@ Public Class csComAnalisarSugestoesAlteraParametros
         Me.edDIAENT.mxValue = _drSGC.Item("CFIDIESGC")
         Me.edDIAPRE.mxValue = _drSGC.Item("CFIDIPSGC")
         Me.edMGSSGC.mxValue = _drSGC.Item("CFIMGSSGC")
-        ' This combo's items are filled only later, in Load, after this text is set.
-        Me.edFORVPF.mxText = _drSGC.Item("CFIVFRSGC")
         Me.edACOSGC.mxText = _drSGC.Item("CFIACOSGC")
 
         ' Only the confirm button writes values back; cancelling leaves the row unchanged.
@@ -32,6 +30,8 @@ Public Class csComAnalisarSugestoesAlteraParametros
         '
         '======================================================================================================================
         SugestaoComprasFuncoes.defFORVPF(edFORVPF)
+        ' Its value is shown once the combo has its items.
+        Me.edFORVPF.mxText = drSGC.Item("CFIVFRSGC")
 
 
     End Sub

@@ -124,7 +124,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         pnAlteraFor.Visible = nEvent = maxKeys.dbEvent.Incluir
         setAGrupamento(False, True)
 
-        MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI) : AtualizaStatusRede()
+        MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI) : AtualizaStatusRede() : liItens.Carregar()
         esgLoadItens()
 
         setReadOnly({edLOJTRF, edREPTRF, edLISTRF, edOB1TRF, edOB2TRF, edOB3TRF}.AsEnumerable, nEvent <> maxKeys.dbEvent.Alterar)

@@ -21,7 +21,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
     Private Sub btParametriza_Click(sender As Object, e As EventArgs) Handles btParametriza.Click
         maxFuncoes.mxExecButton(sender, Sub()
-                                            Dim csParametrizaSugestao As Object = Activator.CreateInstance(Type.GetType("RenbeRel.csComAnalisarSugestoesAlteraParametros", True), tbEdit.Rows(0)) ' on mxFrmDlg, into the build with the editing of a suggestion
+                                            Dim csParametrizaSugestao As New csComAnalisarSugestoesAlteraParametros(tbEdit.Rows(0))
                                             ' Outside insert mode the dialog is read-only and
                                             ' cannot confirm, so only insert mode reprocesses.
                                             If nEvent <> maxKeys.dbEvent.dbINSERT Then

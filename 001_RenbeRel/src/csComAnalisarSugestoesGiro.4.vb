@@ -128,7 +128,7 @@ Partial Public Class csComAnalisarSugestoesGiro
 
             Case maxKeys.dbEvent.dbExcluirItem
 
-                CalculaTotalItens(MXISGCFI)
+                CalculaTotalItens(MXISGCFI.DefaultView.ToTable)
 
 
         End Select

@@ -377,7 +377,7 @@ Partial Class csComAnalisarSugestoesGiro
         'ExpandablePanel2
         '
         Me.ExpandablePanel2.Location = New System.Drawing.Point(271, 349)
-        Me.ExpandablePanel2.Size = New System.Drawing.Size(897, 349)
+        Me.ExpandablePanel2.Size = New System.Drawing.Size(897, 26)
         Me.ExpandablePanel2.Style.Alignment = System.Drawing.StringAlignment.Center
         Me.ExpandablePanel2.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarBackground2
         Me.ExpandablePanel2.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine

@@ -1,27 +1,25 @@
-' An item of a purchase suggestion: its fields and its product's, shown for reading.
+' An item of a purchase suggestion (mxRowISG, of the suggestion mxRowSGC) with its product's data, shown for reading.
 Public Class csComSugestaoItem
-    Inherits Form
 
     Public Property mxRowSGC As DataRow
     Public Property mxRowISG As DataRow
-    Private ReadOnly grDados As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False,
-                                                       .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
 
-    Public Sub New()
-        Size = New Size(480, 520) : StartPosition = FormStartPosition.CenterParent : MinimizeBox = False : MaximizeBox = False : ShowInTaskbar = False
-        grDados.Columns.Add("Campo", "Campo") : grDados.Columns.Add("Valor", "Valor")
-        Controls.Add(grDados)
-    End Sub
-
-    ' Shows the item's fields, then the fields of its product in the product list.
+    ' Fills the view: the item's figures, then those of its product in the product list (oProduto).
     Public Sub CarregarDados(oProduto As maxLib.maxProdutos.maxProduto)
-        Text = $"Sugestão {mxRowSGC("CFICODSGC")} - item {mxRowISG("CFIPROISG")}"
-        For Each oCol As DataColumn In mxRowISG.Table.Columns
-            grDados.Rows.Add(oCol.ColumnName, mxRowISG(oCol))
+        Text = $"Sugestão de compras {mxRowSGC("CFICODSGC")}"
+        lbProduto.Text = $"{mxRowISG("CFIPROISG")} - {mxRowISG("CFIDESISG")} ({mxRowISG("CFIEMBISG")})"
+        grDados.Rows.Add("Fornecedor", $"{mxRowISG("CFIFORISG")} - {maxUtilitarios.Extensoes.maxConv.GetNoEmpty(mxRowISG("CFIFFOISG"), "")}")
+        For Each cCampo In {"CFILOJISG|Unidade de negócios", "CFIESTISG|Estoque no momento", "CFIMINISG|Estoque mínimo", "CFICOMISG|Compras pendentes",
+                            "CFIQTVISG|Quantidade vendida", "CFIMVDISG|Média de vendas", "CFINCOISG|Necessidade de reposição", "CFIQTDISG|Quantidade sugerida",
+                            "CFIQACISG|Quantidade a comprar", "CFIQATISG|Quantidade em transferência", "CFIPCUISG|Preço de custo", "CFIPRCISG|Preço médio de venda"}
+            Dim a = cCampo.Split("|"c)
+            If mxRowISG.Table.Columns.Contains(a(0)) Then grDados.Rows.Add(a(1), mxRowISG(a(0)))
         Next
         If Not oProduto.AchaPro(mxRowISG("CFIPROISG")) Then Return
-        For Each oCol As DataColumn In oProduto.MXLISCFI.mxRetTable.Columns
-            grDados.Rows.Add(oCol.ColumnName, oProduto.MXLISCFI.mxFieldValue(oCol.ColumnName))
+        For Each cCampo In {"CFINPRLIS|Preço de compra do produto", "CFIPCULIS|Preço de custo do produto", "CFIPCTLIS|Pacote fechado", "CFILIQLIS|Peso líquido",
+                            "CFIBRULIS|Peso bruto", "CFILTRLIS|Litros"}
+            Dim a = cCampo.Split("|"c)
+            grDados.Rows.Add(a(1), oProduto.MXLISCFI.mxFieldValue(a(0)))
         Next
     End Sub
 End Class

@@ -300,7 +300,7 @@ Partial Public Class csComSugestoesReposicaoGiro
 
         Private Function sugFiltroLIS() As Boolean
             Try
-                Dim oDS As maxDataSetRepository = mxParent.oDS
+                Dim oDS As maxDataSetRepository = Me.oDS
 
                 If oInvalidCod.Execute({"IC", "IG"}) Then Return False
 

@@ -36,6 +36,27 @@ Public Module ApoioDialogos
         oTimer.Start()
     End Sub
 
+    ' Runs the actions in turn on the modal dialogs the program shows next, one each (an input box, a picker, ...); errors
+    ' as AoMostrarForm.
+    Public Sub AoMostrarDialogos(ParamArray aAcoes() As Action(Of Form))
+        oErroForm = Nothing
+        Dim nAcao As Integer = 0, oUltimo As Form = Nothing
+        Dim oTimer As New Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim oForm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f IsNot oUltimo)
+                                    If oForm Is Nothing Then Return
+                                    oUltimo = oForm : nAcao += 1
+                                    If nAcao = aAcoes.Length Then oTimer.Dispose()
+                                    Try
+                                        aAcoes(nAcao - 1)(oForm)
+                                    Catch ex As Exception
+                                        oErroForm = ex : oTimer.Dispose()
+                                        oForm.Hide()
+                                    End Try
+                                End Sub
+        oTimer.Start()
+    End Sub
+
     Public Sub ConfereForm()
         If oErroForm IsNot Nothing Then Throw New Exception("Error in the dialog", oErroForm)
     End Sub

@@ -216,7 +216,7 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             Return oRet
         End Function
 
-        ' A new row of a table, added to it by Commit.
+        ' A new row of a table, with blank numbers and texts where the table gives no default, added to it by Commit.
         Public Class dbAddRow
             Private ReadOnly dtTabela As DataTable
             Public ReadOnly Property mxRow As DataRow
@@ -224,6 +224,14 @@ Namespace Global.maxUtilitarios.Componentes.BancoDados
             Public Sub New(dt As DataTable)
                 dtTabela = dt
                 mxRow = dt.NewRow()
+                For Each oCol As DataColumn In dt.Columns
+                    If oCol.ColumnName = "SR_RECNO" OrElse oCol.ReadOnly OrElse Not IsDBNull(mxRow(oCol)) Then Continue For
+                    Select Case Type.GetTypeCode(oCol.DataType)
+                        Case TypeCode.String, TypeCode.Char : mxRow(oCol) = ""
+                        Case TypeCode.DateTime, TypeCode.Object, TypeCode.Boolean
+                        Case Else : mxRow(oCol) = Convert.ChangeType(0, oCol.DataType)
+                    End Select
+                Next
             End Sub
 
             Public Sub Commit()
