@@ -347,12 +347,12 @@ Partial Public Class csComAnalisarSugestoesGiro
 
     Private Sub ConfirmaClick(sender As Object, e As EventArgs)
 
-        ' Form validation runs here only for Cancelar and Incluir.
-        If ({maxKeys.dbEvent.Cancelar, maxKeys.dbEvent.Incluir}.Contains(nEvent)) Then
+        ' Form validation runs here only for Excluir and Incluir.
+        If ({maxKeys.dbEvent.Excluir, maxKeys.dbEvent.Incluir}.Contains(nEvent)) Then
             If Not ConsisteForm(Nothing, Nothing) Then Exit Sub
         End If
 
-        If nEvent = maxKeys.dbEvent.Cancelar Then
+        If nEvent = maxKeys.dbEvent.Excluir Then
             ' Declining the confirmation leaves the operation through btCancelar, so nothing is
             ' written.
             If Not ConfMsg("Tem certeza que deseja cancelar/excluir a sugestão de compras?", "1", Nothing) Then
@@ -425,11 +425,11 @@ Partial Public Class csComAnalisarSugestoesGiro
 
     End Sub
 
-    Private Sub btProcessar_Click(sender As Object, e As EventArgs)
+    Private Sub btProcessar_Click(sender As Object, e As EventArgs) Handles btProcessar.Click
         mxExecButton(sender, Sub() ConfirmaProcessamento(sender, e), Not GridRowNothing(True), False)
     End Sub
 
-    Private Sub btExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btExcel_Click(sender As Object, e As EventArgs) Handles btExcel.Click
         mxExecButton(sender, Sub() ExportaExcel(), Not GridRowNothing(True), False)
     End Sub
 

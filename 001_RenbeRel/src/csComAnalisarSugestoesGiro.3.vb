@@ -180,7 +180,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         TabControlPanel2.Enabled = True
     End Sub
 
-    Private Sub btImp_Click(sender As Object, e As EventArgs)
+    Private Sub btImp_Click(sender As Object, e As EventArgs) Handles btImp.Click
         maxFuncoes.mxExecButton(sender, AddressOf ImprimeSugestao, Not GridRowNothing(True), False)
     End Sub
 #End Region

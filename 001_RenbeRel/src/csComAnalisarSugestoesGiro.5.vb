@@ -146,7 +146,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         End Select
 
         ' Validity follows from the message, so any message set above blocks the operation.
-        oConsiste.mxRetorno.mxValido = oConsiste.mxRetorno.mxMensagem.Empty
+        oConsiste.mxRetorno.mxValido = maxValid.Empty(oConsiste.mxRetorno.mxMensagem)
 
         Return oConsiste.mxRetorno
     End Function

@@ -77,7 +77,7 @@ Partial Public Class csComAnalisarSugestoesGiro
             oDS.MXITCCFI.mxReplace("CFIDS2ITC", oDS.MXLISCFI.mxFieldValue("CFIND2LIS"), True)
             oDS.MXITCCFI.mxReplace("CFIIPIITC", oDS.MXLISCFI.mxFieldValue("CFINIPLIS"), True)
             oDS.MXITCCFI.mxReplace("CFIMVAITC", oDS.MXLISCFI.mxFieldValue("CFIMVCLIS"), True)
-            oDS.MXITCCFI.mxReplace("CFIRICITC", oDS.MXLISCFI.mxFieldValue("CFIRDCLIS"), True)
+            oDS.MXITCCFI.mxReplace("CFIRICITC", oDS.MXLISCFI.mxFieldValue("CFIRICLIS"), True)
             oDS.MXITCCFI.mxReplace("CFIRSTITC", oDS.MXLISCFI.mxFieldValue("CFIRSCLIS"), True)
             oDS.MXITCCFI.mxReplace("CFITRIITC", cTRICFI, True)
             oDS.MXITCCFI.mxReplace("CFIICMITC", cm.comDefIcm, True)

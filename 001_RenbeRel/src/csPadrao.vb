@@ -225,8 +225,9 @@ Public Class csPadrao
         End Get
     End Property
 
-    ' The operation of the record on the data page, with its required fields (oOperacao brought up to date where given).
-    Protected Function CriaOperacao(Optional oOperacao As maxOperacao = Nothing) As maxOperacao
+    ' The operation of the record on the data page, with its required fields (oOperacao brought up to date where given); the
+    ' page's fields are written to the record where lCampos.
+    Protected Function CriaOperacao(Optional oOperacao As maxOperacao = Nothing, Optional lCampos As Boolean = True) As maxOperacao
         oOperacao = If(oOperacao, New maxOperacao With {.mxEvent = nEvent})
         With oOperacao
             .mxModulo = oFormVars.cModulo : .mxAlias = oFormVars.cModulo : .mxConexao = mxConn : .mxDadosUpd = tbEdit : .mxDataSet = oFormVars.dsPrincipal
@@ -234,7 +235,7 @@ Public Class csPadrao
         End With
         For Each oCampo In CamposEdicao()
             Dim oEdit As Object = oCampo.Value
-            If nEvent <> maxKeys.dbEvent.Excluir Then tbEdit.Rows(0)(oCampo.Key) = If(oEdit.mxValue, DBNull.Value)
+            If lCampos AndAlso nEvent <> maxKeys.dbEvent.Excluir Then tbEdit.Rows(0)(oCampo.Key) = If(oEdit.mxValue, DBNull.Value)
             If oEdit.mxCampoObrigatorio Then
                 Dim aRotulo = Controls.Find("lb" & oCampo.Value.Name.Substring(2), True)
                 oOperacao.mxObrigatorios.Add(New KeyValuePair(Of String, String)(oCampo.Key, If(aRotulo.Length > 0, aRotulo(0).Text, oCampo.Key)))
@@ -267,7 +268,7 @@ Public Class csPadrao
         tbEdit = dtPrincipal.Clone()
         If Not mxConn.ExecuteSQL($"SELECT * FROM {maxConexao.mxTabela(oFormVars.cModulo)} WHERE SR_RECNO = @p0", tbEdit, {nRecno}) Then Return False
         Dim oOperacao As New maxOperacao With {.mxEvent = eEvent}
-        Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(CriaOperacao(oOperacao)))
+        Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(CriaOperacao(oOperacao, False)))
         If Not oRet.mxValido Then csMainFuncoesDlg.MsgDlg(oRet.mxMensagem)
         Return oRet.mxValido
     End Function
