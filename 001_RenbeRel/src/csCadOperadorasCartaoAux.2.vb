@@ -13,7 +13,6 @@ Partial Public Class csCadOperadorasCartaoAux
 
     Private WithEvents lbPRVIOC_Aux As mxLabelX
     Private WithEvents lbPRZIOC_Aux As mxLabelX
-    Private Property edATVIOC As mxEditSwitchButton
 
     'segue sequencia parcela
 
@@ -37,7 +36,7 @@ Partial Public Class csCadOperadorasCartaoAux
         mxParent = myParent
         mxTitle = String.Format(mxTitle, mxParent.edDESOCA.mxText.Trim.ToUpper)
 
-        mxFieldFilter = ReturnAllmxEdits(Me, "_ed")
+        mxFieldFilter = Me.ReturnAllmxEdits("_ed")
 
         If mxEvent = dbEvent.fLocaliza Then mxMessageMode = True
 
@@ -72,7 +71,7 @@ Partial Public Class csCadOperadorasCartaoAux
             ' The grid's current brand code picks the row to edit. If no row matches, iPosReg
             ' stays 0 and the first row is edited.
             For I = 0 To Me.mxItens.Rows.Count - 1
-                If Me.mxItens(I)("CFICARIOC") = DirectCast(mxParent.liItensBandeira.mxGrid, DataGridView).CurrentRow.Cells("CFICARIOC").Value Then
+                If Me.mxItens.Rows(I)("CFICARIOC") = DirectCast(mxParent.liItensBandeira.mxGrid, DataGridView).CurrentRow.Cells("CFICARIOC").Value Then
                     iPosReg = I
                     Exit For
                 End If
@@ -104,7 +103,7 @@ Partial Public Class csCadOperadorasCartaoAux
     End Sub
 
     Private Sub btConfirma_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If ValidateControls(Me, mxFieldFilter) Then
+        If Me.ValidateControls(mxFieldFilter) Then
             If {dbEvent.fInclusao, dbEvent.fEdita}.Contains(mxEvent) Then
                 With mxRowEdit
                     .Item("CFITIPIOC") = edTIPIOC.mxText

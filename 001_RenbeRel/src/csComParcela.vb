@@ -107,8 +107,8 @@ Public Class csComParcela
         Return aCampos
     End Function
 
-    ' Checks the installment: a control showing an error or a required one left empty makes it invalid, with the
-    ' message; valid, what the controls hold goes into the installment.
+    ' Checks the installment: an editable control showing an error or a required one left empty makes it invalid, with
+    ' the message; valid, what the controls hold goes into the installment.
     Protected Function validaParcela() As maxInput.Retorno
         Dim oRet As New maxInput.Retorno With {.mxValido = True}
         Dim aEditaveis = Campos().Where(Function(c) Not c.Key.mxReadOnly AndAlso c.Key.Enabled).ToList
@@ -121,7 +121,7 @@ Public Class csComParcela
                 Return oRet
             End If
             lGravando = True
-            For Each oCampo In aEditaveis
+            For Each oCampo In Campos()
                 pclCurrentRow(oCampo.Value) = If(oCampo.Key.mxValue, DBNull.Value)
             Next
         Finally

@@ -10,6 +10,7 @@ Public Class csComParcelaCartao
     Inherits csComParcela
 
     Public Property mxDadosTemp As DataRow
+    Private oCartaoInfo As CartaoInfo
 
     Sub New()
 
@@ -22,7 +23,7 @@ Public Class csComParcelaCartao
         mxFormDefinicoes = AddressOf pclCcdDefinicoes
         mxInicializarVariaveis = AddressOf pclCcdIniVariaveis
 
-        csMainControlPadrao.DefPadraoComponents(epCartoes, csMainControls.ePadraoComponentes.Normal)
+        csMainControlPadrao.DefPadraoComponents(epCartoes, csMainControlPadrao.ePadraoComponentes.Normal)
     End Sub
 
     Protected Overrides Sub ButtonClick(sender As Object, e As EventArgs)

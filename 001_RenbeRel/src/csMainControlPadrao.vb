@@ -24,8 +24,8 @@ Public Class csMainControlPadrao
     End Enum
 
     ' The standard look of panels with a title: the title bar in the panel title colour (Flat: also the body white).
-    Public Shared Sub DefPadraoComponents(aPaineis As IEnumerable, ePadrao As ePadraoComponentes)
-        For Each oPainel As DevComponents.DotNetBar.ExpandablePanel In aPaineis
+    Public Shared Sub DefPadraoComponents(aPaineis As IEnumerable, Optional ePadrao As ePadraoComponentes = ePadraoComponentes.Normal)
+        For Each oPainel In aPaineis.OfType(Of DevComponents.DotNetBar.ExpandablePanel)
             oPainel.TitleStyle.BackColor1.Color = mxDefColors.FundoTituloPainel
             oPainel.TitleStyle.BackColor2.Color = mxDefColors.FundoTituloPainel
             If ePadrao = ePadraoComponentes.Flat Then oPainel.Style.BackColor1.Color = Color.White : oPainel.Style.BackColor2.Color = Color.White

@@ -48,6 +48,20 @@ Public Module csMainControls
         Return True
     End Function
 
+    ' Locks (or unlocks) the fields of a form given as its fields (ReturnAllmxEdits).
+    Public Sub setReadOnly(oForm As Control, aCampos As IEnumerable(Of FieldInfo), lSomenteLeitura As Boolean)
+        For Each oCampo In aCampos
+            CType(oCampo.GetValue(oForm), mxEditBase).mxReadOnly = lSomenteLeitura
+        Next
+    End Sub
+
+    ' Shows the error on each field of a form given as its fields ("" clears them).
+    Public Sub setErroEdits(oForm As Control, aCampos As IEnumerable(Of FieldInfo), cErro As String)
+        For Each oCampo In aCampos
+            CType(oCampo.GetValue(oForm), mxEditBase).SetErro(cErro)
+        Next
+    End Sub
+
     ' The colours a screen gives a row of its grid (empty: the grid's own).
     Public Structure sRowCellFormating
         Public mxBackColor As Color

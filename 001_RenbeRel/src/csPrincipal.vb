@@ -22,6 +22,8 @@ Public Class csPrincipal
                                                              Using oDlg As New csComMinimosMaximosParam() : ShowDlg(Me, oDlg) : End Using
                                                          End Sub)
         AddOpcao("Financeiro", "Parcela em cheque", Sub() csComParcela.AbreParcela(New csComParcelaCheque, Parcelas, "2", Me))
+        AddOpcao("Financeiro", "Operadoras de cartão", Sub() AbreForm(New csCadOperadorasCartao()))
+        AddOpcao("Financeiro", "Parcela em cartão", Sub() csComParcela.AbreParcela(New csComParcelaCartao, Parcelas, "", Me))
         Me.MainMenuStrip = mnuPrincipal
         Me.Controls.Add(mnuPrincipal)
         csMainControls.mxMdiParent = Me

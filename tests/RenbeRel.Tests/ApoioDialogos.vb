@@ -54,6 +54,16 @@ Public Module ApoioDialogos
         oMenu.DropDownItems.OfType(Of ToolStripItem).First(Function(i) i.Text = cOpcao).PerformClick()
     End Sub
 
+    ' The panel dialog of type T the program shows and leaves open (one not modal).
+    Public Function Dialogo(Of T As mxPnlDlg)() As T
+        Return Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of T)).First(Function(d) d.Visible)
+    End Function
+
+    ' Clicks a control without PerformClick (a label), as a user does.
+    Public Sub Clica(oControle As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oControle, {EventArgs.Empty})
+    End Sub
+
     ' A control of the dialog, found by name.
     Public Function Campo(Of T As Control)(oDlg As Control, cNome As String) As T
         Return CType(oDlg.Controls.Find(cNome, True).Single(), T)

@@ -52,6 +52,22 @@ Namespace My
             End Get
         End Property
 
+        'The card operator comes from the card reader (Harbour).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public ReadOnly Property UsarCartoesHarbour() As Boolean
+            Get
+                Return CType(Me("UsarCartoesHarbour"), Boolean)
+            End Get
+        End Property
+
+        'Whether a card installment's card number is typed ("S") or not ("N").
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("S")>
+        Public ReadOnly Property DigitaNumeroCartao() As String
+            Get
+                Return CType(Me("DigitaNumeroCartao"), String)
+            End Get
+        End Property
+
         'The store this installation runs in.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public ReadOnly Property Loja() As Short

@@ -27,6 +27,20 @@ Namespace Global.maxLib.maxCadastros
 
     Public Module maxPortadores
 
+        Public Enum eTipoMovimento
+            Receber
+            Pagar
+        End Enum
+
+        ' The carriers of the store that move money in the ways given (column CFIMOVPOR: R receive, P pay, A both),
+        ' nCodigo alone where given (Integer.MinValue: any), the active ones where lAtivos.
+        Public Function porDefWhere(aTipos As eTipoMovimento(), nLoja As Integer, nCodigo As Integer, lAtivos As Boolean) As String
+            Dim aFiltro As New List(Of String) From {$"CFINLJPOR = {nLoja}", $"CFIMOVPOR IN ('A',{String.Join(",", aTipos.Select(Function(t) If(t = eTipoMovimento.Receber, "'R'", "'P'")))})"}
+            If nCodigo <> Integer.MinValue Then aFiltro.Add($"CFICODPOR = {nCodigo}")
+            If lAtivos Then aFiltro.Add("CFIATVPOR = 'S'")
+            Return String.Join(" AND ", aFiltro)
+        End Function
+
         ' The number of a bank given as its number or as text starting with it ("341 - ITAU"), in three digits.
         Public Function getNumeroBanco(oBanco As Object) As String
             Dim cNumero = New String(Convert.ToString(oBanco).Trim.TakeWhile(AddressOf Char.IsDigit).ToArray)

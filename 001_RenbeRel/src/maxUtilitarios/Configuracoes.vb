@@ -5,6 +5,8 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
         Public ReadOnly Property SISTEMA As String = "RenbeRel"
         ' Restaurant mode: a cheque's customer may be left out.
         Public Property lRestaurante As Boolean = Global.RenbeRel.My.MySettings.Default.Restaurante
+        ' The card operator of a card installment comes from the card reader (Harbour), not typed.
+        Public Property lUsarCartoesHarbour As Boolean = Global.RenbeRel.My.MySettings.Default.UsarCartoesHarbour
         ' On-line connection to the stores: include, alter and delete are off on record screens while it is on.
         Public ReadOnly Property CNX_ONLINE As Boolean
             Get
@@ -31,6 +33,8 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
         Public Property CFIICOCTR As String = Global.RenbeRel.My.MySettings.Default.IgnoraCompras
         Public ReadOnly Property CFITTSCTR As String = Global.RenbeRel.My.MySettings.Default.TabelaTransferencia
         Public ReadOnly Property CFIDCPCTR As Short = Global.RenbeRel.My.MySettings.Default.DecimaisPreco
+        ' "N": a card installment's card number is not typed.
+        Public Property CFIDNCCTR As String = Global.RenbeRel.My.MySettings.Default.DigitaNumeroCartao
     End Module
 
     Public Class maxSet

@@ -21,6 +21,10 @@ Namespace Global.maxUtilitarios.Extensoes
             Consultar = 4
             View = 4
             dbIncluir = 4
+            ' The events of a list of items (mxListaItens) as its dialogs name them.
+            fInclusao = 1
+            fEdita = 2
+            fLocaliza = 4
             Cancelar = 5
             Processar = 6
             Processa = 6
@@ -56,6 +60,11 @@ Namespace Global.maxUtilitarios.Extensoes
             Return False
         End Function
 
+        ' Whether any of the values is empty.
+        Public Function AnyEmpty(ParamArray aValores() As Object) As Boolean
+            Return aValores.Any(AddressOf Empty)
+        End Function
+
         ' Whether the value lies between the limits (an empty text limit leaves that side open); text is compared
         ' trimmed, without case unless lCaixa.
         Public Function mxIntervalo(oValor As Object, oInicio As Object, oFim As Object, Optional lCaixa As Boolean = False) As Boolean
@@ -85,6 +94,13 @@ Namespace Global.maxUtilitarios.Extensoes
         <System.Runtime.CompilerServices.Extension>
         Public Function Subs(cTexto As String, nInicio As Integer, Optional nTamanho As Integer = 1) As String
             Return Mid(cTexto, nInicio, nTamanho)
+        End Function
+
+        ' The word in the plural (an "s" added) unless nQuantidade is 1, with the number before it (Left) or after it (Right).
+        <System.Runtime.CompilerServices.Extension>
+        Public Function Plural(cTexto As String, nQuantidade As Decimal, Optional eNumero As AnchorStyles = AnchorStyles.None) As String
+            Dim cPalavra = If(nQuantidade = 1, cTexto, cTexto & "s")
+            Return If(eNumero = AnchorStyles.Left, $"{nQuantidade} {cPalavra}", If(eNumero = AnchorStyles.Right, $"{cPalavra} {nQuantidade}", cPalavra))
         End Function
 
         ' The text between cPrefixo and cSufixo (trimmed first where lTrim), or empty where it is empty.

@@ -11,6 +11,10 @@ Namespace Global.maxUtilitarios.Extensoes
             Dim oCampo = eValor.GetType.GetField(eValor.ToString)
             Return If(oCampo?.GetCustomAttributes(GetType(DescriptionAttribute), False).OfType(Of DescriptionAttribute).FirstOrDefault?.Description, eValor.ToString)
         End Function
+
+        Public Function EnumToInt(eValor As [Enum]) As Integer
+            Return Convert.ToInt32(eValor)
+        End Function
     End Module
 
     Public Module maxNumeric

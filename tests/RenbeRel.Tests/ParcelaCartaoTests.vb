@@ -1,0 +1,48 @@
+Imports RenbeRel
+
+' Financeiro > "Parcela em cartão": the card installment, for a customer, over the operators' brands.
+Public Class ParcelaCartaoTests
+
+    Public Sub New()
+        Sql("DELETE FROM MXOCACFI; DELETE FROM MXIOCCFI; DELETE FROM MXCARCFI WHERE CFICODCAR IN (1, 2, 4); DELETE FROM MXCLICFI WHERE CFICODCLI = 9001")
+        Sql("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI, CFICPFCLF) VALUES (9001, 'JOAO DA SILVA', '12345678909')")
+        Sql("INSERT INTO MXCARCFI (CFICODCAR, CFIADMCAR, CFITIPCAR) VALUES (1, 'VISA', 'C'), (2, 'ELECTRON', 'D'), (4, 'MASTERCARD', 'C')")
+        Sql("INSERT INTO MXOCACFI (CFICODOCA, CFIDESOCA, CFINLJOCA, CFITRCOCA) VALUES (5, 'CIELO', 1, 'P'), (6, 'REDE', 1, 'P')")
+        Sql("INSERT INTO MXIOCCFI (CFIOCAIOC, CFICARIOC, CFITIPIOC, CFIPORIOC, CFIATVIOC, CFIPRVIOC, CFIPRZIOC, CFITX1IOC, CFITX2IOC, CFITX3IOC) VALUES " &
+            "(5, 1, 'C', 7, 'S', 30, 30, 2.5, 3.1, 3.5), (5, 2, 'D', 7, 'S', 1, 0, 1.2, 0, 0), (6, 4, 'C', 7, 'S', 30, 30, 2, 0, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub CardInstallmentTakesTheOperatorsBrandsAndPlansAndIsConfirmedIntoTheInstallment()
+        Dim aMensagens = Mensagens()
+        Using oMain As New csPrincipal()
+            AoMostrar(Of mxPnlDlg)(Sub(c)
+                                       Campo(Of mxEditComboBox)(c, "edCliente").mxValue = 9001
+                                       c.btnConfirma.PerformClick()
+                                   End Sub)
+            ClicaMenu(oMain, "Financeiro", "Parcela em cartão")
+            Dim d = Dialogo(Of csComParcelaCartao)()
+            Dim edOperadora = Campo(Of mxEditCodigo)(d, "edOCACCD"), edBandeira = Campo(Of mxEditCodigo)(d, "edCACCCD")
+            Digita(edOperadora, "99")
+            d.btnConfirma.PerformClick()
+            Assert.EndsWith("Código não cadastrado.", aMensagens.Last())
+            Digita(edOperadora, "5")
+            Digita(edBandeira, "4")
+            Assert.Equal("Código não cadastrado.", edBandeira.mxMsgError)
+            Digita(edBandeira, "1")
+            Assert.Equal({"C", Date.Today.AddDays(30), 7D}, {Campo(Of mxEditComboBox)(d, "edTIPCAR").mxValue, Campo(Of mxEditDateTime)(d, "edDTPCCD").mxValue, Campo(Of mxEditCodigo)(d, "edPORCCD").mxValue})
+            Dim edPlano = Campo(Of mxEditComboBox)(d, "edPAROCD")
+            Assert.Equal({"1 parcela - Taxa 2,50", "2 parcelas - Taxa 3,10", "3 parcelas - Taxa 3,50"}, edPlano.mxItems)
+            edPlano.mxSelectedIndex = 1
+            Campo(Of mxEditNumericBox2)(d, "edVLPCCD").mxValue = 200
+            Campo(Of mxEditTextBox)(d, "edNUMCCD").mxText = "4111 1111"
+            d.btnConfirma.PerformClick()
+            Assert.False(d.Visible)
+            Dim oRow = d.pclCurrentRow
+            Assert.Equal({"REC", "3", 200D, Date.Today.AddDays(30), 5, 1, "VISA", CShort(2), "41111111", 7},
+                         {"CFITIPPCL", "CFIFPGPCL", "CFIVALPCL", "CFIDTVPCL", "CFIOCACCD", "CFICACCCD", "CFINACCCD", "CFINPTCCD", "CFINUMCCD", "CFIPORCCD"}.Select(Function(c) oRow(c)))
+            Assert.Equal(200.0, d.VALGER)
+            Assert.Equal(30D, d.edDIATMP.mxValue)
+        End Using
+    End Sub
+End Class
