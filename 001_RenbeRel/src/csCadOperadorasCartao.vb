@@ -17,7 +17,7 @@ Public Class csCadOperadorasCartao
                       New csMainControls.sParamCampo With {.mxCampo = "CFINLJOCA", .mxTitulo = "Loja", .mxWidth = 60}})
         DefConfirmaClick()
         csMainControls.setCampoObrigatorio({edDESOCA, edNLJOCA}, True)
-        liItensBandeira.incCampo({New csMainControls.sParamCampo With {.mxCampo = "DESBAN", .mxTitulo = "Bandeira", .mxSizeMode = DataGridViewAutoSizeColumnMode.Fill},
+        liItensBandeira.incCampo({New csMainControls.sParamCampo With {.mxCampo = "DESBAN", .mxTitulo = "Bandeira", .mxWidth = 200},
                                   New csMainControls.sParamCampo With {.mxCampo = "DESMOD", .mxTitulo = "Modalidade", .mxWidth = 90},
                                   New csMainControls.sParamCampo With {.mxCampo = "CFIPRVIOC", .mxTitulo = "Prazo", .mxWidth = 60},
                                   New csMainControls.sParamCampo With {.mxCampo = "DESCOR", .mxTitulo = "Dia de corte", .mxWidth = 110},

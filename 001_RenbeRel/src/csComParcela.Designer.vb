@@ -151,28 +151,28 @@ Partial Class csComParcela
         '
         'lbDTVPCL
         '
-        Me.lbDTVPCL.Location = New System.Drawing.Point(665, 13)
+        Me.lbDTVPCL.Location = New System.Drawing.Point(470, 13)
         Me.lbDTVPCL.Name = "lbDTVPCL"
         Me.lbDTVPCL.Size = New System.Drawing.Size(85, 21)
         Me.lbDTVPCL.Text = "Vencimento"
         '
         'edDTVPCL
         '
-        Me.edDTVPCL.Location = New System.Drawing.Point(758, 13)
+        Me.edDTVPCL.Location = New System.Drawing.Point(560, 13)
         Me.edDTVPCL.Name = "edDTVPCL"
         Me.edDTVPCL.Size = New System.Drawing.Size(100, 22)
         Me.edDTVPCL.TabIndex = 4
         '
         'lbDIATMP
         '
-        Me.lbDIATMP.Location = New System.Drawing.Point(665, 38)
+        Me.lbDIATMP.Location = New System.Drawing.Point(470, 38)
         Me.lbDIATMP.Name = "lbDIATMP"
         Me.lbDIATMP.Size = New System.Drawing.Size(37, 21)
         Me.lbDIATMP.Text = "Dias"
         '
         'edDIATMP
         '
-        Me.edDIATMP.Location = New System.Drawing.Point(758, 38)
+        Me.edDIATMP.Location = New System.Drawing.Point(560, 38)
         Me.edDIATMP.mxAceitaNegativo = True
         Me.edDIATMP.mxCasasDecimais = 0
         Me.edDIATMP.Name = "edDIATMP"

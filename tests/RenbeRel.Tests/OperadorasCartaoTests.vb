@@ -64,4 +64,29 @@ Public Class OperadorasCartaoTests
         Dim dtBandeiras = Sql("SELECT CFICARIOC, CFITIPIOC, CFIPORIOC, CFIATVIOC, CFITX2IOC FROM MXIOCCFI WHERE CFIOCAIOC = 1 ORDER BY CFICARIOC")
         Assert.Equal({"1 C 7 S 3.10", "2 D 7 S 0.00", "4 C 7 S 3.10"}, dtBandeiras.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
     End Sub
+
+    <Fact>
+    Public Sub AlteringAnOperatorEditsTheChosenBrandAndDropsARemovedOne()
+        Sql("INSERT INTO MXOCACFI (CFICODOCA, CFIDESOCA, CFINLJOCA, CFITRCOCA) VALUES (5, 'CIELO', 1, 'P')")
+        Sql("INSERT INTO MXIOCCFI (CFIOCAIOC, CFICARIOC, CFITIPIOC, CFIPORIOC, CFIATVIOC, CFIPRVIOC, CFIPRZIOC, CFITX1IOC) VALUES (5, 1, 'C', 7, 'S', 30, 30, 2.5), (5, 4, 'C', 7, 'S', 28, 30, 2.9)")
+        Dim aCarregada As Object() = Nothing
+        Using oMain As New csPrincipal()
+            Dim oTela = AbreTela(Of csCadOperadorasCartao)(oMain, "Financeiro", "Operadoras de cartão")
+            oTela.btAlterar.PerformClick()
+            Dim oGrid = oTela.liItensBandeira.mxGrid
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("DESBAN")
+            AoMostrarForm(Of csCadOperadorasCartaoAux)(Sub(d)
+                                                           aCarregada = {d.edCARIOC.mxValue, d.edPRVIOC.mxValue, d.edTX1IOC.mxValue, d.edCARIOC.mxDescricao}
+                                                           d.edTX1IOC.mxValue = 3.2
+                                                           d.btnConfirma.PerformClick()
+                                                       End Sub)
+            oTela.liItensBandeira.btItensALT.PerformClick()
+            ConfereForm()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("DESBAN")
+            oTela.liItensBandeira.btItensEXC.PerformClick()
+            oTela.btConfirmar.PerformClick()
+        End Using
+        Assert.Equal({4D, 28D, 2.9D, "MASTERCARD"}, aCarregada)
+        Assert.Equal({"4 3.20"}, Sql("SELECT CFICARIOC, CFITX1IOC FROM MXIOCCFI WHERE CFIOCAIOC = 5").Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)} {CDec(r(1)).ToString(Globalization.CultureInfo.InvariantCulture)}"))
+    End Sub
 End Class

@@ -45,4 +45,22 @@ Public Class ParcelaCartaoTests
             Assert.Equal(30D, d.edDIATMP.mxValue)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DebitCardIsCreditedTheNextDayAtOnceAsPaymentForm4()
+        Using oMain As New csPrincipal()
+            AoMostrar(Of mxPnlDlg)(Sub(c)
+                                       Campo(Of mxEditComboBox)(c, "edCliente").mxValue = 9001
+                                       c.btnConfirma.PerformClick()
+                                   End Sub)
+            ClicaMenu(oMain, "Financeiro", "Parcela em cartão")
+            Dim d = Dialogo(Of csComParcelaCartao)()
+            Digita(Campo(Of mxEditCodigo)(d, "edOCACCD"), "5")
+            Digita(Campo(Of mxEditCodigo)(d, "edCACCCD"), "2")
+            Assert.Equal({"1 parcela - Taxa 1,20"}, Campo(Of mxEditComboBox)(d, "edPAROCD").mxItems)
+            Campo(Of mxEditNumericBox2)(d, "edVLPCCD").mxValue = 80
+            d.btnConfirma.PerformClick()
+            Assert.Equal({"4", Date.Today.AddDays(1), CShort(1)}, {"CFIFPGPCL", "CFIDTVPCL", "CFINPTCCD"}.Select(Function(c) d.pclCurrentRow(c)))
+        End Using
+    End Sub
 End Class
