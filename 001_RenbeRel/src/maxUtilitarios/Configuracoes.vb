@@ -51,5 +51,11 @@ Namespace Global.maxUtilitarios.Componentes
                 Return String.Equals(Global.RenbeRel.My.MySettings.Default.Cliente, "INOVACAO", StringComparison.OrdinalIgnoreCase)
             End Get
         End Property
+
+        Public Shared ReadOnly Property LILY As Boolean
+            Get
+                Return String.Equals(Global.RenbeRel.My.MySettings.Default.Cliente, "LILY", StringComparison.OrdinalIgnoreCase)
+            End Get
+        End Property
     End Class
 End Namespace
