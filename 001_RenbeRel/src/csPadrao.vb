@@ -70,7 +70,7 @@ Public Class csPadrao
     ' The grid's columns: field, title, widths and alignment of each.
     Public Sub IncCampoGrid(aCampos As csMainControls.sParamCampo())
         For Each oCampo In aCampos
-            Dim oCol As New DataGridViewTextBoxColumn With {.Name = oCampo.mxCampo, .DataPropertyName = oCampo.mxCampo, .HeaderText = oCampo.mxTitulo,
+            Dim oCol As New DataGridViewTextBoxColumn With {.Name = oCampo.mxCampo, .DataPropertyName = oCampo.mxCampo, .HeaderText = oCampo.mxTitulo?.Replace(";", vbCrLf),
                                                             .Visible = oCampo.mxVisible.GetValueOrDefault(True)}
             If oCampo.mxWidth > 0 Then oCol.Width = oCampo.mxWidth
             If oCampo.mxMinimumWidth > 0 Then oCol.MinimumWidth = oCampo.mxMinimumWidth
