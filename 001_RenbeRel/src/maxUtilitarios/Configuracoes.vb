@@ -2,6 +2,11 @@
 Namespace Global.maxUtilitarios.Componentes.Configuracoes
 
     Public Module maxSTD
+        Public ReadOnly Property SISTEMA As String = "RenbeRel"
+        ' Restaurant mode: a cheque's customer may be left out.
+        Public Property lRestaurante As Boolean = Global.RenbeRel.My.MySettings.Default.Restaurante
+        ' The card operator of a card installment comes from the card reader (Harbour), not typed.
+        Public Property lUsarCartoesHarbour As Boolean = Global.RenbeRel.My.MySettings.Default.UsarCartoesHarbour
         ' On-line connection to the stores: include, alter and delete are off on record screens while it is on.
         Public ReadOnly Property CNX_ONLINE As Boolean
             Get
@@ -28,6 +33,8 @@ Namespace Global.maxUtilitarios.Componentes.Configuracoes
         Public Property CFIICOCTR As String = Global.RenbeRel.My.MySettings.Default.IgnoraCompras
         Public ReadOnly Property CFITTSCTR As String = Global.RenbeRel.My.MySettings.Default.TabelaTransferencia
         Public ReadOnly Property CFIDCPCTR As Short = Global.RenbeRel.My.MySettings.Default.DecimaisPreco
+        ' "N": a card installment's card number is not typed.
+        Public Property CFIDNCCTR As String = Global.RenbeRel.My.MySettings.Default.DigitaNumeroCartao
     End Module
 
     Public Class maxSet
@@ -42,6 +49,12 @@ Namespace Global.maxUtilitarios.Componentes
         Public Shared ReadOnly Property INOVACAO As Boolean
             Get
                 Return String.Equals(Global.RenbeRel.My.MySettings.Default.Cliente, "INOVACAO", StringComparison.OrdinalIgnoreCase)
+            End Get
+        End Property
+
+        Public Shared ReadOnly Property LILY As Boolean
+            Get
+                Return String.Equals(Global.RenbeRel.My.MySettings.Default.Cliente, "LILY", StringComparison.OrdinalIgnoreCase)
             End Get
         End Property
     End Class

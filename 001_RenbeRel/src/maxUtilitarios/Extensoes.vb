@@ -21,6 +21,10 @@ Namespace Global.maxUtilitarios.Extensoes
             Consultar = 4
             View = 4
             dbIncluir = 4
+            ' The events of a list of items (mxListaItens) as its dialogs name them.
+            fInclusao = 1
+            fEdita = 2
+            fLocaliza = 4
             Cancelar = 5
             Processar = 6
             Processa = 6
@@ -56,6 +60,11 @@ Namespace Global.maxUtilitarios.Extensoes
             Return False
         End Function
 
+        ' Whether any of the values is empty.
+        Public Function AnyEmpty(ParamArray aValores() As Object) As Boolean
+            Return aValores.Any(AddressOf Empty)
+        End Function
+
         ' Whether the value lies between the limits (an empty text limit leaves that side open); text is compared
         ' trimmed, without case unless lCaixa.
         Public Function mxIntervalo(oValor As Object, oInicio As Object, oFim As Object, Optional lCaixa As Boolean = False) As Boolean
@@ -66,10 +75,17 @@ Namespace Global.maxUtilitarios.Extensoes
         End Function
     End Module
 
+    Public Module maxDig
+        ' The document a CPF/CNPJ field checks (none: any digits).
+        Public Enum eTipoDocumento
+            Nenhum
+        End Enum
+    End Module
+
     Public Module maxCompara
-        ' Whether the first value is less than the second (numbers, dates or text).
+        ' Whether the first value is less than the second (numbers, dates or text); a missing one (DBNull) is the least.
         Public Function Menor(oValor1 As Object, oValor2 As Object) As Boolean
-            Return oValor1 < oValor2
+            Return If(IsDBNull(oValor1), Nothing, oValor1) < If(IsDBNull(oValor2), Nothing, oValor2)
         End Function
     End Module
 
@@ -78,6 +94,23 @@ Namespace Global.maxUtilitarios.Extensoes
         <System.Runtime.CompilerServices.Extension>
         Public Function Subs(cTexto As String, nInicio As Integer, Optional nTamanho As Integer = 1) As String
             Return Mid(cTexto, nInicio, nTamanho)
+        End Function
+
+        ' The word in the plural (an "s" added) unless nQuantidade is 1, with the number before it (Left) or after it (Right).
+        <System.Runtime.CompilerServices.Extension>
+        Public Function Plural(cTexto As String, nQuantidade As Decimal, Optional eNumero As AnchorStyles = AnchorStyles.None) As String
+            Dim cPalavra = If(nQuantidade = 1, cTexto, cTexto & "s")
+            Return If(eNumero = AnchorStyles.Left, $"{nQuantidade} {cPalavra}", If(eNumero = AnchorStyles.Right, $"{cPalavra} {nQuantidade}", cPalavra))
+        End Function
+
+        ' Whether cParte (not empty) is found in cTexto.
+        Public Function foundStr(cParte As String, cTexto As String) As Boolean
+            Return Not String.IsNullOrEmpty(cParte) AndAlso If(cTexto, "").Contains(cParte)
+        End Function
+
+        ' The number as text of nTamanho digits, zeros on the left.
+        Public Function StrZero(nValor As Object, nTamanho As Integer) As String
+            Return Format(CDec(nValor), New String("0"c, nTamanho))
         End Function
 
         ' The text between cPrefixo and cSufixo (trimmed first where lTrim), or empty where it is empty.
