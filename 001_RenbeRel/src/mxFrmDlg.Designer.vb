@@ -33,7 +33,9 @@ Partial Class mxFrmDlg
         Me.pnlTitulo.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlTitulo.Name = "pnlTitulo"
         Me.pnlTitulo.Size = New System.Drawing.Size(445, 32)
+        Me.pnlTitulo.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(132, Byte), Integer), CType(CType(216, Byte), Integer))
         Me.pnlTitulo.Style.ForeColor.Color = System.Drawing.Color.White
+        Me.pnlTitulo.Style.MarginLeft = 10
         Me.pnlTitulo.TabIndex = 2
         '
         'btnCancelDlg
@@ -53,6 +55,7 @@ Partial Class mxFrmDlg
         Me.pnlBotoes.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.pnlBotoes.Name = "pnlBotoes"
         Me.pnlBotoes.Size = New System.Drawing.Size(445, 47)
+        Me.pnlBotoes.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(246, Byte), Integer))
         Me.pnlBotoes.TabIndex = 1
         '
         'btnConfirma
@@ -77,10 +80,12 @@ Partial Class mxFrmDlg
         '
         Me.pnlBody.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlBody.Name = "pnlBody"
+        Me.pnlBody.Style.BackColor1.Color = System.Drawing.Color.White
         Me.pnlBody.TabIndex = 0
         '
         'mxFrmDlg
         '
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(186, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(449, 286)
         Me.Controls.Add(Me.pnlBody)
         Me.Controls.Add(Me.pnlBotoes)
