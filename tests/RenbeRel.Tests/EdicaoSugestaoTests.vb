@@ -186,10 +186,10 @@ Public Class EdicaoSugestaoTests
             Assert.DoesNotContain(aColunas, Function(c) liItens.mxGrid.Columns(c).Visible)
             oTela.btExibeTudo.PerformClick()
             Assert.All(aColunas, Sub(c) Assert.True(liItens.mxGrid.Columns(c).Visible))
-
         End Using
     End Sub
 
+    ' Confirmar writes the items kept, dropped and added, the split again, and the supplier chosen into the product.
     <Fact>
     Public Sub ConfirmarGravaAsEdicoes()
         Using oMain As New csPrincipal()
