@@ -113,7 +113,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                 oRowTMP("CFIDS2ITC") = .mxFieldValue("CFIND2LIS")
                 oRowTMP("CFIIPIITC") = .mxFieldValue("CFINIPLIS")
                 oRowTMP("CFIRICITC") = .mxFieldValue("CFIRICLIS")
-                oRowTMP("CFIICMITC") = If(CStr(.mxFieldValue("CFITRILIS")).PadRight(2).Substring(1, 1) = "6", 18, .mxFieldValue("CFINICLIS"))
+                oRowTMP("CFIICMITC") = If(foundStr(Subs(.mxFieldValue("CFITRILIS"), 2, 1), "16"), 18, .mxFieldValue("CFINICLIS"))
                 oRowTMP("CFIRSTITC") = .mxFieldValue("CFIRSCLIS")
                 oRowTMP("CFIMVAITC") = .mxFieldValue("CFIMVCLIS")
             End With
