@@ -93,18 +93,7 @@ Public Class csComParcela
 
     ' The dialog's ed* controls, each with the installment's column it edits.
     Private Function Campos() As List(Of KeyValuePair(Of mxEditBase, String))
-        Dim aCampos As New List(Of KeyValuePair(Of mxEditBase, String))
-        Dim aPendentes As New Stack(Of Control)({Me})
-        While aPendentes.Count > 0
-            For Each oCtl As Control In aPendentes.Pop().Controls
-                If TypeOf oCtl Is mxEditBase AndAlso oCtl.Name.StartsWith("ed") AndAlso ARQTEMP.Columns.Contains("CFI" & oCtl.Name.Substring(2)) Then
-                    aCampos.Add(New KeyValuePair(Of mxEditBase, String)(oCtl, ARQTEMP.Columns("CFI" & oCtl.Name.Substring(2)).ColumnName))
-                ElseIf Not TypeOf oCtl Is mxEditBase Then
-                    aPendentes.Push(oCtl)
-                End If
-            Next
-        End While
-        Return aCampos
+        Return csMainControls.mxEditsDaTabela(Me, ARQTEMP)
     End Function
 
     ' Checks the installment: an editable control showing an error or a required one left empty makes it invalid, with

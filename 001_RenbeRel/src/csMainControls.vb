@@ -185,4 +185,19 @@ Public Module csMainControls
             Return If(oLista.ShowDialog(oOwner?.FindForm) = DialogResult.OK, oLista.Valor, Nothing)
         End Using
     End Function
+    ' The ed* mx controls under oRaiz that edit a column of dt (edFIELDALIAS edits CFIFIELDALIAS), each with its column's name.
+    Public Function mxEditsDaTabela(oRaiz As Control, dt As DataTable) As List(Of KeyValuePair(Of mxEditBase, String))
+        Dim aCampos As New List(Of KeyValuePair(Of mxEditBase, String))
+        Dim aPendentes As New Stack(Of Control)({oRaiz})
+        While aPendentes.Count > 0
+            For Each oCtl As Control In aPendentes.Pop().Controls
+                If TypeOf oCtl Is mxEditBase AndAlso oCtl.Name.StartsWith("ed") AndAlso dt.Columns.Contains("CFI" & oCtl.Name.Substring(2)) Then
+                    aCampos.Add(New KeyValuePair(Of mxEditBase, String)(oCtl, dt.Columns("CFI" & oCtl.Name.Substring(2)).ColumnName))
+                ElseIf Not TypeOf oCtl Is mxEditBase Then
+                    aPendentes.Push(oCtl)
+                End If
+            Next
+        End While
+        Return aCampos
+    End Function
 End Module

@@ -171,18 +171,7 @@ Public Class csPadrao
 
     ' The screen's ed* controls, each with the column it edits.
     Protected Function CamposEdicao() As List(Of KeyValuePair(Of String, Control))
-        Dim aCampos As New List(Of KeyValuePair(Of String, Control))
-        Dim aPendentes As New Stack(Of Control)({Me})
-        While aPendentes.Count > 0
-            For Each oCtl As Control In aPendentes.Pop().Controls
-                If oCtl.Name.StartsWith("ed") AndAlso oCtl.GetType.Name.StartsWith("mxEdit") AndAlso tbEdit.Columns.Contains("CFI" & oCtl.Name.Substring(2)) Then
-                    aCampos.Add(New KeyValuePair(Of String, Control)("CFI" & oCtl.Name.Substring(2).ToUpper, oCtl))
-                Else
-                    aPendentes.Push(oCtl)
-                End If
-            Next
-        End While
-        Return aCampos
+        Return csMainControls.mxEditsDaTabela(Me, tbEdit).Select(Function(c) New KeyValuePair(Of String, Control)(c.Value.ToUpper, c.Key)).ToList
     End Function
 
     Private Sub AbreRegistro(eEvent As maxKeys.dbEvent, Optional lMostra As Boolean = True)

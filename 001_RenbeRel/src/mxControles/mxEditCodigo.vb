@@ -233,15 +233,6 @@ Public Class mxEditCodigo_V2
         End Set
     End Property
 
-    Public Overrides Property mxValue As Object
-        Get
-            Return mxText
-        End Get
-        Set(value As Object)
-            mxText = Texto(value)
-        End Set
-    End Property
-
     ' A condition on the module's codes; SetFiltraConsulta adds the current range or list to it.
     Public Property mxFiltro As String
         Get
