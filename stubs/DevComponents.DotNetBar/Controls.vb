@@ -367,6 +367,12 @@ Namespace DevComponents.DotNetBar
     Public Class Office2007Form
         Inherits Form
         Public Property EnableGlass As Boolean = True
+
+        ' Hiding a modal form ends its ShowDialog as cancelled, as under .NET (Mono's would leave its owners disabled).
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            If Not value AndAlso Modal AndAlso DialogResult = DialogResult.None Then DialogResult = DialogResult.Cancel
+            MyBase.SetVisibleCore(value)
+        End Sub
     End Class
 
     ' Splitter with DotNetBar's colour properties (stored only).

@@ -136,6 +136,8 @@ Public Class ComprasItemTests
                                        End Sub)
             Assert.Equal({6D, 9D, 10D, 5D}, Sql("SELECT CFIQTDITC, CFIPRCITC, CFIDSCITC, CFIDS1ITC FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFIPROITC = 'T10A'").Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
             Assert.Equal(6D, CDec(oPainel.grLIS.Rows(Linha(oPainel, "T10A")).Cells("CFIQTDITC").Value))
+            ' Closing the item form leaves the panel and the main window usable.
+            Assert.True(oMain.Enabled AndAlso oPainel.Enabled)
             ' A new item needs its quantity.
             EditaItem(oPainel, "T10B", Sub(f)
                                            Controle(f, "btnConfirma").PerformClick()
@@ -147,6 +149,7 @@ Public Class ComprasItemTests
             Dim drNovo = Sql("SELECT * FROM MXITCCFI WHERE CFIPEDITC = 9101 AND CFINLJITC = 1 AND CFIPROITC = 'T10B'").Rows(0)
             Assert.Equal({"PORCA T10", "UN", "FAB T10", "060"}, {"CFIDESITC", "CFIEMBITC", "CFIFABITC", "CFITRIITC"}.Select(Function(c) CStr(drNovo(c))).ToArray())
             Assert.Equal({3D, 20D, 2D, 1D, 0.5D, 4D, 12D, 35D}, {"QTD", "PRC", "DSC", "DS1", "DS2", "IPI", "ICM", "MVA"}.Select(Function(c) CDec(drNovo("CFI" & c & "ITC"))).ToArray())
+            Assert.True(oMain.Enabled AndAlso oPainel.Enabled)
             ' Cancel and Esc leave the item as it was.
             EditaItem(oPainel, "T10A", Sub(f)
                                            Digita(Controle(f, "edQTDITC"), "7")
