@@ -174,13 +174,19 @@ Public Class csComParcela
         Return MyBase.ProcessKeyPreview(m)
     End Function
 
-    ' Opens a new installment paid in cFpg for a customer the user picks, in the store of the settings and dated
-    ' today, as the last of the installments of dtArqTemp (the ones opened before stay there); a cancelled one is
-    ' taken out again.
+    ' Opens a new installment of the value the user gives, paid in cFpg for a customer the user picks, in the store of the
+    ' settings and dated today, as the last of the installments of dtArqTemp (the ones opened before stay there); a
+    ' cancelled one is taken out again.
     Public Shared Sub AbreParcela(oParcela As csComParcela, dtArqTemp As DataTable, cFpg As String, oOwner As Control)
         Dim oCliente = EscolheCliente(oOwner)
         If oCliente Is Nothing Then Return
+        Dim nValor As Decimal
+        Using oValor As New mxInputBox(oOwner, "Valor a receber", "", Nothing)
+            oValor.Execute()
+            If oValor.mxDialogResult <> DialogResult.OK OrElse Not Decimal.TryParse(oValor.mxResult, nValor) OrElse nValor <= 0 Then Return
+        End Using
         Dim oRow = dtArqTemp.NewRow()
+        oRow("CFIVALPCL") = nValor
         oRow("CFICODPCL") = dtArqTemp.Rows.Count + 1
         oRow("CFIDOCPCL") = oRow("CFICODPCL")
         oRow("CFINLJPCL") = RenbeRel.My.Settings.Loja

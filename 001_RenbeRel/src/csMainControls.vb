@@ -105,7 +105,7 @@ Public Module csMainControls
     Public Class mxInputBox
         Implements IDisposable
         Public ReadOnly Property mxDlgMsg As New Form With {.FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
-                                                            .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+                                                            .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
         Public Property mxDialogResult As DialogResult = DialogResult.Cancel
         Private ReadOnly oOwner As Control, aFontes As mxSource(), pnCampos As New TableLayoutPanel With {.AutoSize = True, .ColumnCount = 2, .Dock = DockStyle.Top, .Padding = New Padding(8)}
         Private ReadOnly edValor As TextBox
@@ -137,6 +137,8 @@ Public Module csMainControls
             pnBotoes.Controls.AddRange({btCancela, btOk})
             mxDlgMsg.Controls.AddRange({pnCampos, pnBotoes})
             mxDlgMsg.AcceptButton = btOk : mxDlgMsg.CancelButton = btCancela
+            ' Sized to its fields and buttons by hand: Mono's Form doesn't grow to them by AutoSize.
+            mxDlgMsg.ClientSize = New Size(Math.Max(pnCampos.PreferredSize.Width, pnBotoes.PreferredSize.Width), pnCampos.PreferredSize.Height + pnBotoes.PreferredSize.Height)
         End Sub
 
         Public Property mxTitle As String

@@ -75,6 +75,19 @@ Public Module ApoioDialogos
         oMenu.DropDownItems.OfType(Of ToolStripItem).First(Function(i) i.Text = cOpcao).PerformClick()
     End Sub
 
+    ' Opens an installment option of the Financeiro menu as a user does: picks customer nCliente, gives the value cValor.
+    Public Sub AbreParcela(oMain As csPrincipal, cOpcao As String, nCliente As Integer, cValor As String)
+        AoMostrarDialogos(Sub(f)
+                              Campo(Of mxEditComboBox)(f, "edCliente").mxValue = nCliente
+                              Controle(f, "btnConfirma").PerformClick()
+                          End Sub,
+                          Sub(f)
+                              f.Controls.OfType(Of TableLayoutPanel).First().Controls.OfType(Of TextBox).First().Text = cValor
+                              CType(f.AcceptButton, Button).PerformClick()
+                          End Sub)
+        ClicaMenu(oMain, "Financeiro", cOpcao)
+    End Sub
+
     ' The panel dialog of type T the program shows and leaves open (one not modal).
     Public Function Dialogo(Of T As mxPnlDlg)() As T
         Return Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of T)).First(Function(d) d.Visible)

@@ -16,12 +16,8 @@ Public Class ParcelaChequeTests
 
     ' Opens a cheque installment from the menu for a customer and runs oAcao on its dialog.
     Private Shared Sub AbreCheque(oMain As csPrincipal, oAcao As Action(Of csComParcelaCheque), Optional nCliente As Integer = 9001)
-        AoMostrar(Of mxPnlDlg)(Sub(d)
-                                   Campo(Of mxEditComboBox)(d, "edCliente").mxValue = nCliente
-                                   d.btnConfirma.PerformClick()
-                               End Sub)
         AoMostrar(Of csComParcelaCheque)(oAcao)
-        ClicaMenu(oMain, "Financeiro", "Parcela em cheque")
+        AbreParcela(oMain, "Parcela em cheque", nCliente, "120")
     End Sub
 
     <Fact>
