@@ -144,6 +144,9 @@ Public Class csFinChequesRecebidosCMC7
 
             Dim vlLoop As Integer
 
+            ' A line too short to hold field 3 (up to position 33) can't be read.
+            If Len(_CMC7) < 33 Then _Erro = "Não foi possível capturar este cheque" : Return False
+
             ' Field 1 is positions 2-9, field 2 is 11-20 and field 3 is 22-33 of the entry of up
             ' to 34 characters. Positions 1, 10, 21 and 34 are never read.
             cmc7_2 = _CMC7.Subs(2, 8)

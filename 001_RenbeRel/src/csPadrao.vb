@@ -181,6 +181,7 @@ Public Class csPadrao
             Dim oEdit As Object = oCampo.Value
             oEdit.mxValue = If(IsDBNull(tbEdit.Rows(0)(oCampo.Key)), Nothing, tbEdit.Rows(0)(oCampo.Key))
             oEdit.mxReadOnly = nEvent = maxKeys.dbEvent.Consultar OrElse nEvent = maxKeys.dbEvent.Excluir
+            oEdit.SetErro("")
         Next
         RaiseEvent mxInicializarVariaveis(Me, EventArgs.Empty)
         If Not lMostra Then Return
@@ -263,6 +264,9 @@ Public Class csPadrao
     End Function
 
     Private Sub Confirma(oOperacao As maxOperacao)
+        ' A field its own control refuses (an unknown code, ...) is told with its message, and nothing is written.
+        Dim oErro = csMainControls.mxEditsDaTabela(Me, tbEdit).Select(Function(c) c.Key).FirstOrDefault(Function(ed) ed.mxError AndAlso Not ed.mxReadOnly AndAlso ed.Enabled)
+        If oErro IsNot Nothing Then csMainFuncoesDlg.MsgDlg(oErro.mxMsgError) : Return
         oFormVars.lFormConsistindo = True
         Dim oRet As Retorno = If(mxExecuteConsiste Is Nothing, oOperacao.mxRetorno, mxExecuteConsiste(oOperacao))
         oFormVars.lFormConsistindo = False

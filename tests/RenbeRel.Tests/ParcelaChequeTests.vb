@@ -21,13 +21,15 @@ Public Class ParcelaChequeTests
     End Sub
 
     <Fact>
-    Public Sub LerCMC7FillsBankAgencyAccountAndChequeAndRefusesAWrongCheckDigit()
+    Public Sub LerCMC7FillsBankAgencyAccountAndChequeAndRefusesAShortLineOrAWrongCheckDigit()
         Dim aMensagens = Mensagens()
         Dim lAbertoComErro As Boolean, aLido As String() = Nothing
         Using oMain As New csPrincipal()
             AbreCheque(oMain, Sub(d)
                                   AoMostrar(Of csFinChequesRecebidosCMC7)(Sub(c)
                                                                               Dim edCMC7 = Campo(Of mxEditTextBox)(c, "edCMC7")
+                                                                              edCMC7.mxText = CMC7.Substring(0, 8)
+                                                                              c.btnConfirma.PerformClick()
                                                                               edCMC7.mxText = CMC7.Substring(0, 32) & "4:"
                                                                               c.btnConfirma.PerformClick()
                                                                               lAbertoComErro = c.Visible AndAlso Not c.IsDisposed
@@ -40,7 +42,7 @@ Public Class ParcelaChequeTests
                               End Sub)
         End Using
         Assert.True(lAbertoComErro)
-        Assert.Equal({"Banco não conveniado."}, aMensagens)
+        Assert.Equal({"Não foi possível capturar este cheque.", "Banco não conveniado."}, aMensagens)
         Assert.Equal({"341", "0123", "01234", "5", "000123"}, aLido)
     End Sub
 

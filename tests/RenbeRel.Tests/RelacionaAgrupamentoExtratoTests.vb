@@ -42,6 +42,21 @@ Public Class RelacionaAgrupamentoExtratoTests
     End Sub
 
     <Fact>
+    Public Sub UnknownGroupingCodeIsRefusedWithItsMessageAndNothingWritten()
+        Using oMain As New csPrincipal()
+            Dim oTela = AbreTelaComDados(oMain)
+            Dim aMensagens = Mensagens()
+            oTela.btIncluir.PerformClick()
+            oTela.edNBARAB.mxValue = "104"
+            Controle(oTela, "edDESRAB").mxValue = "TARIFA AVULSA"
+            Digita(oTela.edALBRAB, "99")
+            oTela.btConfirmar.PerformClick()
+            Assert.Equal("Código não cadastrado.", aMensagens.Last())
+            Assert.Equal(0, Sql("SELECT * FROM MXRABCFI WHERE CFINBARAB = '104'").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AlterConsultAndDelete()
         Using oMain As New csPrincipal()
             Dim oTela = AbreTelaComDados(oMain)
