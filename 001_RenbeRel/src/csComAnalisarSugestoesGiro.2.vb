@@ -124,6 +124,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         pnAlteraFor.Visible = nEvent = maxKeys.dbEvent.Incluir
         setAGrupamento(False, True)
 
+        liItens.mxModoConsulta = nEvent = maxKeys.dbEvent.Consultar OrElse nEvent = maxKeys.dbEvent.Excluir
         MXISGCFI = mxCompra.isgLoadItens(FieldValueTbEdit("CFICODSGC"), FieldValueTbEdit("CFINLJSGC")) : liItens.Carregar(MXISGCFI) : AtualizaStatusRede() : liItens.Carregar()
         esgLoadItens()
 

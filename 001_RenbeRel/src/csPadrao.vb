@@ -239,9 +239,9 @@ Public Class csPadrao
         Confirma(CriaOperacao())
     End Sub
 
-    ' Whether the record's required fields are filled (the first missing one is told).
+    ' Whether the record's required fields are filled, for an operation that writes it (the first missing one is told).
     Protected Function ConsisteForm(sender As Object, e As EventArgs) As Boolean
-        If Not CriaOperacao(mxOperacao).CampoObrigatorio(Nothing) Then Return True
+        If Not mxOperacao.mxGravacao OrElse Not CriaOperacao(mxOperacao).CampoObrigatorio(Nothing) Then Return True
         csMainFuncoesDlg.MsgDlg(mxOperacao.mxRetorno.mxMensagem)
         Return False
     End Function

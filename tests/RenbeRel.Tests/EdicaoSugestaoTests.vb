@@ -120,6 +120,7 @@ Public Class EdicaoSugestaoTests
             AoMostrarDialogos(Sub(f)
                                   Dim edFor = Campo(Of mxEditCodigo)(f, "edFORISG")
                                   Assert.Equal(50D, CDec(edFor.mxValue))
+                                  Assert.True(f.ClientSize.Width > edFor.Right)   ' the box shows its fields whole
                                   Campo(Of mxEditNumericBox2)(f, "edQTDISG").mxValue = 10
                                   Digita(edFor, "70")
                                   f.AcceptButton.PerformClick()

@@ -20,6 +20,16 @@ Public Class SugestoesComprasTests
             Dim liItens As mxListaItens = Controle(oTela, "liItens")
             Assert.Equal({"P1", "P2"}, liItens.mxDados.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CFIPROISG"))).ToArray())
             Assert.Equal(25D, CDec(liItens.mxDados.Rows(0)("CFITPCISG")))
+            ' Enter on an item opens its view.
+            Dim cProduto As String = Nothing
+            AoMostrarDialogos(Sub(f)
+                                  cProduto = Campo(Of mxLabelX)(f, "lbProduto").Text
+                                  f.CancelButton.PerformClick()
+                              End Sub)
+            liItens.mxGrid.CurrentCell = liItens.mxGrid.Rows(0).Cells("CFIPROISG")
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(liItens.mxGrid, {New KeyEventArgs(Keys.Enter)})
+            ConfereForm()
+            Assert.StartsWith("P1 - ARROZ", cProduto)
         End Using
     End Sub
 
@@ -76,6 +86,8 @@ Public Class SugestoesComprasTests
                 Assert.Equal("FORN A", .Item("CFIFFOISG"))
             End With
             Assert.Equal({8D, 25D, 50D}, {"CFICOMISG", "CFIQTDISG", "CFIFORISG"}.Select(Function(c) CDec(aItens("P2")(c))).ToArray())
+            ' The quantity as the wizard formats it (N6 where rounded to whole packages), not the list's N3.
+            Assert.Equal(48D.ToString("N6"), liItens.mxGrid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("CFIPROISG").Value) = "P1").Cells("CFIQTDISG").FormattedValue)
 
             CType(Controle(oAssistente.pnEtapas, "btAuxiliar"), Button).PerformClick()
             Dim dtSGC = Sql("SELECT * FROM MXSGCCFI")
@@ -85,6 +97,11 @@ Public Class SugestoesComprasTests
             Assert.Equal(2, Sql("SELECT * FROM MXESGCFI WHERE CFITIPESG = 'C' AND CFICFOESG = 50").Rows.Count)
             Assert.Empty(oMain.MdiChildren.OfType(Of csComSugestoesReposicaoGiro))
             Assert.Equal(dtSGC.Rows(0)("CFICODSGC"), oTela.grPrincipal.Rows(0).Cells("CFICODSGC").Value)
+            ' The suggestion the wizard saved is deleted as any other.
+            oTela.btExcluir.PerformClick()
+            oTela.btConfirmar.PerformClick()
+            Assert.Empty(Sql("SELECT * FROM MXSGCCFI").Rows)
+            Assert.Empty(Sql("SELECT * FROM MXISGCFI").Rows)
         End Using
     End Sub
 

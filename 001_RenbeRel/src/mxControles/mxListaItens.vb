@@ -76,6 +76,8 @@ Public Class mxListaItens
     Private ReadOnly _botoes As Dictionary(Of ShowButtons, Botao)
     Private _dados As DataTable, _campos As New List(Of Object), _selecao As Boolean, _colSel As DataGridViewCheckBoxColumn
     Private _edicao As Boolean
+    ' The format and title a bound column had when the grid dropped it, by its field: the screen's, given again to the column made anew.
+    Private ReadOnly _ajustes As New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
     Public Property mxEvent As maxKeys.dbEvent
     Public Property mxFilterAll As Boolean
     Public Property mxTabela As String = ""
@@ -107,6 +109,7 @@ Public Class mxListaItens
         AddHandler mxGrid.KeyDown, AddressOf Tecla
         ' The grid makes its columns again when it binds anew (as when first shown): they take their settings again.
         AddHandler mxGrid.DataBindingComplete, Sub() If _campos.Count > 0 Then Colunas()
+        AddHandler mxGrid.ColumnRemoved, Sub(o, e) If e.Column.DataPropertyName <> "" Then _ajustes(e.Column.DataPropertyName) = {e.Column.DefaultCellStyle.Format, e.Column.HeaderText}
         StateButtons(True)
     End Sub
 
@@ -253,6 +256,9 @@ Public Class mxListaItens
             If Texto(m("mxMascara")) <> "" Then c.DefaultCellStyle.Format = Texto(m("mxMascara"))
             If TypeOf m("mxBackColorCell") Is Color AndAlso Not CType(m("mxBackColorCell"), Color).IsEmpty Then c.DefaultCellStyle.BackColor = CType(m("mxBackColorCell"), Color)
             c.DisplayIndex = Math.Min(n, mxGrid.Columns.Count - 1) : n += 1
+        Next
+        For Each c In dados.Where(Function(x) _ajustes.ContainsKey(x.DataPropertyName))
+            c.DefaultCellStyle.Format = _ajustes(c.DataPropertyName)(0) : c.HeaderText = _ajustes(c.DataPropertyName)(1)
         Next
         mxGrid.Ajusta()
     End Sub
