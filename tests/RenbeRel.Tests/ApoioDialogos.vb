@@ -81,12 +81,17 @@ Public Module ApoioDialogos
                               Campo(Of mxEditComboBox)(f, "edCliente").mxValue = nCliente
                               Controle(f, "btnConfirma").PerformClick()
                           End Sub,
-                          Sub(f)
-                              f.Controls.OfType(Of TableLayoutPanel).First().Controls.OfType(Of TextBox).First().Text = cValor
-                              CType(f.AcceptButton, Button).PerformClick()
-                          End Sub)
+                          Responde(cValor))
         ClicaMenu(oMain, "Financeiro", cOpcao)
     End Sub
+
+    ' Answers an input box that asks one value: types cValor under its prompt and presses OK.
+    Public Function Responde(cValor As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of TableLayoutPanel).First().Controls.OfType(Of TextBox).First().Text = cValor
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
 
     ' The panel dialog of type T the program shows and leaves open (one not modal).
     Public Function Dialogo(Of T As mxPnlDlg)() As T

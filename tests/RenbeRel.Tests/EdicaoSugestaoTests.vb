@@ -65,10 +65,7 @@ Public Class EdicaoSugestaoTests
 
     ' Takes a transfer from the first store of the network stock, each quantity typed in turn.
     Private Sub Transfere(oTela As csComAnalisarSugestoesGiro, ParamArray aQtdes() As String)
-        AoMostrarDialogos(aQtdes.Select(Function(q) New Action(Of Form)(Sub(f)
-                                                                            f.Controls.OfType(Of TableLayoutPanel).First().Controls.OfType(Of TextBox).First().Text = q
-                                                                            f.AcceptButton.PerformClick()
-                                                                        End Sub)).ToArray())
+        AoMostrarDialogos(aQtdes.Select(AddressOf Responde).ToArray())
         oTela.grEstoqueRede.mxGrid.CurrentCell = oTela.grEstoqueRede.mxGrid.Rows(0).Cells("CFIESTISG")
         oTela.grEstoqueRede.btItensALT.PerformClick()
         ConfereForm()
