@@ -150,6 +150,22 @@ Public Class EdicaoSugestaoTests
         End Using
     End Sub
 
+    ' Opened again after a cancel, the network stock list has its window, and its Transferir takes a transfer.
+    <Fact>
+    Public Sub EstoqueDaRedeAbertoDeNovoTransfere()
+        Using oMain As New csPrincipal()
+            Mensagens(True)
+            Dim oTela = Abre(oMain)
+            oTela.btCancelar.PerformClick()
+            oTela.btAlterar.PerformClick()
+            Assert.True(oTela.grEstoqueRede.IsHandleCreated)
+            AoMostrarDialogos(Responde("8"))
+            Clica(oTela.grEstoqueRede, 0, "colEdicao")
+            ConfereForm()
+            Assert.Equal({"C 50 0 12", "T 0 2 8"}, Linhas(oTela.grESG, "CFITIPESG", "CFICFOESG", "CFILJOESG", "CFIQTDESG"))
+        End Using
+    End Sub
+
     ' A product added is computed for the suggestion's stores and period; the parameters are only shown; the columns of
     ' the sales figures hide and show; grouping shows the current product only, and ungrouping returns to it.
     <Fact>

@@ -90,7 +90,15 @@ Public Class mxListaItens
     Public Property mxShowSrRecno As Boolean
     Public Property mxShowToolBar As Boolean
     Public Property mxShowPesquisa As Boolean ' kept: no search box
+    ' Given as the list is made: a border given once the window exists would make it again (under Mono, a window with no contents).
     Public Property mxShowBorder As Boolean
+        Get
+            Return BorderStyle <> BorderStyle.None
+        End Get
+        Set(value As Boolean)
+            BorderStyle = If(value, BorderStyle.FixedSingle, BorderStyle.None)
+        End Set
+    End Property
     Public Property mxColorButtons As Color
     Public Property mxTitle As String = ""
     Public Property mxTitleAlignment As StringAlignment = StringAlignment.Center
@@ -131,7 +139,6 @@ Public Class mxListaItens
     Private Sub Aplica()
         mxGrid.MultiSelect = mxMultSelecao : mxGrid.mxLastColFill = mxLastColFill : mxGrid.mxShowSrRecno = mxShowSrRecno
         pnBarra.Visible = mxShowToolBar
-        BorderStyle = If(mxShowBorder, BorderStyle.FixedSingle, BorderStyle.None)
         For Each b In _botoes.Values
             b.BackColor = If(mxColorButtons.IsEmpty, SystemColors.Control, mxColorButtons)
         Next
