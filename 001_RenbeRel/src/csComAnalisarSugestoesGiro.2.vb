@@ -267,8 +267,7 @@ Partial Public Class csComAnalisarSugestoesGiro
         ' Both separator forms are stripped, with and without the "+", so the removed product
         ' drops out of the CFIPRSSGC list however it was written there. Initial and final product
         ' are blanked, so the remaining list is the only selection saved.
-        cProdutos = cProdutos.Replace(",+" & cProdutoExcluido, "")
-        cProdutos = cProdutos.Replace("," & cProdutoExcluido, "")
+        cProdutos = String.Join(",", cProdutos.Split(","c).Where(Function(cItem) cItem.TrimStart("+"c) <> cProdutoExcluido))
 
         csPadraoGravaCampo("CFIPRISGC", "")
         csPadraoGravaCampo("CFIPRFSGC", "")
