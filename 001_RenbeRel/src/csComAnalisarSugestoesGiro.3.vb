@@ -62,7 +62,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                                             ' not moved.
                                                             Concluir(pSugestaoCompras.TempISG, False, True)
                                                         End If
-                                                        defHeaderGrid(cTipoReposicao)
+                                                        defHeaderGrid(FieldValueTbEdit("CFITPCSGC").ToString)
                                                         FiltraRede(True)
                                                         showTotalizaRede(lTotalizaRede)
                                                     End Using
@@ -193,7 +193,7 @@ Partial Public Class csComAnalisarSugestoesGiro
             ' A row is kept if its product appears after a "+" in CFIPRSSGC, if its quantity is
             ' above zero, or if CFIEEDSGC is "S". With CFIPRSSGC "+10,20", product 10 is kept even
             ' with zero quantity.
-            If FieldValueTbEdit("CFIPRSSGC").ToString.Contains($"+{row.Item("CFIPROISG")}") OrElse
+            If FieldValueTbEdit("CFIPRSSGC").ToString.Split(","c).Contains($"+{row.Item("CFIPROISG")}") OrElse
                row.Item("CFIQTDISG") > 0 OrElse
                FieldValueTbEdit("CFIEEDSGC") = "S" Then
                 MXISGCFI.ImportRow(row)
