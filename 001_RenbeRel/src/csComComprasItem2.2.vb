@@ -169,11 +169,10 @@ Partial Public Class csComComprasItem2
                 If _dlgCST.mxDialogResult = Windows.Forms.DialogResult.Yes Then
                     edTRIITC.mxText = _dlgCST.mxIcmSelecao
                     TRIANT = _dlgCST.mxIcmSelecao
+                ElseIf _dlgCST.mxDialogResult = Windows.Forms.DialogResult.Retry Then  'Pressionado esc
+                    Throw New Exception("")
                 Else
                     Throw New Exception("CST inválido, verifique.")
-                End If
-                If _dlgCST.mxDialogResult = Windows.Forms.DialogResult.Retry Then  'Pressionado esc
-                    Throw New Exception("")
                 End If
                 _lCstPro = False
                 _dlgCST.Dispose()
