@@ -354,7 +354,8 @@ Public Class csComParcelaCartao
     Private Sub edPAROCD_mxSelectedIndexChanged(sender As Object, e As EventArgs) Handles edPAROCD.mxSelectedIndexChanged
         ' The instalment count is read from the start of the selected item text.
         PAROCD = 1
-        Short.TryParse(maxStr.Subs(edPAROCD.mxSelectedText, 1, 2).Trim, PAROCD)
+        Dim nParcelas As Short
+        If Short.TryParse(maxStr.Subs(edPAROCD.mxSelectedText, 1, 2).Trim, nParcelas) Then PAROCD = nParcelas
     End Sub
 
 End Class
