@@ -93,7 +93,8 @@ Public Class csComParcelaCartao
     Private Sub edPAROCD_mxSelectedIndexChanged(sender As Object, e As EventArgs) Handles edPAROCD.mxSelectedIndexChanged
         PAROCD = 1
         ' The count is read from the first two characters of the option text.
-        Short.TryParse(edPAROCD.mxSelectedText.Subs(1, 2).Trim(), PAROCD)
+        Dim nParc As Short
+        If Short.TryParse(edPAROCD.mxSelectedText.Subs(1, 2).Trim(), nParc) Then PAROCD = nParc
     End Sub
 
     Private Sub pclCcdDefinicoes()
