@@ -987,7 +987,7 @@ Partial Class csComParcelaCheque
         Me.edCEPCHQ.mxCampoObrigatorio = False
         Me.edCEPCHQ.mxCidade = Me.edCIDCHQ
         Me.edCEPCHQ.mxComplemento = Nothing
-        Me.edCEPCHQ.mxEndereco = Nothing
+        Me.edCEPCHQ.mxEndereco = Me.edENDCHQ
         Me.edCEPCHQ.mxEstado = Me.edESTCHQ
         Me.edCEPCHQ.mxFocusNumero = Nothing
         Me.edCEPCHQ.mxForeColor = System.Drawing.SystemColors.WindowText
