@@ -505,9 +505,11 @@ Public Class csComParcelaCheque
                                                 edDTECHQ, edDTPCHQ, edVALCHQ, edOBSCHQ}
                         ' Each editor's read-only state follows its name's last six characters.
                         ' "edVALCHQ" is read-only when the list holds "VALCHQ". With the empty
-                        ' list from the constructor, every editor here becomes editable.
+                        ' list from the constructor, every editor here becomes editable, apart from
+                        ' the "DUP" client name lock applied again below.
                         CType(objControl, ImxEdit).mxReadOnly = mxEditsReadOnly.Contains(Microsoft.VisualBasic.Right(objControl.Name, 6))
                     Next
+                    If cTip = "DUP" Then edNCLCHQ.mxReadOnly = True
 
                 End If
                 ' The amount stays editable only when lDigVal allows it, unless the list above
