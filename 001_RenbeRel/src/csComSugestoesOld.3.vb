@@ -164,6 +164,8 @@ Partial Public Class csComSugestoesOld
                 If bAvancar Then
                     pnEtapas.mxBtAvancar.Enabled = False
                     pnEtapas.mxBtRetornar.Enabled = False
+                Else
+                    pnEtapas.mxBtAvancar.Enabled = True
                 End If
             End Try
             If oSugestao IsNot Nothing Then
@@ -240,7 +242,10 @@ Partial Public Class csComSugestoesOld
                 DATPRC = maxUtilitarios.Componentes.BancoDados.maxNet.sqlDbDate(.oDS.mxConn)
                 defParametros(.edProdutos, "LIS", PROSEL, PROINI, PROFIM)
                 defParametros(.edGrupos, "GRP", GRPSEL, GRPINI, GRPFIM)
-                defParametros(.edFabricantes, "FAB", CFASEL, CFAINI, CFAFIM)
+                Dim cFabIni As String = Nothing, cFabFim As String = Nothing
+                defParametros(.edFabricantes, "FAB", CFASEL, cFabIni, cFabFim)
+                If IsNumeric(cFabIni) Then CFAINI = CInt(cFabIni)
+                If IsNumeric(cFabFim) Then CFAFIM = CInt(cFabFim)
                 oInvalidCod = New maxProduto.InvalidCod
                 oInvalidCod.MXLISCFI = .oDS.MXLISCFI
                 oProduto = New maxProduto
