@@ -402,9 +402,9 @@ Partial Public Class csComSugestoesOld
 
                                     '## Alimenta a tabela com os itens da sugestão
                                     isgIncluir(dtRow, nLoja)
-                                    ' Stock and minimum are read for the item's store, which can
-                                    ' differ from nLoja when there is no master connection.
-                                    Dim nLojaIte As Short = .oDS.MXITECFI.mxFieldValue("CFINLJITE")
+                                    ' Stock and minimum are read for the same store the row is
+                                    ' filed under.
+                                    Dim nLojaIte As Short = nLoja
                                     dtRow("CFIESTITC") = .mxEstoque.EstCampo("EST", nLojaIte, ESTCOD)
                                     dtRow("CFIMINITC") = .mxEstoque.EstCampo("MIN", nLojaIte, ESTCOD)
                                     dtRow("CFICLGITC") = .oDS.MXLISCFI.mxFieldValue("CFICLGLIS")
