@@ -261,6 +261,7 @@ Partial Public Class csComSugestoesReposicaoGiro
             ' Any failure is shown and the function returns False, which cancels the tab change
             ' and keeps the user on step 2.
             MsgDlg(ex.Message)
+            pnEtapas.mxBtAvancar.Enabled = True
         Finally
             Call {pnEtapas, liDefLojas}.setEnabled(True)
         End Try
