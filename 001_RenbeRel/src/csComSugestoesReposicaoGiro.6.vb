@@ -224,8 +224,8 @@ Partial Public Class csComSugestoesReposicaoGiro
                                     oListaGRUPOSCOMPENSADOS(0)(1) += nSugestaoQtd
                                     oListaGRUPOSCOMPENSADOS(0)(3) += nEstoque
                                     oListaGRUPOSCOMPENSADOS(0)(4) += nAux
+                                    If oListaGRUPOSCOMPENSADOS(0)(5) + nSugestaoVlr <> 0 Then oListaGRUPOSCOMPENSADOS(0)(6) = (oListaGRUPOSCOMPENSADOS(0)(6) * oListaGRUPOSCOMPENSADOS(0)(5) + nVendas * nSugestaoVlr) / (oListaGRUPOSCOMPENSADOS(0)(5) + nSugestaoVlr)
                                     oListaGRUPOSCOMPENSADOS(0)(5) += nSugestaoVlr
-                                    oListaGRUPOSCOMPENSADOS(0)(6) += nVendas
                                 End If
                             End If
                         End If
@@ -241,9 +241,8 @@ Partial Public Class csComSugestoesReposicaoGiro
                         Next
 
                         ' The order set here decides which shortages absorb the surplus first. The
-                        ' lambda returns a Boolean, which becomes -1 when True and 0 when False,
-                        ' and is compared on position 2.
-                        oListaGRUPOSCOMPENSADOS.Sort(Function(x, y) x(2) < y(2))
+                        ' rows are sorted in ascending order of position 2.
+                        oListaGRUPOSCOMPENSADOS.Sort(Function(x, y) CInt(x(2)).CompareTo(CInt(y(2))))
                         For nReg As Int32 = 0 To oListaGRUPOSCOMPENSADOS.Count - 1
                             nLojCtr = oListaGRUPOSCOMPENSADOS(nReg)(0)
                             nSugestaoQtd = oListaGRUPOSCOMPENSADOS(nReg)(1)
