@@ -830,7 +830,9 @@ Public Class mxLabelEtiquetaEPL
     <System.ComponentModel.Browsable(false)> _
     Public Overloads Overrides Property Font As System.Drawing.Font
         Set(val As System.Drawing.Font)
+            Dim lAutoSizeAnt As Boolean = lAutoSize : lAutoSize = False
             MyBase.Font = val
+            lAutoSize = lAutoSizeAnt
             If lAutoSize Then
                 ' Controle MAX de tamanho?
                 If MyBase.Font.Size >= 72 Then
