@@ -22,16 +22,6 @@ Partial Public Class mxLabelEtiqueta
         Me.InitializeComponent()
         Me.inicializacaoComponente()
     End Sub
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso Components IsNot Nothing Then
-                Components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
 
     <System.ComponentModel.Browsable(False)>
     Public Overrides Property Font As Drawing.Font
