@@ -23,6 +23,10 @@ Public Class mxMediaPlayer
             Try
                 ' New Uri throws on Nothing or a relative path; the Catch then leaves no source
                 ' and no timer.
+                If timer IsNot Nothing Then
+                    timer.Stop()
+                    RemoveHandler timer.Tick, AddressOf Timer_Tick
+                End If
                 mdePlayer.Source = New Uri(value)
                 timer = New Windows.Threading.DispatcherTimer
                 timer.Interval = TimeSpan.FromMilliseconds(1)
@@ -130,6 +134,13 @@ Public Class mxMediaPlayer
     ''' Turns a resource Bitmap into a WPF ImageBrush for the button backgrounds.
     ''' </summary>
     Private Function ConvertBitmapToImageBrush(bitmaap As Bitmap) As ImageBrush
-        Return New ImageBrush(Interop.Imaging.CreateBitmapSourceFromHBitmap(bitmaap.GetHbitmap(), IntPtr.Zero, Int32Rect.Empty, BitmapSizeOptions.FromEmptyOptions()))
+        Dim hBitmap As IntPtr = bitmaap.GetHbitmap()
+        Try
+            Return New ImageBrush(Interop.Imaging.CreateBitmapSourceFromHBitmap(hBitmap, IntPtr.Zero, Int32Rect.Empty, BitmapSizeOptions.FromEmptyOptions()))
+        Finally
+            DeleteObject(hBitmap)
+        End Try
     End Function
+
+    Private Declare Function DeleteObject Lib "gdi32.dll" (hObject As IntPtr) As Boolean
 End Class
