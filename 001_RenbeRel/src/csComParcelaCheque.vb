@@ -496,6 +496,7 @@ Public Class csComParcelaCheque
                     End If
                     CType(oControle, ImxEdit).mxReadOnly = mxEditsReadOnly.Contains(Strings.Right(oControle.Name, 6))
                 Next
+                If cTip = "DUP" Then edNCLCHQ.mxReadOnly = True
             End If
 
             'Adicionado pra não iniciar control como ReadOnly quando não há digitação (ex: Real dinamico)
