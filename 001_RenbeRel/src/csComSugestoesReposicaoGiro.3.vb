@@ -124,7 +124,7 @@ Partial Public Class csComSugestoesReposicaoGiro
                 For Each Row As DataRow In DCMenor0.Rows
                     ' A set-aside row is also kept when its product code occurs in cPRSSGC, so
                     ' promotional items are not dropped from the suggestion.
-                    If cPRSSGC.Contains(Row("CFIPROITC")) AndAlso Not (maxSTD.CNX_MASTER AndAlso Params.EEDSGC = "S") Then
+                    If cPRSSGC.Split(","c, "+"c).Contains(Row("CFIPROITC")) AndAlso Not (maxSTD.CNX_MASTER AndAlso Params.EEDSGC = "S") Then
                         ARQUIV.ImportRow(Row)
                     End If
                 Next
