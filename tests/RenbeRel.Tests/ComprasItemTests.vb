@@ -107,6 +107,11 @@ Public Class ComprasItemTests
                                            Assert.Equal("CST inválido, verifique.", edTRIITC.mxMsgError)
                                            Controle(f, "btnConfirma").PerformClick()
                                            Assert.Equal(DialogResult.Retry, f.mxDialogResult)
+                                           ' Esc on the dialog closes it without a message.
+                                           Digita(edTRIITC, "098")
+                                           oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oDlg, {New Message(), Keys.Escape})
+                                           Assert.False(edTRIITC.mxError)
                                            ' The dialog picks a code; CST 60 from an industry is asked about, and refused where the user declines.
                                            Digita(edTRIITC, "199")
                                            oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
