@@ -404,9 +404,8 @@ Partial Public Class csComSugestoesOld
                                     isgIncluir(dtRow, nLoja)
                                     ' Stock and minimum are read for the same store the row is
                                     ' filed under.
-                                    Dim nLojaIte As Short = nLoja
-                                    dtRow("CFIESTITC") = .mxEstoque.EstCampo("EST", nLojaIte, ESTCOD)
-                                    dtRow("CFIMINITC") = .mxEstoque.EstCampo("MIN", nLojaIte, ESTCOD)
+                                    dtRow("CFIESTITC") = .mxEstoque.EstCampo("EST", nLoja, ESTCOD)
+                                    dtRow("CFIMINITC") = .mxEstoque.EstCampo("MIN", nLoja, ESTCOD)
                                     dtRow("CFICLGITC") = .oDS.MXLISCFI.mxFieldValue("CFICLGLIS")
                                     ARQUIV.Rows.Add(dtRow)
                                     nPos = ARQUIV.Rows.Count - 1
