@@ -32,12 +32,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                             csParametrizaSugestao.ShowDialog(csMainControls.mxMdiParent)
                                             If nEvent = maxKeys.dbEvent.dbINSERT Then
                                                 If csParametrizaSugestao.DialogResult = DialogResult.OK Then
-                                                    Dim cTipoReposicao As String = ""
                                                     With csParametrizaSugestao
-                                                        ' cTipoReposicao is filled only when the dialog
-                                                        ' changed the replenishment type; otherwise it stays
-                                                        ' empty.
-                                                        If .drSGC.Item("CFITPCSGC") <> tbEdit(0).Item("CFITPCSGC") Then cTipoReposicao = .drSGC("CFITPCSGC")
                                                         csPadraoGravaCampo("CFIVFRSGC", .drSGC("CFIVFRSGC"))
                                                         csPadraoGravaCampo("CFIDIESGC", .drSGC("CFIDIESGC"))
                                                         csPadraoGravaCampo("CFIDIPSGC", .drSGC("CFIDIPSGC"))
