@@ -65,8 +65,8 @@ Partial Public Class csComSugestoesReposicaoGiro
             Dim rAux() As DataRow
             Dim nDiasCobertura As Integer = 0
             Dim nLojCtr, nPAELOJ As Int16
-            Dim nMinimo, nMinimoLoja, nEstoque, nSugestaoQtd, nSugestaoVlr, nAux As Decimal
-            Dim nVendas As Decimal = 0
+            Dim nMinimo, nMinimoLoja, nEstoque, nSugestaoQtd, nQtdVendida, nAux As Decimal
+            Dim nPrcVenda As Decimal = 0
             Dim nComprando As Decimal = 0
             Dim nCompra As Decimal
             Dim nPerc As Decimal = 0
@@ -199,14 +199,14 @@ Partial Public Class csComSugestoesReposicaoGiro
 
                                 '--> Loja -> Comprando / Sugestao de Compra / Valor Sugerido
                                 If rAux Is Nothing OrElse rAux.Count = 0 Then
-                                    nSugestaoVlr = 0
-                                    nVendas = 0
+                                    nQtdVendida = 0
+                                    nPrcVenda = 0
                                 Else
                                     ' Position 5 carries the sold quantity and position 6 the
                                     ' weighted average price. These are the values written to
                                     ' CFIQTVITC and CFIPRCITC.
-                                    nSugestaoVlr = rAux.First.Item("CFIQTDITE")
-                                    nVendas = rAux.First.Item("CFIPRCITE")
+                                    nQtdVendida = rAux.First.Item("CFIQTDITE")
+                                    nPrcVenda = rAux.First.Item("CFIPRCITE")
                                 End If
 
                                 '--> Qunando Consolidada as informacoes ficam em uma sublista 
@@ -214,9 +214,9 @@ Partial Public Class csComSugestoesReposicaoGiro
                                     ' Row layout used by the index reads below: store, suggestion,
                                     ' sort key, stock, unscaled minimum, quantity sold, average
                                     ' price.
-                                    oListaGRUPOSCOMPENSADOS.Add({nLojCtr, nSugestaoQtd, nPAELOJ, nEstoque, nAux, nSugestaoVlr, nVendas})
+                                    oListaGRUPOSCOMPENSADOS.Add({nLojCtr, nSugestaoQtd, nPAELOJ, nEstoque, nAux, nQtdVendida, nPrcVenda})
                                 ElseIf oListaGRUPOSCOMPENSADOS.Count = 0 Then
-                                    oListaGRUPOSCOMPENSADOS.Add({SugestaoCompras.Params.LOJCOM, nSugestaoQtd, nPAELOJ, nEstoque, nAux, nSugestaoVlr, nVendas})
+                                    oListaGRUPOSCOMPENSADOS.Add({SugestaoCompras.Params.LOJCOM, nSugestaoQtd, nPAELOJ, nEstoque, nAux, nQtdVendida, nPrcVenda})
                                 Else
                                     ' When consolidated, the per-store suggestions are summed into
                                     ' one row under LOJCOM. Surpluses and shortages therefore
@@ -224,8 +224,8 @@ Partial Public Class csComSugestoesReposicaoGiro
                                     oListaGRUPOSCOMPENSADOS(0)(1) += nSugestaoQtd
                                     oListaGRUPOSCOMPENSADOS(0)(3) += nEstoque
                                     oListaGRUPOSCOMPENSADOS(0)(4) += nAux
-                                    If oListaGRUPOSCOMPENSADOS(0)(5) + nSugestaoVlr <> 0 Then oListaGRUPOSCOMPENSADOS(0)(6) = (oListaGRUPOSCOMPENSADOS(0)(6) * oListaGRUPOSCOMPENSADOS(0)(5) + nVendas * nSugestaoVlr) / (oListaGRUPOSCOMPENSADOS(0)(5) + nSugestaoVlr)
-                                    oListaGRUPOSCOMPENSADOS(0)(5) += nSugestaoVlr
+                                    If oListaGRUPOSCOMPENSADOS(0)(5) + nQtdVendida <> 0 Then oListaGRUPOSCOMPENSADOS(0)(6) = (oListaGRUPOSCOMPENSADOS(0)(6) * oListaGRUPOSCOMPENSADOS(0)(5) + nPrcVenda * nQtdVendida) / (oListaGRUPOSCOMPENSADOS(0)(5) + nQtdVendida)
+                                    oListaGRUPOSCOMPENSADOS(0)(5) += nQtdVendida
                                 End If
                             End If
                         End If
