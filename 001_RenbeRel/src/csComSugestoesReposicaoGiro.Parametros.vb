@@ -118,16 +118,16 @@ Partial Public Class csComSugestoesReposicaoGiro
                 ' unchanged.
                 If maxSTD.CNX_MASTER AndAlso Params.EEDSGC = "S" Then
                     ARQUIV.Merge(DCMenor0)
+                Else
+                    ' Não deixar estourar produtos em promoção.
+                    For Each Row As DataRow In DCMenor0.Rows
+                        ' Otherwise a set-aside row is kept only when its product is listed in cPRSSGC, so
+                        ' promotional items are not dropped from the suggestion.
+                        If cPRSSGC.Split(","c, "+"c).Contains(Row("CFIPROITC")) Then
+                            ARQUIV.ImportRow(Row)
+                        End If
+                    Next
                 End If
-
-                ' Não deixar estourar produtos em promoção.
-                For Each Row As DataRow In DCMenor0.Rows
-                    ' A set-aside row is also kept when its product code occurs in cPRSSGC, so
-                    ' promotional items are not dropped from the suggestion.
-                    If cPRSSGC.Split(","c, "+"c).Contains(Row("CFIPROITC")) AndAlso Not (maxSTD.CNX_MASTER AndAlso Params.EEDSGC = "S") Then
-                        ARQUIV.ImportRow(Row)
-                    End If
-                Next
             End If
 
             ' cTxtWhere is cleared before saving so nothing left by sugVendas is passed on.
