@@ -162,6 +162,7 @@ Partial Public Class csComAnalisarSugestoesGiro
                                                     ExecOnThread(Sub()
                                                                      With liItens.mxGrid
                                                                          eProdutos.SetFiltraConsulta()
+                                                                         AlteraFornecedor(eFornece.mxValue, eFornece.mxValorCampo, eProdutos.mxFiltro, cMessage)
                                                                          .Refresh()
                                                                          DoEvents()
                                                                      End With

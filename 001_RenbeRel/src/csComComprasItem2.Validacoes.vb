@@ -31,7 +31,6 @@ Partial Public Class csComComprasItem2
     Private Sub RecalcularCusto(sender As Control, e As EventArgs) Handles edIPIITC.mxValidate,
                                                                            edDSCITC.mxValidate,
                                                                            edQTDITC.mxValidate,
-                                                                           edPRCITC.mxValidate,
                                                                            edDS2ITC.mxValidate,
                                                                            edRICITC.mxValidate,
                                                                            edDS1ITC.mxValidate,
@@ -84,6 +83,7 @@ Partial Public Class csComComprasItem2
                         ' Declining restores the previous value and returns focus to the field.
                         If ConfMsg(_rIpi.mxMensagem) = False Then
                             edIPIITC.mxValue = edIPIITC.mxValorAnterior
+                            mxRowItem("CFI" & _Field.Name.Substring(2, 3) & mxAlias) = edIPIITC.mxValue
                             edIPIITC.Focus()
                             Exit Sub
                         End If
@@ -151,9 +151,12 @@ Partial Public Class csComComprasItem2
 
     Private Sub edPRCITC_mxValidate(sender As Object, e As EventArgs) Handles edPRCITC.mxValidate
         If Not Empty(edPRCITC.mxValue) Then
-            ' Price changes can require a password, so validation comes before recalculation.
+            ' Price changes can require a password, so validation comes before recalculation; a
+            ' refused password puts the previous price back.
             If itsValidaCampo("PRC").mxValido Then
-                RecalcularCusto(sender, e)
+                RecalcularCusto(edPRCITC, e)
+            Else
+                edPRCITC.mxValue = edPRCITC.mxValorAnterior
             End If
         End If
     End Sub

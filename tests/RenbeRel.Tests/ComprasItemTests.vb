@@ -126,6 +126,7 @@ Public Class ComprasItemTests
                                            Digita(Controle(f, "edIPIITC"), "5")
                                            Assert.Contains("não tributada", aMensagens.Last())
                                            Assert.Equal(4D, CDec(Controle(f, "edIPIITC").mxValue))
+                                           Assert.Equal(4D, CDec(f.mxRowItem("CFIIPIITC")))
                                        End Sub)
         End Using
     End Sub
