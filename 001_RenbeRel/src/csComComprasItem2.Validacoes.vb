@@ -83,7 +83,7 @@ Partial Public Class csComComprasItem2
                         ' Declining restores the previous value and returns focus to the field.
                         If ConfMsg(_rIpi.mxMensagem) = False Then
                             edIPIITC.mxValue = edIPIITC.mxValorAnterior
-                            mxRowItem("CFI" & _Field.Name.Substring(2, 3) & mxAlias) = edIPIITC.mxValue
+                            mxRowItem(mxRetField("CFIIPI", mxAlias)) = edIPIITC.mxValue
                             edIPIITC.Focus()
                             Exit Sub
                         End If

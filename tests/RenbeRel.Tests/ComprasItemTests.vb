@@ -92,6 +92,11 @@ Public Class ComprasItemTests
         End Using
     End Sub
 
+    ' The tax code dialog the item form shows.
+    Private Function DialogoCST() As csProProdutosCST
+        Return Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+    End Function
+
     <Fact>
     Public Sub WrongTaxCodeOrIpiIsRefusedWithItsMessage()
         Using oMain As New csPrincipal()
@@ -102,19 +107,19 @@ Public Class ComprasItemTests
                                            Assert.Equal("010", edTRIITC.mxText)   ' CST 60 from an industry
                                            ' An unknown code opens the tax code dialog; cancelling it refuses the code, and Confirm too.
                                            Digita(edTRIITC, "099")
-                                           Dim oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           Dim oDlg = DialogoCST()
                                            oDlg.btnCancela.PerformClick()
                                            Assert.Equal("CST inválido, verifique.", edTRIITC.mxMsgError)
                                            Controle(f, "btnConfirma").PerformClick()
                                            Assert.Equal(DialogResult.Retry, f.mxDialogResult)
                                            ' Esc on the dialog closes it without a message.
                                            Digita(edTRIITC, "098")
-                                           oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           oDlg = DialogoCST()
                                            GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oDlg, {New Message(), Keys.Escape})
                                            Assert.False(edTRIITC.mxError)
                                            ' The dialog picks a code; CST 60 from an industry is asked about, and refused where the user declines.
                                            Digita(edTRIITC, "199")
-                                           oDlg = Application.OpenForms.Cast(Of Form).SelectMany(Function(x) x.Controls.OfType(Of csProProdutosCST)).Single(Function(d) d.Visible)
+                                           oDlg = DialogoCST()
                                            oDlg.edCST.mxValue = "41"
                                            oDlg.btnConfirma.PerformClick()
                                            Assert.Equal("141", edTRIITC.mxText)
